@@ -1,0 +1,4 @@
+Partial Class CSP50
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

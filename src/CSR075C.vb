@@ -1,0 +1,188 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+Imports CrystalDecisions.ReportSource
+Imports System.ComponentModel
+
+Public Class CSR075
+    Inherits ReportClass
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' There is no FullResourceName override here, so the base class resolves the embedded resource
+    ''' from this name. The setter ignores its value.
+    ''' </summary>
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CSR075.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Sections are read by index, not by name. Editing the section layout in the .rpt shifts every
+    ''' accessor below, and an index past the last section throws.
+    ''' </summary>
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection5() As Section
+        Get
+            Return Me.ReportDefinition.Sections(0)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection1() As Section
+        Get
+            Return Me.ReportDefinition.Sections(1)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(2)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property GroupHeaderSection1() As Section
+        Get
+            Return Me.ReportDefinition.Sections(3)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property GroupHeaderSection2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(4)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection4() As Section
+        Get
+            Return Me.ReportDefinition.Sections(5)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property GroupFooterSection2() As Section
+        Get
+            Return Me.ReportDefinition.Sections(6)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property GroupFooterSection1() As Section
+        Get
+            Return Me.ReportDefinition.Sections(7)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection6() As Section
+        Get
+            Return Me.ReportDefinition.Sections(8)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property TSection3() As Section
+        Get
+            Return Me.ReportDefinition.Sections(9)
+        End Get
+    End Property
+    ''' <summary>
+    ''' Parameters are read by position: BDate 0, CustCodeFrom 1, CustCodeTo 2, EDate 3, Month 4,
+    ''' Year 5, OPTION2 6. The .rpt must keep this order, or values land in the wrong parameter
+    ''' without error.
+    ''' </summary>
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property Parameter_BDate() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(0)
+        End Get
+    End Property
+
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property Parameter_CustCodeFrom() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(1)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property Parameter_CustCodeTo() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(2)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property Parameter_EDate() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(3)
+        End Get
+    End Property
+
+    <Browsable(False), System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)> Public ReadOnly Property Parameter_Month() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(4)
+        End Get
+    End Property
+
+    <Browsable(False), System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)> Public ReadOnly Property Parameter_Year() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(5)
+        End Get
+    End Property
+    <System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden), Browsable(False)> Public ReadOnly Property Parameter_OPTION2() As IParameterField
+        Get
+            Return Me.DataDefinition.ParameterFields(6)
+        End Get
+    End Property
+End Class
+''' <summary>
+''' ToolboxItem(False) keeps this component out of the designer toolbox.
+''' </summary>
+<ToolboxItem(False)> _
+<ToolboxBitmapAttribute(GetType(ExportOptions), "report.bmp")> _
+Public Class CachedCSR075
+    Inherits Component
+    Implements ICachedReport
+
+    Public Sub New()
+    End Sub
+
+    ''' <summary>
+    ''' Cacheable, with logon info not shared and the default timeout. All three setters discard
+    ''' their values, so callers cannot change these.
+    ''' </summary>
+    Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements ICachedReport.ShareDBLogonInfo
+        Get
+            Return False
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
+
+    Public Overridable Property CacheTimeOut() As TimeSpan Implements ICachedReport.CacheTimeOut
+        Get
+            Return CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set(ByVal value As TimeSpan)
+        End Set
+    End Property
+
+
+    ''' <summary>
+    ''' Builds a new report on every call. Copying Site puts the report in the same container as
+    ''' this component.
+    ''' </summary>
+    Public Overridable Function CreateReport() As ReportDocument Implements ICachedReport.CreateReport
+        Dim rptDoc As CSR075
+        rptDoc = New CSR075
+        rptDoc.Site = Me.Site
+
+        Return rptDoc
+    End Function
+
+    ''' <summary>
+    ''' Returning Nothing supplies no custom key, so all requests for this report share the cache's
+    ''' own key.
+    ''' </summary>
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
+        Dim key As String
+        key = Nothing
+
+        Return key
+    End Function
+
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainMenu
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarSubItem1 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarInfo As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarSubItem4 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem5 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem6 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem7 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem8 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem9 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem10 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem11 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem12 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem13 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem14 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem15 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem16 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem17 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem18 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem19 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem20 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarSubItem21 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarMdiChildrenListItem1 As DevExpress.XtraBars.BarMdiChildrenListItem
+    Friend WithEvents mnuHelp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRF002 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRF003 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuPF001 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuPF005 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRF018 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRFR004 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRFR002 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuRFR003 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuPFP006 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuSUMP1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuSUMP3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuCSR034 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuCSR010 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuCSR052 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuCSR001 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuCSR038 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuPFP010 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuPFP011 As DevExpress.XtraBars.BarButtonItem
+End Class
