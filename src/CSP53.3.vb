@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Partial Public Class CSP53
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub CSP53_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CSP53_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearControl()
         Try
             sqlconn.Open()

@@ -78,8 +78,8 @@ Partial Public Class CSP53
     Friend WithEvents ChkCONSIGN_FLAG As DevExpress.XtraEditors.CheckEdit
 
     ''' <summary>
-    ''' A class-level Dim is Private. This field is not WithEvents and starts as Nothing, so any
-    ''' code using it must assign a connection first or it will throw a NullReferenceException.
+    ''' A class-level Dim is Private. This field is not WithEvents; it is created with the account
+    ''' connection string when the form is constructed, as the sibling forms do.
     ''' </summary>
-    Dim sqlconn As SqlConnection
+    Dim sqlconn As New SqlConnection(GetAccountSqlConnString)
 End Class

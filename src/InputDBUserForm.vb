@@ -14,7 +14,7 @@ Public Class InputDBUserForm
 
             Dim scm As SqlCommand = sqlconn.CreateCommand()
             Dim LoginSqlCom As String = "SELECT [ID], [NAME], LEVEL, GL_LEVEL, " & _
-                                        "MANAGER_FLAG, ACCOUNT_FLAG, DOMAIN_USER, DEP, EDIT_ASSET_STATUS " & _
+                                        "MANAGER_FLAG, ACCOUNT_FLAG, GROUP_ID, DOMAIN_USER, DEP, EDIT_ASSET_STATUS " & _
                                         " FROM CS_USER WHERE ID = @ID AND PASSWORD = @PASSWORD "
             scm.CommandText = LoginSqlCom
             scm.Parameters.AddWithValue("@ID", ID)

@@ -5,7 +5,7 @@ Partial Public Class MainMenu
     ''' Relative path resolves against the current working directory, which can differ from the
     ''' executable's folder.
     ''' </summary>
-    Dim INIPATH As String = ".\CFG_MULTISERVER.INI"
+    Friend INIPATH As String = ".\CFG_MULTISERVER.INI"
 
     Dim FormSelectserver As selectServerForm = New selectServerForm()
     Dim FormLogin As loginForm = New loginForm()

@@ -272,9 +272,7 @@ Partial Public Class MainMenu
         ' ZENRATOR020 here is a screen form of its own, not a report inside ReportViewerForm. It is
         ' shown directly as a child window.
         Dim frm As New ZENRATOR020()
-        ' This disables mnuZENRATOR020, the report entry, not the mnuZENRATOR020_EXCEL entry that was
-        ' clicked. Nothing in this handler enables it again.
-        mnuZENRATOR020.Enabled = False
+        mnuZENRATOR020_EXCEL.Enabled = False
         frm.MdiParent = Me
         frm.Show()
     End Sub

@@ -115,7 +115,7 @@ Public Class ZENRATOR039_EXCEL
     ''' Writes what the grid holds now. Cancelling the dialog writes nothing.
     ''' </summary>
     Private Sub BtnExportMC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExportMC.Click
-        If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If SaveFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             GridControl1.ExportToXls(SaveFileDialog1.FileName)
             MsgBox("Export Completed.")
         End If
@@ -170,7 +170,7 @@ Public Class ZENRATOR039_EXCEL
     End Sub
 
     Private Sub BtnExportFG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExportFG.Click
-        If SaveFileDialog2.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If SaveFileDialog2.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             GridControl2.ExportToXls(SaveFileDialog2.FileName)
             MsgBox("Export Completed.")
         End If

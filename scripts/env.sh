@@ -1,0 +1,28 @@
+# Shared by start.sh and .ci/run: points the program's server names at this machine and
+# starts/stops the SQL Server stand-in (stubs/SqlServer) with db/.
+ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
+SQL_EXE="$ROOT/stubs/SqlServer/bin/Debug/SqlServerStandIn.exe"
+SQL_PORT="${SQL_PORT:-1433}"
+
+# Every server name the code names reaches the stand-in on 127.0.0.1 through /etc/hosts.
+add_hosts() {
+  local names="CSMA CSMB CSMI CSMN CSMS CSMW"
+  for i in 1 2 3 4 5 6; do names="$names branch-db$i.example branchdb$i.example branch$i.example"; done
+  for s in a b i n s w; do names="$names dbsrv-$s.example"; done
+  for i in 1 2 3 4; do names="$names sqlsrv$i.example"; done
+  grep -q "# JALTETRA stand-in" /etc/hosts 2>/dev/null || echo "127.0.0.1 $names # JALTETRA stand-in" >> /etc/hosts
+}
+
+start_sql() {
+  mkdir -p "$ROOT/.data"
+  mono "$SQL_EXE" --port "$SQL_PORT" --data "$ROOT/.data" --db "$ROOT/db" > "$ROOT/.data/sqlserver.log" 2>&1 &
+  SQL_PID=$!
+  for _ in $(seq 1 100); do
+    grep -q "listening" "$ROOT/.data/sqlserver.log" 2>/dev/null && return 0
+    kill -0 $SQL_PID 2>/dev/null || break
+    sleep 0.2
+  done
+  echo "SQL Server stand-in did not start:"; cat "$ROOT/.data/sqlserver.log"; return 1
+}
+
+stop_sql() { [ -n "$SQL_PID" ] && kill $SQL_PID 2>/dev/null; wait $SQL_PID 2>/dev/null; true; }
