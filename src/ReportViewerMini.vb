@@ -37,15 +37,19 @@ Public Class ReportViewerMini
         Dim prnpDoc As PrintDocument = New PrintDocument
         Dim i As Integer
         Dim xState As Integer
+        ' Without a valid printer (none installed) PaperSizes throws; the default size is kept.
+        If prnpDoc.PrinterSettings.IsValid Then
         For i = 0 To prnpDoc.PrinterSettings.PaperSizes.Count - 1
             If (prnpDoc.PrinterSettings.PaperSizes.Item(i).PaperName = PaparSize) Then
                 ' The private kind field holds the printer's raw paper number, which is reused as
                 ' the Crystal paper size; this relies on that field name.
                 Dim f As FieldInfo = prnpDoc.PrinterSettings.PaperSizes.Item(i).GetType().GetField("kind", (BindingFlags.Instance Or BindingFlags.NonPublic))
+                If f Is Nothing Then f = prnpDoc.PrinterSettings.PaperSizes.Item(i).GetType().GetField("_kind", (BindingFlags.Instance Or BindingFlags.NonPublic)) ' mono's name
                 xState = CInt(f.GetValue(prnpDoc.PrinterSettings.PaperSizes.Item(i)))
                 Exit For
             End If
         Next
+        End If
         ' When no paper name matches, xState is still 0 and 0 is cast.
         ActiveReport.PrintOptions.PaperSize = CType(xState, CrystalDecisions.Shared.PaperSize)
     End Sub

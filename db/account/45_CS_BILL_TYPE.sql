@@ -1,0 +1,6 @@
+-- Bill types a first start needs (CSP33 only updates existing types; CSP34/CSP35 pick from them).
+-- DAY_FROM/DAY_TO: the days of the month before the bill date that a run covers (31 = the month's last day).
+INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO, USER_ID, UPDATE_DATE) VALUES ('M', N'MONTHLY BILL 1-31', '0', 1, 31, 'ADMIN', GETDATE())
+INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO, USER_ID, UPDATE_DATE) VALUES ('H1', N'HALF MONTH 1-15', '0', 1, 15, 'ADMIN', GETDATE())
+INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO, USER_ID, UPDATE_DATE) VALUES ('H2', N'HALF MONTH 16-31', '0', 16, 31, 'ADMIN', GETDATE())
+GO

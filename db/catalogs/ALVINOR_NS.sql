@@ -1,0 +1,3 @@
+-- This catalog's own branch.
+UPDATE ALVINOR_BRANCH SET USE_FLAG = '*' WHERE ACC_BRANCH_CODE = 9
+GO

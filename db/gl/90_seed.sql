@@ -1,0 +1,4 @@
+-- The open accounting (1) and factory (2) periods of every GL catalog.
+INSERT INTO CS_ACDATE (PROCESS_TYPE, BDATE, EDATE) VALUES ('1', '2026-12-01', '2026-12-31')
+INSERT INTO CS_ACDATE (PROCESS_TYPE, BDATE, EDATE) VALUES ('2', '2026-12-01', '2026-12-31')
+GO

@@ -1,0 +1,1038 @@
+' Stand-in for DevExpress.XtraGrid.Views.Base (BaseView, CellValueChangedEventArgs,
+' FocusedRowChangedEventArgs, RowObjectEventArgs, ShowFilterPanelMode) and
+' DevExpress.XtraGrid.Views.Grid (GridView with its options, RowCellStyleEventArgs,
+' InitNewRowEventArgs, GroupFooterShowMode, GroupDrawMode): a view drawn by a Windows Forms
+' DataGridView bound through a BindingSource. A row handle is the row's position in that
+' BindingSource's list (sorted order); an appended row not yet posted is NewItemRowHandle.
+Imports System.ComponentModel
+Imports System.Globalization
+Imports DevExpress.Data
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    Public Enum ShowFilterPanelMode
+        [Default] = 0
+        ShowAlways = 1
+        Never = 2
+    End Enum
+
+    Public Class CellValueChangedEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property Value As Object
+
+        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
+            Me.RowHandle = rowHandle : Me.Column = column : Me.Value = value
+        End Sub
+    End Class
+
+    Public Class FocusedRowChangedEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property PrevFocusedRowHandle As Integer
+        Public ReadOnly Property FocusedRowHandle As Integer
+
+        Public Sub New(ByVal prevFocusedRowHandle As Integer, ByVal focusedRowHandle As Integer)
+            Me.PrevFocusedRowHandle = prevFocusedRowHandle : Me.FocusedRowHandle = focusedRowHandle
+        End Sub
+    End Class
+
+    Public Class RowObjectEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Row As Object
+
+        Public Sub New(ByVal rowHandle As Integer, ByVal row As Object)
+            Me.RowHandle = rowHandle : Me.Row = row
+        End Sub
+    End Class
+
+    Public Delegate Sub CellValueChangedEventHandler(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
+    Public Delegate Sub FocusedRowChangedEventHandler(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs)
+    Public Delegate Sub RowObjectEventHandler(ByVal sender As Object, ByVal e As RowObjectEventArgs)
+
+    ''' <summary>A view of a GridControl: belongs to one grid, is bound by it, shows itself in Host.</summary>
+    <DesignTimeVisible(False), ToolboxItem(False)>
+    Public MustInherit Class BaseView
+        Inherits Component
+        Implements ISupportInitialize
+        Friend GridField As GridControl
+        Private fInit As Integer
+        Public Property Name As String = ""
+        Public Property Tag As Object
+
+        Public Property GridControl As GridControl
+            Get
+                Return GridField
+            End Get
+            Set(ByVal value As GridControl)
+                If value Is GridField Then Return
+                If GridField IsNot Nothing Then GridField.ViewCollection.Remove(Me)
+                GridField = value
+                If value IsNot Nothing AndAlso Not value.ViewCollection.Contains(Me) Then value.ViewCollection.Add(Me)
+            End Set
+        End Property
+
+        Public ReadOnly Property IsInitializing As Boolean
+            Get
+                Return fInit > 0
+            End Get
+        End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            fInit += 1
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If fInit > 0 Then fInit -= 1
+            If fInit = 0 AndAlso GridField IsNot Nothing Then GridField.RequestBind()
+        End Sub
+
+        Public MustOverride Sub ExportToXls(ByVal filePath As String)
+        Friend MustOverride ReadOnly Property Host As Control
+        Friend MustOverride ReadOnly Property Grid As DataGridView
+        Friend MustOverride ReadOnly Property Source As BindingSource
+        Friend MustOverride Sub Bind(ByVal source As BindingSource)
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Enum GroupFooterShowMode
+        Hidden = 0
+        VisibleIfExpanded = 1
+        VisibleAlways = 2
+    End Enum
+
+    Public Enum GroupDrawMode
+        [Default] = 0
+        Standard = 1
+        Office2003 = 2
+        Office = 3
+    End Enum
+
+    Public Class InitNewRowEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property RowHandle As Integer
+
+        Public Sub New(ByVal rowHandle As Integer)
+            Me.RowHandle = rowHandle
+        End Sub
+    End Class
+
+    Public Class RowCellStyleEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Column As GridColumn
+        Public ReadOnly Property CellValue As Object
+        Public Property Appearance As AppearanceObject
+
+        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal cellValue As Object, ByVal appearance As AppearanceObject)
+            Me.RowHandle = rowHandle : Me.Column = column : Me.CellValue = cellValue : Me.Appearance = appearance
+        End Sub
+    End Class
+
+    Public Delegate Sub InitNewRowEventHandler(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Public Delegate Sub RowCellStyleEventHandler(ByVal sender As Object, ByVal e As RowCellStyleEventArgs)
+
+    ''' <summary>Base of the option groups: a change that shows on screen is passed to the view.</summary>
+    Public MustInherit Class GridOptionsBase
+        Friend View As GridView
+        Protected Sub Changed()
+            If View IsNot Nothing Then View.ApplyOptions()
+        End Sub
+    End Class
+
+    Public Class GridOptionsView
+        Inherits GridOptionsBase
+        Private fFooter As Boolean, fIndicator As Boolean = True, fAutoWidth As Boolean = True
+        Public Property ShowGroupPanel As Boolean = True
+        Public Property ShowGroupedColumns As Boolean
+        Public Property ShowAutoFilterRow As Boolean
+        Public Property GroupDrawMode As GroupDrawMode = GroupDrawMode.Default
+        Public Property ShowFilterPanelMode As ShowFilterPanelMode = ShowFilterPanelMode.Default
+
+        ''' <summary>Shows the column totals (SummaryItem) in a footer row under the rows.</summary>
+        Public Property ShowFooter As Boolean
+            Get
+                Return fFooter
+            End Get
+            Set(ByVal value As Boolean)
+                fFooter = value : Changed()
+            End Set
+        End Property
+
+        Public Property ShowIndicator As Boolean
+            Get
+                Return fIndicator
+            End Get
+            Set(ByVal value As Boolean)
+                fIndicator = value : Changed()
+            End Set
+        End Property
+
+        Public Property ColumnAutoWidth As Boolean
+            Get
+                Return fAutoWidth
+            End Get
+            Set(ByVal value As Boolean)
+                fAutoWidth = value : Changed()
+            End Set
+        End Property
+    End Class
+
+    Public Class GridOptionsBehavior
+        Inherits GridOptionsBase
+        Private fEditable As Boolean = True
+        Public Property AutoExpandAllGroups As Boolean
+
+        Public Property Editable As Boolean
+            Get
+                Return fEditable
+            End Get
+            Set(ByVal value As Boolean)
+                fEditable = value : Changed()
+            End Set
+        End Property
+    End Class
+
+    Public Class GridOptionsCustomization
+        Inherits GridOptionsBase
+        Private fSort As Boolean = True
+        Public Property AllowGroup As Boolean = True
+        Public Property AllowFilter As Boolean = True
+        Public Property AllowColumnMoving As Boolean = True
+
+        Public Property AllowSort As Boolean
+            Get
+                Return fSort
+            End Get
+            Set(ByVal value As Boolean)
+                fSort = value : Changed()
+            End Set
+        End Property
+    End Class
+
+    Public Class GridOptionsPrint
+        Public Property UsePrintStyles As Boolean
+        Public Property ExpandAllDetails As Boolean
+        Public Property AutoWidth As Boolean = True
+    End Class
+
+    Public Class GridOptionsNavigation
+        Public Property EnterMoveNextColumn As Boolean
+    End Class
+
+    Public Class GridOptionsSelection
+        Public Property EnableAppearanceFocusedCell As Boolean = True
+        Public Property MultiSelect As Boolean
+    End Class
+
+    Public Class GridViewAppearances
+        Public ReadOnly Property HeaderPanel As New AppearanceObject
+        Public ReadOnly Property Row As New AppearanceObject
+        Public ReadOnly Property FooterPanel As New AppearanceObject
+        Public ReadOnly Property GroupFooter As New AppearanceObject
+        Public ReadOnly Property GroupPanel As New AppearanceObject
+        Public ReadOnly Property GroupRow As New AppearanceObject
+        Public ReadOnly Property FocusedRow As New AppearanceObject
+        Public ReadOnly Property EvenRow As New AppearanceObject
+        Public ReadOnly Property OddRow As New AppearanceObject
+    End Class
+
+    ''' <summary>The table view: designer columns, captions, formats, editors, totals and the editing events.</summary>
+    Public Class GridView
+        Inherits BaseView
+        Private ReadOnly dgv As New DataGridView
+        Private ReadOnly footer As New Panel
+        Private ReadOnly pnl As New Panel
+        Private bs As BindingSource
+        Private props As PropertyDescriptorCollection
+        Private lastFocused As Integer = GridControl.InvalidRowHandle
+        Private rowDirty, editing, building, hasOverride As Boolean
+        Private overrideValue As Object
+        Public ReadOnly Property Columns As New GridColumnCollection
+        Public ReadOnly Property GroupSummary As New GridGroupSummaryItemCollection
+        Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
+        Public ReadOnly Property FormatConditions As New StyleFormatConditionCollection
+        Public ReadOnly Property OptionsView As New GridOptionsView
+        Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
+        Public ReadOnly Property OptionsPrint As New GridOptionsPrint
+        Public ReadOnly Property OptionsNavigation As New GridOptionsNavigation
+        Public ReadOnly Property OptionsSelection As New GridOptionsSelection
+        Public ReadOnly Property Appearance As New GridViewAppearances
+        Public ReadOnly Property AppearancePrint As New GridViewAppearances
+        Public Property GroupCount As Integer
+        Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
+        Public Property CustomizationFormBounds As Rectangle
+        Public Property ViewCaption As String = ""
+
+        Public Event CellValueChanged As CellValueChangedEventHandler
+        Public Event FocusedRowChanged As FocusedRowChangedEventHandler
+        Public Event RowUpdated As RowObjectEventHandler
+        Public Event ValidatingEditor As BaseContainerValidateEditorEventHandler
+        Public Event InitNewRow As InitNewRowEventHandler
+        Public Event RowCellStyle As RowCellStyleEventHandler
+        Public Event ShowingEditor As CancelEventHandler
+        Public Event CustomSummaryCalculate As CustomSummaryEventHandler
+        Public Event Click As EventHandler
+
+        Public Sub New()
+            Columns.View = Me : GroupSummary.View = Me : SortInfo.View = Me : FormatConditions.View = Me
+            OptionsView.View = Me : OptionsBehavior.View = Me : OptionsCustomization.View = Me
+            dgv.Dock = DockStyle.Fill
+            dgv.AutoGenerateColumns = False
+            dgv.AllowUserToAddRows = False
+            dgv.AllowUserToDeleteRows = False
+            dgv.MultiSelect = False
+            dgv.RowHeadersWidth = 24
+            dgv.BackgroundColor = SystemColors.Window
+            dgv.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            footer.Dock = DockStyle.Bottom
+            footer.Height = 22
+            footer.Visible = False
+            pnl.Dock = DockStyle.Fill
+            pnl.Controls.Add(dgv)
+            pnl.Controls.Add(footer)
+            AddHandler footer.Paint, AddressOf PaintFooter
+            AddHandler dgv.CellFormatting, AddressOf dgv_CellFormatting
+            AddHandler dgv.CellParsing, AddressOf dgv_CellParsing
+            AddHandler dgv.CellBeginEdit, AddressOf dgv_CellBeginEdit
+            AddHandler dgv.CellEndEdit, Sub()
+                                            editing = False
+                                            hasOverride = False
+                                        End Sub
+            AddHandler dgv.CellValidating, AddressOf dgv_CellValidating
+            AddHandler dgv.CellValueChanged, AddressOf dgv_CellValueChanged
+            AddHandler dgv.CurrentCellDirtyStateChanged, AddressOf dgv_DirtyStateChanged
+            AddHandler dgv.EditingControlShowing, AddressOf dgv_EditingControlShowing
+            AddHandler dgv.RowValidated, Sub(s, e) PostRow(e.RowIndex)
+            AddHandler dgv.DataError, AddressOf dgv_DataError
+            AddHandler dgv.Click, Sub(s, e) RaiseEvent Click(Me, e)
+            AddHandler dgv.Scroll, Sub() footer.Invalidate()
+            AddHandler dgv.ColumnWidthChanged, Sub() footer.Invalidate()
+        End Sub
+
+#Region "Binding and layout"
+        Friend Overrides ReadOnly Property Host As Control
+            Get
+                Return pnl
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property Grid As DataGridView
+            Get
+                Return dgv
+            End Get
+        End Property
+
+        Friend Overrides ReadOnly Property Source As BindingSource
+            Get
+                Return bs
+            End Get
+        End Property
+
+        ''' <summary>Shows the rows of source (Nothing: no rows) with the view's columns.</summary>
+        Friend Overrides Sub Bind(ByVal source As BindingSource)
+            If source IsNot bs Then
+                If bs IsNot Nothing Then
+                    RemoveHandler bs.ListChanged, AddressOf bs_ListChanged
+                    RemoveHandler bs.PositionChanged, AddressOf bs_PositionChanged
+                    RemoveHandler bs.CurrentChanged, AddressOf bs_PositionChanged
+                End If
+                dgv.DataSource = Nothing
+                bs = source : props = Nothing : rowDirty = False
+                If bs IsNot Nothing Then
+                    AddHandler bs.ListChanged, AddressOf bs_ListChanged
+                    AddHandler bs.PositionChanged, AddressOf bs_PositionChanged
+                    AddHandler bs.CurrentChanged, AddressOf bs_PositionChanged
+                    If Columns.Count = 0 Then Populate(bs.GetItemProperties(Nothing))
+                    ApplySort()
+                End If
+            End If
+            BuildColumns()
+            If dgv.DataSource IsNot bs Then dgv.DataSource = bs
+            ApplyOptions()
+            CheckFocus()
+        End Sub
+
+        Private Sub EnsureBound()
+            If GridField IsNot Nothing Then GridField.EnsureBound()
+        End Sub
+
+        ''' <summary>Rebuilds the DataGridView columns from the shown GridColumns, in VisibleIndex order.</summary>
+        Friend Sub BuildColumns()
+            If building Then Return
+            building = True
+            Try
+                dgv.Columns.Clear()
+                For Each c In VisibleColumns()
+                    Dim dc As DataGridViewColumn
+                    Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
+                    If ce IsNot Nothing Then
+                        dc = New DataGridViewCheckBoxColumn With {.ThreeState = False, .TrueValue = ce.ValueChecked, .FalseValue = If(ce.ValueUnchecked, DBNull.Value)}
+                    Else
+                        dc = New DataGridViewTextBoxColumn
+                    End If
+                    dc.DataPropertyName = c.FieldName
+                    dc.Name = If(c.Name <> "", c.Name, "col" & c.FieldName)
+                    dc.HeaderText = c.ToString()
+                    dc.Tag = c
+                    dc.Width = Math.Max(c.Width, 20)
+                    dc.FillWeight = Math.Min(Math.Max(c.Width, 1), 1000)
+                    dc.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
+                    Dim pd = Prop(c.FieldName)
+                    If ce Is Nothing AndAlso pd IsNot Nothing AndAlso IsNumericType(pd.PropertyType) AndAlso Not TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit Then
+                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                    End If
+                    dgv.Columns.Add(dc)
+                Next
+            Finally
+                building = False
+            End Try
+            ApplyOptions()
+        End Sub
+
+        ''' <summary>The shown columns in VisibleIndex order.</summary>
+        Public Function VisibleColumns() As List(Of GridColumn)
+            Return Columns.Where(Function(c) c.Visible AndAlso c.VisibleIndex >= 0).OrderBy(Function(c) c.VisibleIndex).ToList()
+        End Function
+
+        Friend Sub ColumnsChanged()
+            If building OrElse bs Is Nothing Then Return
+            If dgv.IsCurrentCellInEditMode AndAlso dgv.IsHandleCreated Then
+                dgv.BeginInvoke(New MethodInvoker(AddressOf BuildColumns))
+            Else
+                BuildColumns()
+            End If
+        End Sub
+
+        Friend Sub ColumnCaptionChanged(ByVal c As GridColumn)
+            Dim dc = DgvColumn(c)
+            If dc IsNot Nothing Then dc.HeaderText = c.ToString()
+        End Sub
+
+        Friend Sub ColumnWidthChanged(ByVal c As GridColumn)
+            Dim dc = DgvColumn(c)
+            If dc IsNot Nothing Then dc.Width = Math.Max(c.Width, 20) : dc.FillWeight = Math.Min(Math.Max(c.Width, 1), 1000)
+        End Sub
+
+        Private Function DgvColumn(ByVal c As GridColumn) As DataGridViewColumn
+            For Each dc As DataGridViewColumn In dgv.Columns
+                If dc.Tag Is c Then Return dc
+            Next
+            Return Nothing
+        End Function
+
+        Private Function ColOf(ByVal columnIndex As Integer) As GridColumn
+            If columnIndex < 0 OrElse columnIndex >= dgv.Columns.Count Then Return Nothing
+            Return TryCast(dgv.Columns(columnIndex).Tag, GridColumn)
+        End Function
+
+        ''' <summary>Puts the options and appearance that show on screen onto the DataGridView.</summary>
+        Friend Sub ApplyOptions()
+            dgv.ReadOnly = Not OptionsBehavior.Editable
+            dgv.RowHeadersVisible = OptionsView.ShowIndicator
+            dgv.SelectionMode = If(OptionsBehavior.Editable, DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+            dgv.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            If Appearance.Row.Font IsNot Nothing Then dgv.DefaultCellStyle.Font = Appearance.Row.Font
+            If Appearance.HeaderPanel.Font IsNot Nothing Then dgv.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
+            If Appearance.HeaderPanel.Options.UseTextOptions Then
+                dgv.ColumnHeadersDefaultCellStyle.Alignment = CType(CInt(Appearance.HeaderPanel.TextOptions.ToContent()), DataGridViewContentAlignment)
+            End If
+            For Each dc As DataGridViewColumn In dgv.Columns
+                dc.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
+            Next
+            footer.Font = If(Appearance.FooterPanel.Font, dgv.Font)
+            footer.Height = footer.Font.Height + 8
+            footer.Visible = OptionsView.ShowFooter
+            footer.Invalidate()
+        End Sub
+
+        Friend Sub Invalidate()
+            dgv.Invalidate() : footer.Invalidate()
+        End Sub
+
+        ''' <summary>Orders the rows by SortInfo (the grouping columns first).</summary>
+        Friend Sub ApplySort()
+            If bs Is Nothing OrElse Not bs.SupportsSorting OrElse SortInfo.Count = 0 Then Return
+            Dim parts = SortInfo.Where(Function(s) s.Column IsNot Nothing AndAlso s.SortOrder <> ColumnSortOrder.None AndAlso Prop(s.Column.FieldName) IsNot Nothing) _
+                .Select(Function(s) "[" & s.Column.FieldName & "]" & If(s.SortOrder = ColumnSortOrder.Descending, " DESC", " ASC"))
+            Try
+                bs.Sort = String.Join(", ", parts)
+            Catch ex As ArgumentException
+                bs.RemoveSort()
+            End Try
+        End Sub
+
+        Private Sub bs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded _
+               OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then props = Nothing
+            footer.Invalidate()
+            CheckFocus()
+        End Sub
+
+        Private Sub bs_PositionChanged(ByVal sender As Object, ByVal e As EventArgs)
+            CheckFocus()
+        End Sub
+
+        ''' <summary>Raises FocusedRowChanged when the focused handle is not the one last reported.</summary>
+        Private Sub CheckFocus()
+            Dim h = FocusedRowHandle
+            If h = lastFocused Then Return
+            Dim prev = lastFocused
+            lastFocused = h
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
+        End Sub
+
+        Private Sub PostRow(ByVal rowIndex As Integer)
+            If Not rowDirty Then Return
+            rowDirty = False
+            Dim h = HandleOf(rowIndex)
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, RowAt(h)))
+            footer.Invalidate()
+        End Sub
+#End Region
+
+#Region "Rows and cells"
+        Public ReadOnly Property RowCount As Integer
+            Get
+                EnsureBound()
+                Return If(bs Is Nothing, 0, bs.Count)
+            End Get
+        End Property
+
+        Friend Function AllRowHandles() As IEnumerable(Of Integer)
+            Return Enumerable.Range(0, RowCount)
+        End Function
+
+        Private Function Prop(ByVal field As String) As PropertyDescriptor
+            If bs Is Nothing OrElse String.IsNullOrEmpty(field) Then Return Nothing
+            If props Is Nothing Then props = bs.GetItemProperties(Nothing)
+            Return props.Find(field, True)
+        End Function
+
+        Private Shared Function IsNewRow(ByVal o As Object) As Boolean
+            Dim drv = TryCast(o, DataRowView)
+            Return drv IsNot Nothing AndAlso drv.IsNew
+        End Function
+
+        Private Function HandleOf(ByVal index As Integer) As Integer
+            If bs Is Nothing OrElse index < 0 OrElse index >= bs.Count Then Return GridControl.InvalidRowHandle
+            Return If(IsNewRow(bs.List(index)), GridControl.NewItemRowHandle, index)
+        End Function
+
+        Private Function RowAt(ByVal rowHandle As Integer) As Object
+            EnsureBound()
+            If bs Is Nothing Then Return Nothing
+            If rowHandle = GridControl.NewItemRowHandle Then
+                For i = bs.Count - 1 To 0 Step -1
+                    If IsNewRow(bs.List(i)) Then Return bs.List(i)
+                Next
+                Return Nothing
+            End If
+            If rowHandle < 0 OrElse rowHandle >= bs.Count Then Return Nothing
+            Return bs.List(rowHandle)
+        End Function
+
+        Public Property FocusedRowHandle As Integer
+            Get
+                EnsureBound()
+                If bs Is Nothing OrElse bs.Count = 0 OrElse bs.Position < 0 Then Return GridControl.InvalidRowHandle
+                Return HandleOf(bs.Position)
+            End Get
+            Set(ByVal value As Integer)
+                EnsureBound()
+                If bs Is Nothing Then Return
+                If value = GridControl.NewItemRowHandle Then value = Enumerable.Range(0, bs.Count).LastOrDefault(Function(i) IsNewRow(bs.List(i)))
+                If value >= 0 AndAlso value < bs.Count Then bs.Position = value
+                CheckFocus()
+            End Set
+        End Property
+
+        ''' <summary>The column of the focused cell (the first shown column when no cell is focused).</summary>
+        Public Property FocusedColumn As GridColumn
+            Get
+                If dgv.CurrentCell IsNot Nothing Then Return ColOf(dgv.CurrentCell.ColumnIndex)
+                Return VisibleColumns().FirstOrDefault()
+            End Get
+            Set(ByVal value As GridColumn)
+                Dim dc = DgvColumn(value)
+                If dc IsNot Nothing AndAlso dgv.CurrentCell IsNot Nothing Then dgv.CurrentCell = dgv(dc.Index, dgv.CurrentCell.RowIndex)
+            End Set
+        End Property
+
+        Public Function GetRow(ByVal rowHandle As Integer) As Object
+            Return RowAt(rowHandle)
+        End Function
+
+        Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
+            Dim r = RowAt(rowHandle)
+            If TypeOf r Is DataRowView Then Return DirectCast(r, DataRowView).Row
+            Return TryCast(r, DataRow)
+        End Function
+
+        ''' <summary>The row's index in its DataTable (or in the bound list); -1 for a row not yet added.</summary>
+        Public Function GetDataSourceRowIndex(ByVal rowHandle As Integer) As Integer
+            Dim r = RowAt(rowHandle)
+            If r Is Nothing Then Return -1
+            Dim drv = TryCast(r, DataRowView)
+            If drv IsNot Nothing Then Return drv.Row.Table.Rows.IndexOf(drv.Row)
+            Return rowHandle
+        End Function
+
+        Public Function GetSelectedRows() As Integer()
+            Dim h = FocusedRowHandle
+            If h = GridControl.InvalidRowHandle Then Return New Integer() {}
+            Return New Integer() {h}
+        End Function
+
+        Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String) As Object
+            Dim r = RowAt(rowHandle)
+            Dim pd = Prop(fieldName)
+            If r Is Nothing OrElse pd Is Nothing Then Return Nothing
+            Return pd.GetValue(r)
+        End Function
+
+        Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
+            If column Is Nothing Then Return Nothing
+            Return GetRowCellValue(rowHandle, column.FieldName)
+        End Function
+
+        Public Function GetFocusedRowCellValue(ByVal fieldName As String) As Object
+            Return GetRowCellValue(FocusedRowHandle, fieldName)
+        End Function
+
+        Public Function GetFocusedRowCellValue(ByVal column As GridColumn) As Object
+            Return GetRowCellValue(FocusedRowHandle, column)
+        End Function
+
+        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
+            If column Is Nothing Then Return ""
+            Return DisplayText(column, GetRowCellValue(rowHandle, column))
+        End Function
+
+        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal fieldName As String) As String
+            Return GetRowCellDisplayText(rowHandle, Columns(fieldName))
+        End Function
+
+        Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String, ByVal value As Object)
+            SetValue(rowHandle, fieldName, Columns(fieldName), value)
+        End Sub
+
+        Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
+            If column IsNot Nothing Then SetValue(rowHandle, column.FieldName, column, value)
+        End Sub
+
+        Public Sub SetFocusedRowCellValue(ByVal fieldName As String, ByVal value As Object)
+            SetRowCellValue(FocusedRowHandle, fieldName, value)
+        End Sub
+
+        Public Sub SetFocusedRowCellValue(ByVal column As GridColumn, ByVal value As Object)
+            SetRowCellValue(FocusedRowHandle, column, value)
+        End Sub
+
+        ''' <summary>Writes the value into the row (converted to the field's type) and raises CellValueChanged.</summary>
+        Private Sub SetValue(ByVal rowHandle As Integer, ByVal field As String, ByVal column As GridColumn, ByVal value As Object)
+            Dim r = RowAt(rowHandle)
+            Dim pd = Prop(field)
+            If r Is Nothing OrElse pd Is Nothing Then Return
+            pd.SetValue(r, ToFieldValue(value, pd.PropertyType))
+            rowDirty = True
+            dgv.Invalidate()
+            footer.Invalidate()
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
+        End Sub
+
+        ''' <summary>value converted to the field type t: empty text and Nothing become DBNull, text is parsed.</summary>
+        Friend Shared Function ToFieldValue(ByVal value As Object, ByVal t As Type) As Object
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return DBNull.Value
+            If t Is Nothing OrElse t Is GetType(Object) OrElse t.IsInstanceOfType(value) Then Return value
+            t = If(Nullable.GetUnderlyingType(t), t)
+            Dim s = TryCast(value, String)
+            If s IsNot Nothing Then
+                If s.Trim() = "" Then Return If(t Is GetType(String), CObj(s), DBNull.Value)
+                If t Is GetType(DateTime) Then
+                    Dim d As DateTime
+                    If DateTime.TryParse(s, CultureInfo.CurrentCulture, DateTimeStyles.None, d) _
+                       OrElse DateTime.TryParseExact(s.Trim(), {"dd/MM/yyyy", "d/M/yyyy", "dd/MM/yyyy HH:mm:ss", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss"}, CultureInfo.InvariantCulture, DateTimeStyles.None, d) Then Return d
+                    Return value
+                End If
+                If IsNumericType(t) Then
+                    Dim n As Decimal
+                    If Decimal.TryParse(s.Trim(), NumberStyles.Any, CultureInfo.CurrentCulture, n) Then Return Convert.ChangeType(n, t, CultureInfo.CurrentCulture)
+                    Return value
+                End If
+            End If
+            Try
+                Return Convert.ChangeType(value, t, CultureInfo.CurrentCulture)
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+                Return value
+            End Try
+        End Function
+
+        Friend Shared Function IsNumericType(ByVal t As Type) As Boolean
+            t = If(Nullable.GetUnderlyingType(t), t)
+            Select Case Type.GetTypeCode(t)
+                Case TypeCode.Byte, TypeCode.SByte, TypeCode.Int16, TypeCode.UInt16, TypeCode.Int32, TypeCode.UInt32,
+                     TypeCode.Int64, TypeCode.UInt64, TypeCode.Single, TypeCode.Double, TypeCode.Decimal
+                    Return True
+            End Select
+            Return False
+        End Function
+
+        ''' <summary>The text a cell shows: the column's DisplayFormat, else its editor's (lookup text, mask format).</summary>
+        Friend Function DisplayText(ByVal c As GridColumn, ByVal value As Object) As String
+            Dim ri = c.ColumnEdit
+            If Not c.DisplayFormat.IsEmpty AndAlso Not TypeOf ri Is RepositoryItemLookUpEdit Then Return c.DisplayFormat.GetDisplayText(value)
+            If ri IsNot Nothing Then Return ri.GetDisplayText(value)
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
+            If TypeOf value Is DateTime Then Return CDate(value).ToString(If(CDate(value).TimeOfDay = TimeSpan.Zero, "d", "g"), CultureInfo.CurrentCulture)
+            Return Convert.ToString(value, CultureInfo.CurrentCulture)
+        End Function
+
+        ''' <summary>The value for a text typed in a cell: a lookup's key for its display text, else text parsed to the field's type.</summary>
+        Private Function ParseCell(ByVal c As GridColumn, ByVal formatted As Object, ByVal t As Type) As Object
+            Dim s = Convert.ToString(formatted, CultureInfo.CurrentCulture)
+            Dim l = TryCast(c.ColumnEdit, RepositoryItemLookUpEdit)
+            If l IsNot Nothing Then
+                For i = 0 To l.RowCount - 1
+                    If String.Equals(Convert.ToString(l.GetDisplayValue(i)).Trim(), s.Trim(), StringComparison.CurrentCultureIgnoreCase) _
+                       OrElse String.Equals(Convert.ToString(l.GetKeyValue(i)).Trim(), s.Trim(), StringComparison.CurrentCultureIgnoreCase) Then Return ToFieldValue(l.GetKeyValue(i), t)
+                Next
+            ElseIf c.ColumnEdit IsNot Nothing AndAlso Not TypeOf c.ColumnEdit Is RepositoryItemCheckEdit Then
+                Return ToFieldValue(c.ColumnEdit.ParseEditText(s), t)
+            End If
+            Return ToFieldValue(s, t)
+        End Function
+#End Region
+
+#Region "DataGridView events"
+        Private Sub dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+            If e.RowIndex < 0 OrElse bs Is Nothing OrElse e.RowIndex >= bs.Count Then Return
+            Dim c = ColOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
+            If ce IsNot Nothing Then
+                e.Value = ce.ValueToCheckState(e.Value) = CheckState.Checked
+            Else
+                e.Value = DisplayText(c, e.Value)
+            End If
+            e.FormattingApplied = True
+            Dim h = HandleOf(e.RowIndex)
+            Dim back = c.AppearanceCell.BackColor, fore = c.AppearanceCell.ForeColor
+            For Each fc In FormatConditions
+                If fc.Column IsNot Nothing AndAlso (fc.ApplyToRow OrElse fc.Column Is c) AndAlso fc.Matches(GetRowCellValue(h, fc.Column)) Then
+                    If Not fc.Appearance.BackColor.IsEmpty Then back = fc.Appearance.BackColor
+                    If Not fc.Appearance.ForeColor.IsEmpty Then fore = fc.Appearance.ForeColor
+                End If
+            Next
+            If RowCellStyleEvent IsNot Nothing Then
+                Dim ap As New AppearanceObject With {.BackColor = back, .ForeColor = fore}
+                RaiseEvent RowCellStyle(Me, New RowCellStyleEventArgs(h, c, GetRowCellValue(h, c), ap))
+                back = ap.BackColor : fore = ap.ForeColor
+            End If
+            If Not back.IsEmpty Then e.CellStyle.BackColor = back
+            If Not fore.IsEmpty Then e.CellStyle.ForeColor = fore
+        End Sub
+
+        Private Sub dgv_CellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
+            Dim c = ColOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            If hasOverride Then
+                e.Value = ToFieldValue(overrideValue, e.DesiredType) : hasOverride = False
+            ElseIf TypeOf c.ColumnEdit Is RepositoryItemCheckEdit AndAlso TypeOf e.Value Is Boolean Then
+                Dim ce = DirectCast(c.ColumnEdit, RepositoryItemCheckEdit)
+                e.Value = ToFieldValue(ce.CheckStateToValue(If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)), e.DesiredType)
+            ElseIf TypeOf e.Value Is String Then
+                e.Value = ParseCell(c, e.Value, e.DesiredType)
+            Else
+                Return
+            End If
+            e.ParsingApplied = True
+        End Sub
+
+        Private Function CanEdit(ByVal c As GridColumn) As Boolean
+            Return OptionsBehavior.Editable AndAlso c IsNot Nothing AndAlso c.OptionsColumn.AllowEdit AndAlso c.OptionsColumn.AllowFocus _
+                AndAlso Not c.OptionsColumn.ReadOnly AndAlso (c.ColumnEdit Is Nothing OrElse Not c.ColumnEdit.ReadOnly)
+        End Function
+
+        Private Sub dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
+            If Not CanEdit(ColOf(e.ColumnIndex)) Then e.Cancel = True : Return
+            Dim a As New CancelEventArgs
+            RaiseEvent ShowingEditor(Me, a)
+            e.Cancel = a.Cancel
+            editing = Not a.Cancel
+        End Sub
+
+        ''' <summary>ValidatingEditor for a changed cell: Valid = False keeps the editor open with ErrorText on the cell.</summary>
+        Private Sub dgv_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
+            If Not editing OrElse Not dgv.IsCurrentCellDirty Then Return
+            Dim c = ColOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            Dim pd = Prop(c.FieldName)
+            Dim a As New BaseContainerValidateEditorEventArgs(If(TypeOf e.FormattedValue Is Boolean, e.FormattedValue, ParseCell(c, e.FormattedValue, If(pd Is Nothing, GetType(String), pd.PropertyType))))
+            Dim before = a.Value
+            RaiseEvent ValidatingEditor(Me, a)
+            If Not a.Valid Then
+                e.Cancel = True
+                dgv(e.ColumnIndex, e.RowIndex).ErrorText = If(a.ErrorText = "", "Invalid value", a.ErrorText)
+            Else
+                dgv(e.ColumnIndex, e.RowIndex).ErrorText = ""
+                hasOverride = a.Value IsNot before AndAlso Not TypeOf e.FormattedValue Is Boolean
+                overrideValue = a.Value
+            End If
+        End Sub
+
+        Private Sub dgv_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+            If building OrElse Not editing OrElse e.RowIndex < 0 Then Return
+            Dim c = ColOf(e.ColumnIndex)
+            If c Is Nothing Then Return
+            rowDirty = True
+            Dim h = HandleOf(e.RowIndex)
+            footer.Invalidate()
+            RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, c, GetRowCellValue(h, c)))
+        End Sub
+
+        Private Sub dgv_DirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs)
+            If dgv.IsCurrentCellDirty AndAlso TypeOf dgv.CurrentCell Is DataGridViewCheckBoxCell Then dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ''' <summary>A lookup cell is typed into with its display texts offered as completions.</summary>
+        Private Sub dgv_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+            Dim tb = TryCast(e.Control, TextBox)
+            If tb Is Nothing OrElse dgv.CurrentCell Is Nothing Then Return
+            Dim c = ColOf(dgv.CurrentCell.ColumnIndex)
+            Dim l = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemLookUpEdit))
+            If l Is Nothing Then
+                tb.AutoCompleteMode = AutoCompleteMode.None
+                Return
+            End If
+            Dim items As New AutoCompleteStringCollection
+            For i = 0 To l.RowCount - 1
+                items.Add(Convert.ToString(l.GetDisplayValue(i)))
+            Next
+            tb.AutoCompleteCustomSource = items
+            tb.AutoCompleteSource = AutoCompleteSource.CustomSource
+            tb.AutoCompleteMode = AutoCompleteMode.SuggestAppend
+        End Sub
+
+        Private Sub dgv_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+            e.ThrowException = False
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso (e.Context And DataGridViewDataErrorContexts.Commit) <> 0 Then
+                dgv(e.ColumnIndex, e.RowIndex).ErrorText = e.Exception.Message
+                e.Cancel = True
+            End If
+        End Sub
+#End Region
+
+#Region "Summaries"
+        ''' <summary>The summary of item over the given rows (Custom: raised through CustomSummaryCalculate).</summary>
+        Friend Function CalcSummary(ByVal item As GridSummaryItem, ByVal rowHandles As IEnumerable(Of Integer)) As Object
+            EnsureBound()
+            Dim pd = Prop(item.FieldName)
+            If item.SummaryType = SummaryItemType.Custom Then
+                Dim a As New CustomSummaryEventArgs(CustomSummaryProcess.Start, item, Nothing, Nothing, GridControl.InvalidRowHandle)
+                RaiseEvent CustomSummaryCalculate(Me, a)
+                For Each h In rowHandles
+                    a.SummaryProcess = CustomSummaryProcess.Calculate : a.RowHandle = h : a.Row = RowAt(h)
+                    a.FieldValue = If(pd Is Nothing, Nothing, pd.GetValue(a.Row))
+                    RaiseEvent CustomSummaryCalculate(Me, a)
+                Next
+                a.SummaryProcess = CustomSummaryProcess.Finalize : a.FieldValue = Nothing : a.Row = Nothing
+                RaiseEvent CustomSummaryCalculate(Me, a)
+                Return a.TotalValue
+            End If
+            Dim rows = 0, numbers = 0, sum = 0D
+            Dim mn As Object = Nothing, mx As Object = Nothing
+            For Each h In rowHandles
+                rows += 1
+                Dim v = If(pd Is Nothing, Nothing, pd.GetValue(RowAt(h)))
+                If v Is Nothing OrElse TypeOf v Is DBNull Then Continue For
+                Dim d As Decimal
+                If IsNumericType(v.GetType()) Then
+                    sum += Convert.ToDecimal(v) : numbers += 1
+                ElseIf TypeOf v Is String AndAlso Decimal.TryParse(CStr(v), NumberStyles.Any, CultureInfo.CurrentCulture, d) Then
+                    sum += d : numbers += 1
+                End If
+                If mn Is Nothing OrElse StyleFormatCondition.Compare(v, mn) < 0 Then mn = v
+                If mx Is Nothing OrElse StyleFormatCondition.Compare(v, mx) > 0 Then mx = v
+            Next
+            Select Case item.SummaryType
+                Case SummaryItemType.Sum : Return sum
+                Case SummaryItemType.Count : Return rows
+                Case SummaryItemType.Average : Return If(numbers = 0, Nothing, CObj(sum / numbers))
+                Case SummaryItemType.Min : Return mn
+                Case SummaryItemType.Max : Return mx
+            End Select
+            Return Nothing
+        End Function
+
+        ''' <summary>Row handles by group: consecutive rows equal in the first GroupCount sort columns.</summary>
+        Private Function GroupRows() As List(Of List(Of Integer))
+            Dim keys = SortInfo.Take(Math.Max(GroupCount, 0)).Where(Function(s) s.Column IsNot Nothing).Select(Function(s) s.Column.FieldName).ToList()
+            Dim groups As New List(Of List(Of Integer))
+            Dim prev As String = Nothing
+            For Each h In AllRowHandles()
+                Dim k = String.Join(ChrW(1), keys.Select(Function(f) Convert.ToString(GetRowCellValue(h, f))))
+                If groups.Count = 0 OrElse k <> prev Then groups.Add(New List(Of Integer))
+                groups(groups.Count - 1).Add(h)
+                prev = k
+            Next
+            Return groups
+        End Function
+
+        ''' <summary>A group summary: rowHandle is a group handle (-1 first group, -2 second...) or a row within the group.</summary>
+        Public Function GetGroupSummaryValue(ByVal rowHandle As Integer, ByVal item As GridSummaryItem) As Object
+            If item Is Nothing Then Return Nothing
+            Dim groups = GroupRows()
+            Dim k = If(rowHandle < 0, -rowHandle - 1, groups.FindIndex(Function(g) g.Contains(rowHandle)))
+            If k < 0 OrElse k >= groups.Count Then Return Nothing
+            Return CalcSummary(item, groups(k))
+        End Function
+
+        ''' <summary>Recomputes and redraws the footer totals (SummaryValue is read from the current rows).</summary>
+        Public Sub UpdateTotalSummary()
+            EnsureBound()
+            footer.Invalidate()
+        End Sub
+
+        Private Sub PaintFooter(ByVal sender As Object, ByVal e As PaintEventArgs)
+            e.Graphics.Clear(SystemColors.Control)
+            Dim fore = If(Appearance.FooterPanel.ForeColor.IsEmpty, SystemColors.ControlText, Appearance.FooterPanel.ForeColor)
+            For Each dc As DataGridViewColumn In dgv.Columns
+                Dim c = TryCast(dc.Tag, GridColumn)
+                If c Is Nothing OrElse c.SummaryItem.SummaryType = SummaryItemType.None Then Continue For
+                Dim r = dgv.GetColumnDisplayRectangle(dc.Index, False)
+                If r.Width <= 0 Then Continue For
+                Dim cell As New Rectangle(r.X, 2, r.Width - 1, footer.Height - 5)
+                e.Graphics.DrawRectangle(SystemPens.ControlDark, cell)
+                TextRenderer.DrawText(e.Graphics, c.SummaryItem.GetDisplayText(c.SummaryItem.SummaryValue), footer.Font, Rectangle.Inflate(cell, -2, 0), fore,
+                                      TextFormatFlags.Right Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+            Next
+        End Sub
+#End Region
+
+#Region "Commands"
+        ''' <summary>Builds the columns from the bound data's fields; designed columns for those fields are kept.</summary>
+        Public Sub PopulateColumns()
+            EnsureBound()
+            If bs Is Nothing Then Return
+            props = Nothing
+            Populate(bs.GetItemProperties(Nothing))
+        End Sub
+
+        Public Sub PopulateColumns(ByVal dataSource As Object)
+            Populate(ListBindingHelper.GetListItemProperties(dataSource))
+        End Sub
+
+        Private Sub Populate(ByVal fields As PropertyDescriptorCollection)
+            Dim keep = Columns.ToList()
+            building = True
+            Try
+                Columns.Clear()
+                Dim i = 0
+                For Each pd As PropertyDescriptor In fields
+                    If GetType(IList).IsAssignableFrom(pd.PropertyType) Then Continue For
+                    Dim c = keep.FirstOrDefault(Function(x) String.Equals(x.FieldName, pd.Name, StringComparison.OrdinalIgnoreCase))
+                    If c Is Nothing Then c = New GridColumn With {.Name = "col" & pd.Name, .FieldName = pd.Name, .Caption = pd.DisplayName}
+                    Columns.Add(c)
+                    c.VisibleIndex = i : i += 1
+                Next
+            Finally
+                building = False
+            End Try
+            ColumnsChanged()
+        End Sub
+
+        ''' <summary>Groups are shown as runs of rows in group order: sorts the rows by the grouping columns.</summary>
+        Public Sub ExpandAllGroups()
+            EnsureBound()
+            ApplySort()
+            Invalidate()
+        End Sub
+
+        ''' <summary>Hides the detail levels of this view's grid until a master row is focused again.</summary>
+        Public Sub CollapseAllDetails()
+            If GridField IsNot Nothing Then GridField.CollapseDetails()
+        End Sub
+
+        ''' <summary>Widens each column to fit its header and cells.</summary>
+        Public Sub BestFitColumns()
+            EnsureBound()
+            If dgv.Columns.Count = 0 Then Return
+            If OptionsView.ColumnAutoWidth Then dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
+            dgv.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        End Sub
+
+        Public Sub RefreshData()
+            EnsureBound()
+            If bs IsNot Nothing Then bs.ResetBindings(False)
+            Invalidate()
+        End Sub
+
+        ''' <summary>Adds a row (not yet posted: NewItemRowHandle) and raises InitNewRow for it.</summary>
+        Public Sub AddNewRow()
+            EnsureBound()
+            If bs Is Nothing OrElse Not bs.AllowNew Then Return
+            dgv.EndEdit()
+            bs.AddNew()
+            rowDirty = True
+            RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
+            CheckFocus()
+            Invalidate()
+        End Sub
+
+        ''' <summary>The embedded navigator's action on this view.</summary>
+        Friend Sub DoNavigator(ByVal type As NavigatorButtonType)
+            EnsureBound()
+            If bs Is Nothing Then Return
+            Dim page = Math.Max(1, dgv.DisplayedRowCount(False))
+            Select Case type
+                Case NavigatorButtonType.First : bs.MoveFirst()
+                Case NavigatorButtonType.Prev : bs.MovePrevious()
+                Case NavigatorButtonType.Next : bs.MoveNext()
+                Case NavigatorButtonType.Last : bs.MoveLast()
+                Case NavigatorButtonType.PrevPage : bs.Position = Math.Max(0, bs.Position - page)
+                Case NavigatorButtonType.NextPage : bs.Position = Math.Min(bs.Count - 1, bs.Position + page)
+                Case NavigatorButtonType.Append : AddNewRow()
+                Case NavigatorButtonType.Remove
+                    dgv.CancelEdit()
+                    If bs.Count > 0 AndAlso bs.Position >= 0 Then bs.RemoveCurrent()
+                    rowDirty = False
+                Case NavigatorButtonType.Edit
+                    If dgv.CurrentCell IsNot Nothing Then dgv.BeginEdit(True)
+                Case NavigatorButtonType.EndEdit
+                    dgv.EndEdit()
+                    bs.EndEdit()
+                    PostRow(bs.Position)
+                Case NavigatorButtonType.CancelEdit
+                    dgv.CancelEdit()
+                    bs.CancelEdit()
+                    rowDirty = False
+            End Select
+            CheckFocus()
+            Invalidate()
+        End Sub
+
+        Public Overrides Sub ExportToXls(ByVal filePath As String)
+            EnsureBound()
+            XlsExport.Write(filePath, Me)
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then pnl.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+#End Region
+    End Class
+
+End Namespace
