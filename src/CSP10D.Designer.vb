@@ -211,7 +211,7 @@ Partial Class CSP10D
         Me.LblHeaderName.Appearance.Options.UseForeColor = True
         Me.LblHeaderName.Location = New System.Drawing.Point(28, 0)
         Me.LblHeaderName.Name = "LblHeaderName"
-        Me.LblHeaderName.Size = New System.Drawing.Size(720, 45)
+        Me.LblHeaderName.Size = New System.Drawing.Size(860, 45)
         Me.LblHeaderName.TabIndex = 0
         Me.LblHeaderName.Text = "CSP10D กรอกทำ INVOICE และ TAX INVOICE"
         '

@@ -203,7 +203,7 @@ Partial Class CSP10G_MST
         Me.LblHeaderName.Appearance.Options.UseForeColor = True
         Me.LblHeaderName.Location = New System.Drawing.Point(28, 0)
         Me.LblHeaderName.Name = "LblHeaderName"
-        Me.LblHeaderName.Size = New System.Drawing.Size(720, 45)
+        Me.LblHeaderName.Size = New System.Drawing.Size(860, 45)
         Me.LblHeaderName.TabIndex = 0
         Me.LblHeaderName.Text = "CSP10G_MST กรอกทำ INVOICE เฉพาะค่าจ้างตัดก่อน"
         '

@@ -43,7 +43,8 @@ Public Module TestSupport
         AddHandler T.Tick, Sub()
                                For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                    If F.GetType().Name.Contains("MessageBox") Then
-                                       Messages.Add(String.Join(" ", F.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & F.Text)
+                                       Messages.Add(String.Join(" ", F.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                                   .Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(F)))))
                                        F.Close()
                                    End If
                                Next

@@ -224,6 +224,21 @@ Namespace DevExpress.XtraEditors
             MyBase.SetBoundsCore(x, y, width, height, specified)
         End Sub
 
+        ''' <summary>An editor's font is its own or its appearance's, never its parent's (a parent may ask the editor back).</summary>
+        Private fOwnFont As Font
+        Public Overrides Property Font() As Font
+            Get
+                If fOwnFont IsNot Nothing Then Return fOwnFont
+                Dim ap = If(fProperties Is Nothing, Nothing, fProperties.Appearance)
+                If ap IsNot Nothing AndAlso ap.Font IsNot Nothing AndAlso ap.Options.UseFont Then Return ap.Font
+                Return Control.DefaultFont
+            End Get
+            Set(ByVal value As Font)
+                fOwnFont = value
+                MyBase.Font = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)
             MyBase.OnFontChanged(e)
             Dim h = AutoHeightValue()

@@ -307,7 +307,8 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
-            If fMain IsNot Nothing AndAlso fMain.Source Is Nothing AndAlso fSource IsNot Nothing Then BindNow() Else LayoutViews()
+            Dim unbound = LevelTree.Nodes.Any(Function(n) n.LevelTemplate IsNot Nothing AndAlso n.LevelTemplate.Source Is Nothing)
+            If fSource IsNot Nothing AndAlso (unbound OrElse fMain Is Nothing OrElse fMain.Source Is Nothing) Then BindNow() Else LayoutViews()
         End Sub
 
         ''' <summary>Writes the MainView's shown columns and rows to an Excel .xls file.</summary>

@@ -312,7 +312,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                         End Sub
             AddHandler dgv.CellValidating, AddressOf dgv_CellValidating
             AddHandler dgv.CellValueChanged, AddressOf dgv_CellValueChanged
-            AddHandler dgv.CurrentCellDirtyStateChanged, AddressOf dgv_DirtyStateChanged
+            AddHandler dgv.CellPainting, AddressOf dgv_CellPainting
+            AddHandler dgv.CellMouseClick, Sub(s, e) If e.Button = MouseButtons.Left Then ToggleCheck(e.RowIndex, e.ColumnIndex)
+            AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Space AndAlso dgv.CurrentCell IsNot Nothing Then ToggleCheck(dgv.CurrentCell.RowIndex, dgv.CurrentCell.ColumnIndex)
             AddHandler dgv.EditingControlShowing, AddressOf dgv_EditingControlShowing
             AddHandler dgv.RowValidated, Sub(s, e) PostRow(e.RowIndex)
             AddHandler dgv.DataError, AddressOf dgv_DataError
@@ -375,13 +377,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 dgv.Columns.Clear()
                 For Each c In VisibleColumns()
-                    Dim dc As DataGridViewColumn
+                    Dim dc As New DataGridViewTextBoxColumn
                     Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
-                    If ce IsNot Nothing Then
-                        dc = New DataGridViewCheckBoxColumn With {.ThreeState = False, .TrueValue = ce.ValueChecked, .FalseValue = If(ce.ValueUnchecked, DBNull.Value)}
-                    Else
-                        dc = New DataGridViewTextBoxColumn
-                    End If
                     dc.DataPropertyName = c.FieldName
                     dc.Name = If(c.Name <> "", c.Name, "col" & c.FieldName)
                     dc.HeaderText = c.ToString()
@@ -390,6 +387,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     dc.FillWeight = Math.Min(Math.Max(c.Width, 1), 1000)
                     dc.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
                     Dim pd = Prop(c.FieldName)
+                    If ce IsNot Nothing Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                     If ce Is Nothing AndAlso pd IsNot Nothing AndAlso IsNumericType(pd.PropertyType) AndAlso Not TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit Then
                         dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                     End If
@@ -720,12 +718,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If e.RowIndex < 0 OrElse bs Is Nothing OrElse e.RowIndex >= bs.Count Then Return
             Dim c = ColOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
-            If ce IsNot Nothing Then
-                e.Value = ce.ValueToCheckState(e.Value) = CheckState.Checked
-            Else
-                e.Value = DisplayText(c, e.Value)
-            End If
+            e.Value = If(TypeOf c.ColumnEdit Is RepositoryItemCheckEdit, "", DisplayText(c, e.Value))
             e.FormattingApplied = True
             Dim h = HandleOf(e.RowIndex)
             Dim back = c.AppearanceCell.BackColor, fore = c.AppearanceCell.ForeColor
@@ -749,9 +742,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing Then Return
             If hasOverride Then
                 e.Value = ToFieldValue(overrideValue, e.DesiredType) : hasOverride = False
-            ElseIf TypeOf c.ColumnEdit Is RepositoryItemCheckEdit AndAlso TypeOf e.Value Is Boolean Then
-                Dim ce = DirectCast(c.ColumnEdit, RepositoryItemCheckEdit)
-                e.Value = ToFieldValue(ce.CheckStateToValue(If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)), e.DesiredType)
             ElseIf TypeOf e.Value Is String Then
                 e.Value = ParseCell(c, e.Value, e.DesiredType)
             Else
@@ -765,8 +755,38 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 AndAlso Not c.OptionsColumn.ReadOnly AndAlso (c.ColumnEdit Is Nothing OrElse Not c.ColumnEdit.ReadOnly)
         End Function
 
+        ''' <summary>A check box column: the box drawn from the value (ValueChecked / ValueUnchecked).</summary>
+        Private Sub dgv_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex < 0 Then Return
+            Dim c = ColOf(e.ColumnIndex)
+            Dim ce = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemCheckEdit))
+            If ce Is Nothing Then Return
+            e.PaintBackground(e.ClipBounds, True)
+            Dim box As New Rectangle(e.CellBounds.X + (e.CellBounds.Width - 13) \ 2, e.CellBounds.Y + (e.CellBounds.Height - 13) \ 2, 13, 13)
+            Dim state = ce.ValueToCheckState(e.Value)
+            ControlPaint.DrawCheckBox(e.Graphics, box, If(state = CheckState.Checked, ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat)
+            e.Handled = True
+        End Sub
+
+        ''' <summary>A click (or Space) on a check box cell turns the value between ValueChecked and ValueUnchecked.</summary>
+        Private Sub ToggleCheck(ByVal rowIndex As Integer, ByVal columnIndex As Integer)
+            Dim c = ColOf(columnIndex)
+            Dim ce = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemCheckEdit))
+            If ce Is Nothing OrElse rowIndex < 0 OrElse Not CanEdit(c) Then Return
+            Dim a As New CancelEventArgs
+            RaiseEvent ShowingEditor(Me, a)
+            If a.Cancel Then Return
+            Dim h = HandleOf(rowIndex)
+            Dim checkedNow = ce.ValueToCheckState(GetRowCellValue(h, c)) = CheckState.Checked
+            Dim va As New BaseContainerValidateEditorEventArgs(ce.CheckStateToValue(If(checkedNow, CheckState.Unchecked, CheckState.Checked)))
+            RaiseEvent ValidatingEditor(Me, va)
+            If va.Valid Then SetRowCellValue(h, c, va.Value)
+        End Sub
+
         Private Sub dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-            If Not CanEdit(ColOf(e.ColumnIndex)) Then e.Cancel = True : Return
+            Dim bc = ColOf(e.ColumnIndex)
+            If bc IsNot Nothing AndAlso TypeOf bc.ColumnEdit Is RepositoryItemCheckEdit Then e.Cancel = True : Return
+            If Not CanEdit(bc) Then e.Cancel = True : Return
             Dim a As New CancelEventArgs
             RaiseEvent ShowingEditor(Me, a)
             e.Cancel = a.Cancel
@@ -779,7 +799,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim c = ColOf(e.ColumnIndex)
             If c Is Nothing Then Return
             Dim pd = Prop(c.FieldName)
-            Dim a As New BaseContainerValidateEditorEventArgs(If(TypeOf e.FormattedValue Is Boolean, e.FormattedValue, ParseCell(c, e.FormattedValue, If(pd Is Nothing, GetType(String), pd.PropertyType))))
+            Dim a As New BaseContainerValidateEditorEventArgs(ParseCell(c, e.FormattedValue, If(pd Is Nothing, GetType(String), pd.PropertyType)))
             Dim before = a.Value
             RaiseEvent ValidatingEditor(Me, a)
             If Not a.Valid Then
@@ -787,7 +807,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dgv(e.ColumnIndex, e.RowIndex).ErrorText = If(a.ErrorText = "", "Invalid value", a.ErrorText)
             Else
                 dgv(e.ColumnIndex, e.RowIndex).ErrorText = ""
-                hasOverride = a.Value IsNot before AndAlso Not TypeOf e.FormattedValue Is Boolean
+                hasOverride = a.Value IsNot before
                 overrideValue = a.Value
             End If
         End Sub
@@ -800,10 +820,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim h = HandleOf(e.RowIndex)
             footer.Invalidate()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, c, GetRowCellValue(h, c)))
-        End Sub
-
-        Private Sub dgv_DirtyStateChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If dgv.IsCurrentCellDirty AndAlso TypeOf dgv.CurrentCell Is DataGridViewCheckBoxCell Then dgv.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         ''' <summary>A lookup cell is typed into with its display texts offered as completions.</summary>
@@ -984,7 +1000,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             EnsureBound()
             If bs Is Nothing OrElse Not bs.AllowNew Then Return
             dgv.EndEdit()
-            bs.AddNew()
+            Dim added = bs.AddNew()
+            Dim at = bs.IndexOf(added)
+            If at >= 0 AndAlso bs.Position <> at Then bs.Position = at
             rowDirty = True
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
             CheckFocus()

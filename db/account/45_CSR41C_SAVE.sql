@@ -1,0 +1,20 @@
+-- One customer's remark on the aging grid (CSR41C_EXCEL), keyed by month, year, branch, stock option and date;
+-- the form deletes the key's rows first, in the same transaction.
+CREATE PROCEDURE CSR41C_SAVE
+  @p_MONTH INT,
+  @p_YEAR INT,
+  @p_BRANCH_CODE VARCHAR(2),
+  @p_OPT1 VARCHAR(10),
+  @p_BDATE VARCHAR(10),
+  @p_CUST_CODE VARCHAR(20),
+  @p_REMARK NVARCHAR(255) = NULL,
+  @p_USER_ID VARCHAR(20) = NULL
+AS
+BEGIN
+  DELETE FROM CS_AGING WHERE [MONTH] = @p_MONTH AND [YEAR] = @p_YEAR AND BRANCH_CODE = @p_BRANCH_CODE AND OPT1 = @p_OPT1
+    AND BDATE = CONVERT(DATETIME, @p_BDATE, 20) AND CUST_CODE = @p_CUST_CODE
+  IF @p_REMARK IS NOT NULL
+    INSERT INTO CS_AGING ([MONTH], [YEAR], BRANCH_CODE, OPT1, BDATE, CUST_CODE, REMARK, USER_ID, UPDATE_DATE)
+    VALUES (@p_MONTH, @p_YEAR, @p_BRANCH_CODE, @p_OPT1, CONVERT(DATETIME, @p_BDATE, 20), @p_CUST_CODE, @p_REMARK, @p_USER_ID, GETDATE())
+END
+GO
