@@ -3,6 +3,7 @@
 ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 SQL_EXE="$ROOT/stubs/SqlServer/bin/Debug/SqlServerStandIn.exe"
 SQL_PORT="${SQL_PORT:-1433}"
+DATA_DIR="${DATA_DIR:-$ROOT/.data}"
 
 # Every server name the code names reaches the stand-in on 127.0.0.1 through /etc/hosts.
 add_hosts() {
@@ -14,15 +15,15 @@ add_hosts() {
 }
 
 start_sql() {
-  mkdir -p "$ROOT/.data"
-  mono "$SQL_EXE" --port "$SQL_PORT" --data "$ROOT/.data" --db "$ROOT/db" > "$ROOT/.data/sqlserver.log" 2>&1 &
+  mkdir -p "$DATA_DIR"
+  mono "$SQL_EXE" --port "$SQL_PORT" --data "$DATA_DIR" --db "$ROOT/db" > "$DATA_DIR/sqlserver.log" 2>&1 &
   SQL_PID=$!
   for _ in $(seq 1 100); do
-    grep -q "listening" "$ROOT/.data/sqlserver.log" 2>/dev/null && return 0
+    grep -q "listening" "$DATA_DIR/sqlserver.log" 2>/dev/null && return 0
     kill -0 $SQL_PID 2>/dev/null || break
     sleep 0.2
   done
-  echo "SQL Server stand-in did not start:"; cat "$ROOT/.data/sqlserver.log"; return 1
+  echo "SQL Server stand-in did not start:"; cat "$DATA_DIR/sqlserver.log"; return 1
 }
 
 stop_sql() { [ -n "$SQL_PID" ] && kill $SQL_PID 2>/dev/null; wait $SQL_PID 2>/dev/null; true; }

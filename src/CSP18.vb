@@ -87,12 +87,13 @@ Public Class CSP18
 
     Private Function TryLoadInvoice(ByVal InvNo As String) As Boolean
         Dim Ret As Boolean = False
+        Dim StoredVat As Object = 0
         Try
             sqlconn.Open()
             Dim cmd As SqlCommand = sqlconn.CreateCommand
             cmd.CommandText = " SELECT G.INV_NO, CONVERT(VARCHAR(10), G.INV_DATE, 103) INV_DATE, G.VAT_NO, G.VAT_PROCESS " & _
                               " , G.CUST_CODE, G.CUST_NAME, G.ADDRESS1, G.ADDRESS2, G.DESCRIPTION, G.CANCEL_FLAG " & _
-                              " , G.USER_ID, G.UPDATE_DATE, IW.LOCK_FLAG, IW.BILL_NO " & _
+                              " , G.VAT_AMT, G.USER_ID, G.UPDATE_DATE, IW.LOCK_FLAG, IW.BILL_NO " & _
                               " FROM CS_GEN_INVOICE G LEFT JOIN CS_INVOICE_NEW IW ON IW.TRANS_TYPE = '2' AND IW.TRANS_NO = G.INV_NO " & _
                               " WHERE G.INV_NO = @INV_NO "
             cmd.Parameters.AddWithValue("@INV_NO", InvNo)
@@ -120,6 +121,7 @@ Public Class CSP18
             TbxDESCRIPTION.Text = sdr("DESCRIPTION").ToString
             TbxUserID.Text = sdr("USER_ID").ToString
             TbxUpdateTime.Text = sdr("UPDATE_DATE").ToString
+            StoredVat = sdr("VAT_AMT")
             ' Only one message is shown: lock first, then bill, then the closed period.
             If sdr("LOCK_FLAG").ToString = "*" Then
                 MsgBox("Invoice Lock แล้ว ไม่สามารถ Save ได้")
@@ -149,7 +151,8 @@ Public Class CSP18
                 DataTable1.Clear()
                 da.Fill(DataTable1)
                 DataTable1.AcceptChanges()
-                CalVATAmount()
+                ' The VAT shown is the one the invoice was saved with.
+                TbxVAT_AMT.EditValue = StoredVat
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -174,7 +177,15 @@ Public Class CSP18
             MsgBox("หากไม่มีรายการ จะไม่สามารถบันทึกได้")
             Return False
         End If
+        Dim DONos As New List(Of String)
         For Each dr As DataRow In DataTable1.Select("", "ITEM", DataViewRowState.CurrentRows)
+            If TRUCK_FEE Then
+                If DONos.Contains(dr("DO_NO").ToString.Trim.ToUpper) Then
+                    MsgBox("D/O No. [" & dr("DO_NO").ToString & "] ซ้ำ (No. " & dr("ITEM").ToString & ")")
+                    Return False
+                End If
+                DONos.Add(dr("DO_NO").ToString.Trim.ToUpper)
+            End If
             If dr("DESCRPT").ToString.Trim = "" OrElse IsDBNull(dr("INV_AMT")) Then
                 MsgBox("กรุณากรอก Description และ Amount ให้ครบทุกรายการ (No. " & dr("ITEM").ToString & ")")
                 Return False
@@ -218,12 +229,17 @@ Public Class CSP18
 
 #Region "Execute Data"
     Private Function SaveData() As Boolean
+        Dim OldInvNo As String = ""
+        Dim OldVatNo As String = ""
         Try
             sqlconn.Open()
             ' Header, lines and lock are kept together or not at all.
             Dim sqlTran As SqlTransaction = sqlconn.BeginTransaction
 
             '****** 1. Header
+            ' Kept so that a failed save does not leave a rolled-back number on screen.
+            OldInvNo = TbxINV_NO.Text
+            OldVatNo = TbxVAT_NO.Text
             Dim cmd1 As SqlCommand = sqlconn.CreateCommand
             cmd1.CommandType = CommandType.StoredProcedure
             cmd1.CommandText = "[CSP18_SAVE1]"
@@ -281,6 +297,8 @@ Public Class CSP18
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
             Return True
         Catch ex As Exception
+            TbxINV_NO.Text = OldInvNo
+            TbxVAT_NO.Text = OldVatNo
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             Return False
         Finally
@@ -342,6 +360,11 @@ Public Class CSP18
 
     Private Sub DataTable1_ColumnChanged(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles DataTable1.ColumnChanged
         If e.Column.ColumnName = "INV_AMT" Then CalVATAmount()
+    End Sub
+
+    Private Sub DataTable1_RowChanged(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs) Handles DataTable1.RowChanged
+        ' A line added or committed changes the total.
+        If e.Action = DataRowAction.Add OrElse e.Action = DataRowAction.Change Then CalVATAmount()
     End Sub
 
     Private Sub DataTable1_RowDeleted(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs) Handles DataTable1.RowDeleted

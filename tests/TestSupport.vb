@@ -11,6 +11,8 @@ Public Module TestSupport
     Public Sub UseFirstServer()
         Dim Ini As New JALTETRA.IniFile("CFG_MULTISERVER.INI")
         JALTETRA.Configuration.CFDataSource = Ini.GetString("DATABASE_01", "DATASOURCE", "")
+        Dim Port As String = Environment.GetEnvironmentVariable("JALTETRA_SQL_PORT")
+        If Not String.IsNullOrEmpty(Port) AndAlso Port <> "1433" Then JALTETRA.Configuration.CFDataSource &= "," & Port
         JALTETRA.Configuration.CFDatabase = Ini.GetString("DATABASE_01", "DATABASE_FACTORY", "")
         JALTETRA.Configuration.CFAccountDatabase = Ini.GetString("DATABASE_01", "DATABASE_ACCOUNT", "")
         JALTETRA.Configuration.CFGLDatabase = Ini.GetString("DATABASE_01", "DATABASE_GL", "")

@@ -324,9 +324,10 @@ Namespace DevExpress.XtraGrid.Columns
         Inherits System.Collections.ObjectModel.Collection(Of GridColumn)
         Friend View As GridView
 
+        ''' <summary>The column bound to fieldName, else the column named so.</summary>
         Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As GridColumn
             Get
-                Return ColumnByFieldName(fieldName)
+                Return If(ColumnByFieldName(fieldName), ColumnByName(fieldName))
             End Get
         End Property
 

@@ -247,6 +247,33 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OddRow As New AppearanceObject
     End Class
 
+    ''' <summary>A lookup column's cell: shows the display text and is edited in a drop-down list of the lookup's rows.</summary>
+    Friend Class LookupCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides ReadOnly Property EditType As Type
+            Get
+                Return GetType(DataGridViewComboBoxEditingControl)
+            End Get
+        End Property
+
+        Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal style As DataGridViewCellStyle)
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, style)
+            Dim cb = TryCast(DataGridView.EditingControl, ComboBox)
+            Dim c = TryCast(OwningColumn.Tag, GridColumn)
+            Dim l = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemLookUpEdit))
+            If cb Is Nothing OrElse l Is Nothing Then Return
+            cb.DropDownStyle = ComboBoxStyle.DropDown
+            cb.Items.Clear()
+            For i = 0 To l.RowCount - 1
+                cb.Items.Add(Convert.ToString(l.GetDisplayValue(i)))
+            Next
+            cb.AutoCompleteSource = AutoCompleteSource.ListItems
+            cb.AutoCompleteMode = AutoCompleteMode.SuggestAppend
+            cb.Text = Convert.ToString(initialFormattedValue)
+        End Sub
+    End Class
+
     ''' <summary>The table view: designer columns, captions, formats, editors, totals and the editing events.</summary>
     Public Class GridView
         Inherits BaseView
@@ -315,7 +342,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler dgv.CellPainting, AddressOf dgv_CellPainting
             AddHandler dgv.CellMouseClick, Sub(s, e) If e.Button = MouseButtons.Left Then ToggleCheck(e.RowIndex, e.ColumnIndex)
             AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Space AndAlso dgv.CurrentCell IsNot Nothing Then ToggleCheck(dgv.CurrentCell.RowIndex, dgv.CurrentCell.ColumnIndex)
-            AddHandler dgv.EditingControlShowing, AddressOf dgv_EditingControlShowing
             AddHandler dgv.RowValidated, Sub(s, e) PostRow(e.RowIndex)
             AddHandler dgv.DataError, AddressOf dgv_DataError
             AddHandler dgv.Click, Sub(s, e) RaiseEvent Click(Me, e)
@@ -378,6 +404,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dgv.Columns.Clear()
                 For Each c In VisibleColumns()
                     Dim dc As New DataGridViewTextBoxColumn
+                    If TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit Then dc.CellTemplate = New LookupCell
                     Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
                     dc.DataPropertyName = c.FieldName
                     dc.Name = If(c.Name <> "", c.Name, "col" & c.FieldName)
@@ -473,7 +500,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub bs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded _
-               OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then props = Nothing
+               OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
+                props = Nothing
+                If Columns.Count = 0 AndAlso Not building Then Populate(bs.GetItemProperties(Nothing))
+            End If
             footer.Invalidate()
             CheckFocus()
         End Sub
@@ -820,25 +850,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim h = HandleOf(e.RowIndex)
             footer.Invalidate()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, c, GetRowCellValue(h, c)))
-        End Sub
-
-        ''' <summary>A lookup cell is typed into with its display texts offered as completions.</summary>
-        Private Sub dgv_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
-            Dim tb = TryCast(e.Control, TextBox)
-            If tb Is Nothing OrElse dgv.CurrentCell Is Nothing Then Return
-            Dim c = ColOf(dgv.CurrentCell.ColumnIndex)
-            Dim l = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemLookUpEdit))
-            If l Is Nothing Then
-                tb.AutoCompleteMode = AutoCompleteMode.None
-                Return
-            End If
-            Dim items As New AutoCompleteStringCollection
-            For i = 0 To l.RowCount - 1
-                items.Add(Convert.ToString(l.GetDisplayValue(i)))
-            Next
-            tb.AutoCompleteCustomSource = items
-            tb.AutoCompleteSource = AutoCompleteSource.CustomSource
-            tb.AutoCompleteMode = AutoCompleteMode.SuggestAppend
         End Sub
 
         Private Sub dgv_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
