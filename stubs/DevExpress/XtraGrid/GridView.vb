@@ -247,9 +247,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OddRow As New AppearanceObject
     End Class
 
-    ''' <summary>A lookup column's cell: shows the display text and is edited in a drop-down list of the lookup's rows.</summary>
-    Friend Class LookupCell
+    ''' <summary>A grid cell: the text typed is turned into the field's value by the view (lookup text to key, numbers, dates).</summary>
+    Friend Class GridCell
         Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            Dim c = If(OwningColumn Is Nothing, Nothing, TryCast(OwningColumn.Tag, GridColumn))
+            If c Is Nothing OrElse c.View Is Nothing Then Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+            Return c.View.ParseCellValue(c, formattedValue)
+        End Function
+    End Class
+
+    ''' <summary>A lookup column's cell: edited in a drop-down list of the lookup's display texts.</summary>
+    Friend Class LookupCell
+        Inherits GridCell
 
         Public Overrides ReadOnly Property EditType As Type
             Get
@@ -258,11 +269,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal style As DataGridViewCellStyle)
-            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, style)
             Dim cb = TryCast(DataGridView.EditingControl, ComboBox)
             Dim c = TryCast(OwningColumn.Tag, GridColumn)
             Dim l = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemLookUpEdit))
-            If cb Is Nothing OrElse l Is Nothing Then Return
+            If cb Is Nothing OrElse l Is Nothing Then
+                MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, style)
+                Return
+            End If
+            DirectCast(cb, IDataGridViewEditingControl).ApplyCellStyleToEditingControl(style)
             cb.DropDownStyle = ComboBoxStyle.DropDown
             cb.Items.Clear()
             For i = 0 To l.RowCount - 1
@@ -283,8 +297,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private bs As BindingSource
         Private props As PropertyDescriptorCollection
         Private lastFocused As Integer = GridControl.InvalidRowHandle
-        Private rowDirty, editing, building, hasOverride As Boolean
-        Private overrideValue As Object
+        Private rowDirty, editing, building, hasOverride, changedValue As Boolean
+        Private overrideValue, dirtyRow As Object
         Public ReadOnly Property Columns As New GridColumnCollection
         Public ReadOnly Property GroupSummary As New GridGroupSummaryItemCollection
         Public ReadOnly Property SortInfo As New GridColumnSortInfoCollection
@@ -331,7 +345,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             pnl.Controls.Add(footer)
             AddHandler footer.Paint, AddressOf PaintFooter
             AddHandler dgv.CellFormatting, AddressOf dgv_CellFormatting
-            AddHandler dgv.CellParsing, AddressOf dgv_CellParsing
             AddHandler dgv.CellBeginEdit, AddressOf dgv_CellBeginEdit
             AddHandler dgv.CellEndEdit, Sub()
                                             editing = False
@@ -342,7 +355,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler dgv.CellPainting, AddressOf dgv_CellPainting
             AddHandler dgv.CellMouseClick, Sub(s, e) If e.Button = MouseButtons.Left Then ToggleCheck(e.RowIndex, e.ColumnIndex)
             AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Space AndAlso dgv.CurrentCell IsNot Nothing Then ToggleCheck(dgv.CurrentCell.RowIndex, dgv.CurrentCell.ColumnIndex)
-            AddHandler dgv.RowValidated, Sub(s, e) PostRow(e.RowIndex)
+            AddHandler dgv.RowValidated, Sub() PostRow()
             AddHandler dgv.DataError, AddressOf dgv_DataError
             AddHandler dgv.Click, Sub(s, e) RaiseEvent Click(Me, e)
             AddHandler dgv.Scroll, Sub() footer.Invalidate()
@@ -403,8 +416,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 dgv.Columns.Clear()
                 For Each c In VisibleColumns()
-                    Dim dc As New DataGridViewTextBoxColumn
-                    If TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit Then dc.CellTemplate = New LookupCell
+                    Dim dc As New DataGridViewTextBoxColumn With {.CellTemplate = If(TypeOf c.ColumnEdit Is RepositoryItemLookUpEdit, New LookupCell, New GridCell)}
                     Dim ce = TryCast(c.ColumnEdit, RepositoryItemCheckEdit)
                     dc.DataPropertyName = c.FieldName
                     dc.Name = If(c.Name <> "", c.Name, "col" & c.FieldName)
@@ -518,14 +530,21 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If h = lastFocused Then Return
             Dim prev = lastFocused
             lastFocused = h
+            PostRow()
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
         End Sub
 
-        Private Sub PostRow(ByVal rowIndex As Integer)
+        Private Sub MarkDirty(ByVal rowHandle As Integer)
+            rowDirty = True
+            dirtyRow = RowAt(rowHandle)
+        End Sub
+
+        ''' <summary>RowUpdated for the row changed since the last post (raised when the focus leaves it).</summary>
+        Private Sub PostRow()
             If Not rowDirty Then Return
             rowDirty = False
-            Dim h = HandleOf(rowIndex)
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(h, RowAt(h)))
+            Dim i = If(bs Is Nothing OrElse dirtyRow Is Nothing, -1, bs.IndexOf(dirtyRow))
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(HandleOf(i), dirtyRow))
             footer.Invalidate()
         End Sub
 #End Region
@@ -674,7 +693,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim pd = Prop(field)
             If r Is Nothing OrElse pd Is Nothing Then Return
             pd.SetValue(r, ToFieldValue(value, pd.PropertyType))
-            rowDirty = True
+            MarkDirty(rowHandle)
             dgv.Invalidate()
             footer.Invalidate()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, value))
@@ -727,6 +746,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Convert.ToString(value, CultureInfo.CurrentCulture)
         End Function
 
+        Friend Function ParseCellValue(ByVal c As GridColumn, ByVal formatted As Object) As Object
+            Dim pd = Prop(c.FieldName)
+            Return ParseCell(c, formatted, If(pd Is Nothing, GetType(String), pd.PropertyType))
+        End Function
+
         ''' <summary>The value for a text typed in a cell: a lookup's key for its display text, else text parsed to the field's type.</summary>
         Private Function ParseCell(ByVal c As GridColumn, ByVal formatted As Object, ByVal t As Type) As Object
             Dim s = Convert.ToString(formatted, CultureInfo.CurrentCulture)
@@ -765,19 +789,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             If Not back.IsEmpty Then e.CellStyle.BackColor = back
             If Not fore.IsEmpty Then e.CellStyle.ForeColor = fore
-        End Sub
-
-        Private Sub dgv_CellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
-            Dim c = ColOf(e.ColumnIndex)
-            If c Is Nothing Then Return
-            If hasOverride Then
-                e.Value = ToFieldValue(overrideValue, e.DesiredType) : hasOverride = False
-            ElseIf TypeOf e.Value Is String Then
-                e.Value = ParseCell(c, e.Value, e.DesiredType)
-            Else
-                Return
-            End If
-            e.ParsingApplied = True
         End Sub
 
         Private Function CanEdit(ByVal c As GridColumn) As Boolean
@@ -825,29 +836,45 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>ValidatingEditor for a changed cell: Valid = False keeps the editor open with ErrorText on the cell.</summary>
         Private Sub dgv_CellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
-            If Not editing OrElse Not dgv.IsCurrentCellDirty Then Return
+            If Not editing Then Return
             Dim c = ColOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            Dim pd = Prop(c.FieldName)
-            Dim a As New BaseContainerValidateEditorEventArgs(ParseCell(c, e.FormattedValue, If(pd Is Nothing, GetType(String), pd.PropertyType)))
-            Dim before = a.Value
+            Dim h = HandleOf(e.RowIndex)
+            Dim v = ParseCellValue(c, e.FormattedValue)
+            changedValue = Not SameValue(v, GetRowCellValue(h, c))
+            If Not changedValue Then Return
+            Dim a As New BaseContainerValidateEditorEventArgs(v)
             RaiseEvent ValidatingEditor(Me, a)
             If Not a.Valid Then
                 e.Cancel = True
+                changedValue = False
                 dgv(e.ColumnIndex, e.RowIndex).ErrorText = If(a.ErrorText = "", "Invalid value", a.ErrorText)
             Else
                 dgv(e.ColumnIndex, e.RowIndex).ErrorText = ""
-                hasOverride = a.Value IsNot before
+                hasOverride = a.Value IsNot v
                 overrideValue = a.Value
             End If
         End Sub
 
+        Private Shared Function SameValue(ByVal a As Object, ByVal b As Object) As Boolean
+            Dim an = a Is Nothing OrElse TypeOf a Is DBNull, bn = b Is Nothing OrElse TypeOf b Is DBNull
+            If an OrElse bn Then Return an AndAlso bn
+            Return a.Equals(b) OrElse String.Equals(Convert.ToString(a), Convert.ToString(b))
+        End Function
+
+        ''' <summary>A cell edited by the user: the row is marked changed and CellValueChanged raised.</summary>
         Private Sub dgv_CellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
-            If building OrElse Not editing OrElse e.RowIndex < 0 Then Return
+            If building OrElse Not editing OrElse Not changedValue OrElse e.RowIndex < 0 Then Return
             Dim c = ColOf(e.ColumnIndex)
             If c Is Nothing Then Return
-            rowDirty = True
+            changedValue = False
             Dim h = HandleOf(e.RowIndex)
+            If hasOverride Then
+                hasOverride = False
+                Dim pd = Prop(c.FieldName)
+                If pd IsNot Nothing Then pd.SetValue(RowAt(h), ToFieldValue(overrideValue, pd.PropertyType))
+            End If
+            MarkDirty(h)
             footer.Invalidate()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(h, c, GetRowCellValue(h, c)))
         End Sub
@@ -1015,6 +1042,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim at = bs.IndexOf(added)
             If at >= 0 AndAlso bs.Position <> at Then bs.Position = at
             rowDirty = True
+            dirtyRow = added
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
             CheckFocus()
             Invalidate()
@@ -1042,7 +1070,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Case NavigatorButtonType.EndEdit
                     dgv.EndEdit()
                     bs.EndEdit()
-                    PostRow(bs.Position)
+                    PostRow()
                 Case NavigatorButtonType.CancelEdit
                     dgv.CancelEdit()
                     bs.CancelEdit()
