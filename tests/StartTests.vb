@@ -38,4 +38,14 @@ Public Class StartTests
         Assert.True(JALTETRA.Configuration.AuthenStatus)
         Assert.Equal("ADMIN", JALTETRA.Configuration.LoginUser)
     End Sub
+
+    <Fact>
+    Public Sub MainWindow_AfterLoginShowsWholeMenuAndStatusCaption()
+        JALTETRA.Configuration.LoginUser = "ADMIN"
+        Dim M As JALTETRA.MainMenu = OpenMainWindow()
+        Assert.True(M.Visible)
+        Assert.StartsWith("User ID : ADMIN, Database : ALVINOR_SRI, Server : 127.0.0.1", M.BarInfo.Caption)
+        Assert.True(M.Controls.OfType(Of MenuStrip)().First().Items.Count >= 5)
+        M.Close()
+    End Sub
 End Class

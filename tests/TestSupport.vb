@@ -1,5 +1,7 @@
 Imports System.Data.SqlClient
 
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Test helpers: points the program's settings at the SQL Server stand-in that scripts/test.sh
 ''' starts, and answers the message boxes a screen shows, keeping their texts.
@@ -37,9 +39,26 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' The main window as the start opens it after a login (AuthenStatus set), the server choice
+    ''' answered with Cancel so the settings stay as UseFirstServer made them.
+    ''' </summary>
+    Public Function OpenMainWindow() As JALTETRA.MainMenu
+        UseFirstServer()
+        JALTETRA.Configuration.AuthenStatus = True
+        Dim M As New JALTETRA.MainMenu()
+        AnswerMessages(Sub() M.Show(), GetType(JALTETRA.selectServerForm))
+        Return M
+    End Function
+
+    ''' <summary>
     ''' Runs Action while a timer closes every message box that opens, keeping its text in Messages.
     ''' </summary>
     Public Sub AnswerMessages(ByVal Action As Action)
+        AnswerMessages(Action, Nothing)
+    End Sub
+
+    ''' <summary>As AnswerMessages, and also cancels every dialog of type CloseType that opens.</summary>
+    Public Sub AnswerMessages(ByVal Action As Action, ByVal CloseType As Type)
         Messages.Clear()
         Dim T As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler T.Tick, Sub()
@@ -48,6 +67,8 @@ Public Module TestSupport
                                        Messages.Add(String.Join(" ", F.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
                                                    .Where(Function(fi) fi.FieldType Is GetType(String)).Select(Function(fi) CStr(fi.GetValue(F)))))
                                        F.Close()
+                                   ElseIf CloseType IsNot Nothing AndAlso CloseType.IsInstanceOfType(F) AndAlso F.Visible Then
+                                       F.DialogResult = DialogResult.Cancel
                                    End If
                                Next
                            End Sub
