@@ -72,5 +72,5 @@ Partial Public Class CSP42
     ''' NullReferenceException. Nothing in this declaration opens, closes or disposes the
     ''' connection.
     ''' </summary>
-    Dim sqlconn As System.Data.SqlClient.SqlConnection
+    Dim sqlconn As New System.Data.SqlClient.SqlConnection(GetAccountSqlConnString)
 End Class

@@ -166,6 +166,7 @@ Public Class RF003
                 ' "*" marks a cancelled row. The spec queries skip rows whose CANCEL_FLAG is not
                 ' NULL.
                 ChkCANCEL.Checked = IIf(Rdr("CANCEL_FLAG").ToString = "*", True, False)
+                BtnCancel.Text = IIf(ChkCANCEL.Checked, "RE-USE", "DELETE")
             Else
                 BtnSave.Text = "ADD"
 

@@ -1,4 +1,5 @@
--- Customer file (RF002): add / update, cancel, re-use. SPC_TWOLINE, SPC_TWOLINE2 and CPO_FLAG are kept as 'Y' (the screens test 'Y').
+-- Customer file (RF002): add / update, cancel, re-use. SPC_TWOLINE, SPC_TWOLINE2 and CPO_FLAG are kept as 'Y' or 'N'
+-- (the screens test 'Y'; CSP10D's form choice compares SPC_TWOLINE with 'Y' without a NULL guard).
 CREATE PROCEDURE RF002_PROC001
   @P_ACTION VARCHAR(1),
   @p_cust_code VARCHAR(20),
@@ -31,9 +32,9 @@ BEGIN
   DECLARE @SPC1 VARCHAR(1)
   DECLARE @SPC2 VARCHAR(1)
   DECLARE @CPO VARCHAR(1)
-  SET @SPC1 = NULL
-  SET @SPC2 = NULL
-  SET @CPO = NULL
+  SET @SPC1 = 'N'
+  SET @SPC2 = 'N'
+  SET @CPO = 'N'
   IF @p_spc_twoline IS NOT NULL SET @SPC1 = 'Y'
   IF @p_spc_twoline2 IS NOT NULL SET @SPC2 = 'Y'
   IF @p_cpo_flag IS NOT NULL SET @CPO = 'Y'

@@ -1,0 +1,20 @@
+-- CSP44: average raw-material price of a month, from the purchase lines received in it (CS_PURCHASE_RM_DETAIL_ITEM),
+-- one row per material group: weight, the line costs (amount, inland freight, import tax) and cost per kg.
+CREATE PROCEDURE CSP44_EXEC
+  @P_YEAR INT,
+  @P_MONTH INT,
+  @P_USER_ID VARCHAR(20) = NULL
+AS
+BEGIN
+  SET NOCOUNT ON
+  SELECT MAT_ABV, QTY, WT, AMOUNT, INLAND_AMT, TAX_AMT, TOTAL_AMT,
+    CASE WHEN WT = 0 THEN 0 ELSE ROUND(TOTAL_AMT / WT, 4) END AVG_PRICE
+  FROM (SELECT ISNULL(MAT_ABV, '') MAT_ABV, SUM(ISNULL(QTY, 0)) QTY, SUM(ISNULL(WT, 0)) WT, SUM(ISNULL(AMOUNT, 0)) AMOUNT,
+          SUM(ISNULL(INLAND_AMT, 0)) INLAND_AMT, SUM(ISNULL(TAX_AMT, 0)) TAX_AMT,
+          SUM(ISNULL(AMOUNT, 0) + ISNULL(INLAND_AMT, 0) + ISNULL(TAX_AMT, 0)) TOTAL_AMT
+        FROM CS_PURCHASE_RM_DETAIL_ITEM
+        WHERE YEAR(RCV_DATE) = @P_YEAR AND MONTH(RCV_DATE) = @P_MONTH
+        GROUP BY ISNULL(MAT_ABV, '')) A
+  ORDER BY MAT_ABV
+END
+GO
