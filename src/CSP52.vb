@@ -428,7 +428,7 @@ Public Class CSP52
                 ' Unlike the two price steps, this procedure gets no @USER_ID.
                 cmd.ExecuteNonQuery()
                 MsgBox("ประมวลผลเรียบร้อยแล้ว")
-                BtnProcessPrice.Enabled = False
+                BtnCuttingCost.Enabled = False
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally

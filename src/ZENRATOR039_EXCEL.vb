@@ -134,8 +134,8 @@ Public Class ZENRATOR039_EXCEL
             SELECTCMD.CommandType = CommandType.StoredProcedure
             SELECTCMD.CommandText = "[CS_FG_BALANCE_SELECT]"
             SELECTCMD.CommandTimeout = 3600
-            SELECTCMD.Parameters.AddWithValue("@BDATE", ThDate2DBDate(TbxBDATEMC.Text.Trim))
-            SELECTCMD.Parameters.AddWithValue("@EDATE", ThDate2DBDate(TbxEDATEMC.Text.Trim))
+            SELECTCMD.Parameters.AddWithValue("@BDATE", ThDate2DBDate(TbxBDATEFG.Text.Trim))
+            SELECTCMD.Parameters.AddWithValue("@EDATE", ThDate2DBDate(TbxEDATEFG.Text.Trim))
             SELECTCMD.Parameters.AddWithValue("@USER_ID", Configuration.LoginUser)
             SELECTCMD.ExecuteNonQuery()
         Catch ex As Exception
@@ -153,8 +153,8 @@ Public Class ZENRATOR039_EXCEL
                                                 " FROM [CS_FG_BALANCE] " & vbNewLine & _
                                                 " WHERE [MONTH] = @P_MONTH " & vbNewLine & _
                                                 " AND [YEAR] = @P_YEAR "
-                SDA.SelectCommand.Parameters.AddWithValue("@P_YEAR", TbxYEARMC.Text.Trim)
-                SDA.SelectCommand.Parameters.AddWithValue("@P_MONTH", TbxMONTHMC.Text.Trim)
+                SDA.SelectCommand.Parameters.AddWithValue("@P_YEAR", TbxYEARFG.Text.Trim)
+                SDA.SelectCommand.Parameters.AddWithValue("@P_MONTH", TbxMONTHFG.Text.Trim)
 
                 DataTable2.Clear()
                 SDA.Fill(DataTable2)

@@ -35,6 +35,23 @@ Public Class DocumentTests
         End Try
     End Sub
 
+    ''' <summary>Types Text into a grid cell as a user does (the editor opened, changed and closed).</summary>
+    Friend Shared Sub TypeCell(ByVal G As Control, ByVal Row As Integer, ByVal Field As String, ByVal Text As String)
+        Dim D As DataGridView = Nothing
+        Dim Look As Action(Of Control) = Nothing
+        Look = Sub(P)
+                   For Each x As Control In P.Controls
+                       If TypeOf x Is DataGridView Then D = CType(x, DataGridView) Else Look(x)
+                   Next
+               End Sub
+        Look(G)
+        Dim Col = D.Columns.Cast(Of DataGridViewColumn)().First(Function(x) x.DataPropertyName = Field)
+        D.CurrentCell = D(Col.Index, Row)
+        D.BeginEdit(False)
+        D.EditingControl.Text = Text
+        D.EndEdit()
+    End Sub
+
     Friend Shared Function ViewerPage(ByVal V As JALTETRA.ReportViewerMini) As String
         Dim R As ReportDocument = CType(V.CrystalReportViewer1.ReportSource, ReportDocument)
         Return String.Join(vbLf, R.PageLines(V.CrystalReportViewer1.ParameterFieldInfo))
@@ -89,7 +106,9 @@ Public Class DocumentTests
         Assert.Equal(750D, CDec(N("TRANS_AMT")))
         Assert.Equal(52.5D, CDec(N("VAT_AMT")))
         Assert.Equal(2, Query("SELECT ITEM FROM CS_INVOICE_ITEM WHERE INV_NO = @p0", InvNo).Rows.Count)
+        F.XtraTabControl1.SelectedTabPage = F.XtraTabPage2
         AnswerAll(Sub() F.BtnViewReport.PerformClick())
+        Console.WriteLine("DBG1 " & String.Join("|", Messages) & " " & (F.ReportViewerMini1.CrystalReportViewer1.ReportSource Is Nothing))
         Assert.Contains("CSP10G_FORM", ViewerPage(F.ReportViewerMini1))
         Assert.Contains(InvNo, ViewerPage(F.ReportViewerMini1))
         AnswerAll(Sub() F.BtnViewReport2.PerformClick())
@@ -154,6 +173,9 @@ Public Class DocumentTests
         F.LueCUST_CODE.EditValue = "T8S"
         F.RdoPRC_TYPE.EditValue = "2"
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.LueCUST_CODE))
+        Console.WriteLine("DBG2 [" & F.LueCUST_CODE.Text & "][" & F.TbxCreditLine.Text & "][" & F.TbxValidityDate.Text & "][" & F.TbxDUE_DATE.Text & "]" & String.Join("|", Messages))
+        Dim Q = Query("select CUST_CODE, MAX(CREDIT_LINE) CREDIT_LINE, SUM(TOTAL_AMT) TOTAL_AMT, CONVERT(VARCHAR(10),MIN(VALIDITY_DATE), 103) VALIDITY_DATE, MIN(VALIDITY_DATE) V2, CONVERT(VARCHAR(10),VALIDITY_DATE, 103) V3 from CS_CREDIT_BALANCE where CUST_CODE = 'T8S' group by CUST_CODE, VALIDITY_DATE").Rows(0)
+        Console.WriteLine("DBG3 " & String.Join("|", Q.ItemArray.Select(Function(o) o.ToString())))
         For Each D In {"T8S1", "T8S2", "T8S3"}
             AddDOToCSP10S(F, D)
         Next
@@ -242,10 +264,11 @@ Public Class DocumentTests
         F.TbxREM1.Text = "NEW PRICE"
         For i As Integer = 0 To 1
             F.GridView1.AddNewRow()
-            F.GridView1.FocusedRowHandle = i
-            F.GridView1.FocusedColumn = F.GridView1.Columns("INV_NO")
-            F.GridView1.SetRowCellValue(i, F.GridView1.Columns("INV_NO"), "T8DB" & (i + 1))
-            F.GridView1.SetRowCellValue(i, F.GridView1.Columns("NAMT"), (i + 1) * 1100D)
+            TypeCell(F.GridControl1, i, "INV_NO", "T8DB" & (i + 1))
+            TypeCell(F.GridControl1, i, "NAMT", ((i + 1) * 1100).ToString())
+        Next
+        For Each r As DataRow In F.DataTable1.Rows
+            Console.WriteLine("DBG4 " & String.Join("|", r.ItemArray.Select(Function(o) o.ToString())))
         Next
         Assert.Equal(2, F.DataTable1.Rows.Count)
         Assert.Equal("T8DI2", F.DataTable1.Rows(1)("DO_NO"))

@@ -9,20 +9,19 @@ Imports Xunit
 Public Class TransferTests
 
     ''' <summary>A month of one invoice (2 lines), one general invoice and one credit note of Branch in catalog Cat.</summary>
-    Private Shared Sub AddMonth(ByVal Cat As String, ByVal Branch As String, ByVal Y As Integer, ByVal M As Integer, ByVal Key As String, Optional ByVal NoteLine As Decimal = 300D)
+    Private Shared Sub AddMonth(ByVal Cat As String, ByVal Branch As String, ByVal Y As Integer, ByVal M As Integer, ByVal Key As String, Optional ByVal NoteLine As Decimal = 300.03D)
         ' rows go in on a connection to Cat itself (the stand-in drops a catalog prefix on INSERT INTO with a column list)
         JALTETRA.Configuration.CFAccountDatabase = Cat
-        Dim T As String = ""
         Dim D As New Date(Y, M, 5)
-        Query("INSERT INTO " & T & "CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, TRANS_DATE, BRANCH_CODE, CUST_CODE, TRANS_AMT, VAT_AMT, [YEAR], [MONTH]) " &
-              "VALUES ('1', @p0, @p3, @p4, 'C001', 1000.50, 70.04, @p5, @p6), ('2', @p1, @p3, @p4, 'C001', 200.00, 14.00, @p5, @p6), " &
-              "('3', @p2, @p3, @p4, 'C001', 300.00, 21.00, @p5, @p6)", Key & "I", Key & "G", Key & "N", D, Branch, Y, M)
-        Query("INSERT INTO " & T & "CS_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT, INV_YEAR, INV_MONTH) VALUES (@p0, @p1, 'C001', 1000.50, 70.04, @p2, @p3)", Key & "I", D, Y, M)
-        Query("INSERT INTO " & T & "CS_INVOICE_ITEM (INV_NO, ITEM, INV_DATE, INV_QTY, INV_AMT) VALUES (@p0, 1, @p1, 2, 600.25), (@p0, 2, @p1, 1, 400.25)", Key & "I", D)
-        Query("INSERT INTO " & T & "CS_GEN_INVOICE (INV_NO, INV_DATE, INV_AMT, VAT_AMT, [YEAR], [MONTH], CUST_CODE) VALUES (@p0, @p1, 200.00, 14.00, @p2, @p3, 'C001')", Key & "G", D, Y, M)
-        Query("INSERT INTO " & T & "CS_GEN_INVOICE_ITEM (INV_NO, ITEM, INV_DATE, DESCRPT, INV_AMT) VALUES (@p0, 1, @p1, 'SERVICE', 200.00)", Key & "G", D)
-        Query("INSERT INTO " & T & "CS_DN_CN (DC_NO, FLAG, DC_DATE, TOTAL_AMT, VAT, DC_AMT, CUST_CODE) VALUES (@p0, 'C', @p1, 300.00, 21.00, 321.00, 'C001')", Key & "N", D)
-        Query("INSERT INTO " & T & "CS_DN_CN_ITEM (DC_NO, ITEM, DC_DATE, QTY, CAMT) VALUES (@p0, 1, @p1, 1, @p2)", Key & "N", D, NoteLine)
+        Query("INSERT INTO CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, TRANS_DATE, BRANCH_CODE, CUST_CODE, TRANS_AMT, VAT_AMT, [YEAR], [MONTH]) " &
+              "VALUES ('1', @p0, @p3, @p4, 'C001', 1000.53, 70.04, @p5, @p6), ('2', @p1, @p3, @p4, 'C001', 200.01, 14.01, @p5, @p6), " &
+              "('3', @p2, @p3, @p4, 'C001', 300.03, 21.01, @p5, @p6)", Key & "I", Key & "G", Key & "N", D, Branch, Y, M)
+        Query("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, CUST_CODE, INV_AMT, VAT, INV_YEAR, INV_MONTH) VALUES (@p0, @p1, 'C001', 1000.53, 70.04, @p2, @p3)", Key & "I", D, Y, M)
+        Query("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, INV_DATE, INV_QTY, INV_AMT) VALUES (@p0, 1, @p1, 2, 600.26), (@p0, 2, @p1, 1, 400.27)", Key & "I", D)
+        Query("INSERT INTO CS_GEN_INVOICE (INV_NO, INV_DATE, INV_AMT, VAT_AMT, [YEAR], [MONTH], CUST_CODE) VALUES (@p0, @p1, 200.01, 14.01, @p2, @p3, 'C001')", Key & "G", D, Y, M)
+        Query("INSERT INTO CS_GEN_INVOICE_ITEM (INV_NO, ITEM, INV_DATE, DESCRPT, INV_AMT) VALUES (@p0, 1, @p1, 'SERVICE', 200.01)", Key & "G", D)
+        Query("INSERT INTO CS_DN_CN (DC_NO, FLAG, DC_DATE, TOTAL_AMT, VAT, DC_AMT, CUST_CODE) VALUES (@p0, 'C', @p1, 300.03, 21.01, 321.04, 'C001')", Key & "N", D)
+        Query("INSERT INTO CS_DN_CN_ITEM (DC_NO, ITEM, DC_DATE, QTY, CAMT) VALUES (@p0, 1, @p1, 1, @p2)", Key & "N", D, NoteLine)
         UseFirstServer()
     End Sub
 
@@ -60,10 +59,6 @@ Public Class TransferTests
         If Cached IsNot Nothing Then Cached.SetValue(Nothing, Nothing)
     End Sub
 
-    Shared Sub Dbg(L As String)
-        IO.File.AppendAllText("/tmp/t14/dbg.txt", "---" & vbLf & String.Join(vbLf, Messages) & vbLf & "LOG:" & L & vbLf)
-    End Sub
-
     <Fact>
     Public Sub Online_CheckMatchesBranchMonth_ImportBringsItIn()
         UseFirstServer()
@@ -72,10 +67,12 @@ Public Class TransferTests
         AddMonth("ALVINOR_AME", "8", 2031, 3, "T14A3")
         ' an unbilled head-office document the branch no longer has: shown, then removed by IMPORT
         Query("INSERT INTO CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, BRANCH_CODE, TRANS_AMT, [YEAR], [MONTH]) VALUES ('1', 'T14A3X', '8', 5, 2031, 3)")
+        ' a document already billed at head office keeps its bill when the branch sends it again
+        Query("INSERT INTO CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, BRANCH_CODE, TRANS_AMT, [YEAR], [MONTH], BILL_NO) VALUES ('2', 'T14A3G', '8', 200.01, 2031, 3, 'T14BILL')")
         Dim F As New JALTETRA.CSP32()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "3" : F.LueBRANCH_CODE.EditValue = "8"
-        AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
         Assert.Contains("กรุณาตรวจสอบให้แน่ใจก่อน", Messages(1))
         Assert.Contains("ทำการตรวจสอบเรียบร้อยแล้ว", Messages.Last())
         Assert.True(F.BtnImport.Enabled)
@@ -84,24 +81,25 @@ Public Class TransferTests
         Assert.Equal(6, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_NEW WHERE BRANCH_CODE = '8'").Rows(0)(0))
         Assert.Equal(4, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_ITEM").Rows(0)(0))
 
-        AnswerMessages(Sub() F.BtnImport.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnImport.PerformClick())
         Assert.Equal("โอนข้อมูลเรียบร้อยแล้ว", Messages.Single().Trim())
         Assert.Contains("Import Data ...Completed.", F.TbxLog.Text)
-        Assert.Equal("3.00|1500.50|2.00|1000.50|1.00|300.00", HeadOffice("8", 2031, 3))
+        Assert.Equal("3.00|1500.57|2.00|1000.53|1.00|300.03", HeadOffice("8", 2031, 3))
         Assert.Equal(0, Query("SELECT COUNT(*) FROM CS_INVOICE_NEW WHERE TRANS_NO = 'T14A3X'").Rows(0)(0))
-        Assert.Equal(HeadOffice("8", 2031, 2), "3.00|1500.50|2.00|1000.50|1.00|300.00")
+        Assert.Equal("T14BILL", Query("SELECT BILL_NO FROM CS_INVOICE_NEW WHERE TRANS_NO = 'T14A3G'").Rows(0)(0))
+        Assert.Equal(HeadOffice("8", 2031, 2), "3.00|1500.57|2.00|1000.53|1.00|300.03")
     End Sub
 
     <Fact>
     Public Sub Online_Branch4_StagedByProcedure_OldMonthMismatchKeepsImportOff()
         UseFirstServer()
-        AddMonth("ALVINOR_BRIVAVIO", "4", 2032, 4, "T14B4", 310D)
+        AddMonth("ALVINOR_BRIVAVIO", "4", 2032, 4, "T14B4", 310.07D)
         AddMonth("ALVINOR_SRI", "4", 2032, 4, "T14B4")
         AddMonth("ALVINOR_BRIVAVIO", "4", 2032, 5, "T14B5")
         Dim F As New JALTETRA.CSP32()
         F.Show()
         F.TbxYEAR.Text = "2032" : F.TbxMONTH.Text = "5" : F.LueBRANCH_CODE.EditValue = "4"
-        AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
         Assert.Contains("Import Data to Temp-Table Completed.", F.TbxLog.Text)
         Assert.Equal(6, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_NEW WHERE BRANCH_CODE = '4'").Rows(0)(0))
         Assert.Equal(2, Query("SELECT COUNT(*) FROM TEMP_CS_DN_CN_ITEM").Rows(0)(0))
@@ -120,7 +118,7 @@ Public Class TransferTests
         Dim F As New JALTETRA.CSP32()
         F.Show()
         F.TbxYEAR.Text = "2033" : F.TbxMONTH.Text = "7" : F.LueBRANCH_CODE.EditValue = "8"
-        AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
         Assert.Contains("แต่ลบไม่ได้", Messages.Last())
         Assert.Contains("Check New Month ...Fail", F.TbxLog.Text)
         Assert.False(F.BtnImport.Enabled)
@@ -142,9 +140,10 @@ Public Class TransferTests
             Dim B As New JALTETRA.CSP32_OFFLINE()
             UseFirstServer()
             B.Show()
+            B.XtraTabControl1.SelectedTabPage = B.XtraTabPage2
             B.LueBRANCH_CODE_EXPORT.EditValue = "8" : B.TbxYEAR_EXPORT.Text = "2034" : B.TbxMONTH_EXPORT.Text = "6"
             B.BTbxTargetDIR.Text = Dir
-            AnswerMessages(Sub() B.BtnExport.PerformClick()) : Dbg(B.TbxLog.Text)
+            AnswerMessages(Sub() B.BtnExport.PerformClick())
             Assert.Equal("Export Completed", Messages.Single().Trim())
             Assert.Equal(7, IO.Directory.GetFiles(Dir, "[8]_203406-CS_*.xml").Length)
 
@@ -152,13 +151,13 @@ Public Class TransferTests
             F.Show()
             F.LueBRANCH_CODE.EditValue = "8" : F.TbxYEAR.Text = "2034" : F.TbxMONTH.Text = "6"
             F.BTbxBrowseDIR.Text = Dir
-            AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+            AnswerMessages(Sub() F.BtnCheck.PerformClick())
             Assert.Contains("ทำการตรวจสอบเรียบร้อยแล้ว", Messages.Last())
             Assert.Contains("Check Old Month ...OK", F.TbxLog.Text)
             Assert.Equal(New Date(2034, 6, 5), Query("SELECT TRANS_DATE FROM TEMP_CS_INVOICE_NEW WHERE TRANS_NO = 'T14D6I'").Rows(0)(0))
-            AnswerMessages(Sub() F.BtnImport.PerformClick()) : Dbg(F.TbxLog.Text)
+            AnswerMessages(Sub() F.BtnImport.PerformClick())
             Assert.Equal("โอนข้อมูลเรียบร้อยแล้ว", Messages.Single().Trim())
-            Assert.Equal("3.00|1500.50|2.00|1000.50|1.00|300.00", HeadOffice("8", 2034, 6))
+            Assert.Equal("3.00|1500.57|2.00|1000.53|1.00|300.03", HeadOffice("8", 2034, 6))
         Finally
             UseZone(False)
             UseFirstServer()
@@ -171,26 +170,27 @@ Public Class TransferTests
         Dim F As New JALTETRA.CSP32_OFFLINE()
         F.Show()
         F.LueBRANCH_CODE.EditValue = "8" : F.TbxYEAR.Text = "2035" : F.TbxMONTH.Text = "1"
-        AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
         Assert.Contains("Target Folder", Messages.Single())
         F.BTbxBrowseDIR.Text = IO.Path.Combine(IO.Path.GetTempPath(), "t14-" & Guid.NewGuid().ToString("N"))
-        AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
         Assert.Contains("Timezone", Messages.Single())
         UseZone(True)
         Try
-            AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+            AnswerMessages(Sub() F.BtnCheck.PerformClick())
             Assert.Contains("ไม่พบไฟล์ " & F.BTbxBrowseDIR.Text & "\[8]_203501-CS_INVOICE_NEW.xml", Messages.Last())
             Assert.False(F.BtnImport.Enabled)
+            F.XtraTabControl1.SelectedTabPage = F.XtraTabPage2
             F.LueBRANCH_CODE_EXPORT.EditValue = "8" : F.TbxYEAR_EXPORT.Text = "2035" : F.TbxMONTH_EXPORT.Text = "1"
             F.BTbxTargetDIR.Text = F.BTbxBrowseDIR.Text
-            AnswerMessages(Sub() F.BtnExport.PerformClick()) : Dbg(F.TbxLog.Text)
-            Assert.True(Messages.Count = 1, String.Join("/", Messages))
-            Assert.DoesNotContain("Export Completed", Messages(0))
+            AnswerMessages(Sub() F.BtnExport.PerformClick())
+            Assert.Contains("Could not find a part of the path", Messages.Single())
             ' a month with no data: seven files of empty tables, and CHECK finds nothing to differ
             IO.Directory.CreateDirectory(F.BTbxTargetDIR.Text)
-            AnswerMessages(Sub() F.BtnExport.PerformClick()) : Dbg(F.TbxLog.Text)
+            AnswerMessages(Sub() F.BtnExport.PerformClick())
             Assert.Equal("Export Completed", Messages.Single().Trim())
-            AnswerMessages(Sub() F.BtnCheck.PerformClick()) : Dbg(F.TbxLog.Text)
+            F.XtraTabControl1.SelectedTabPage = F.XtraTabPage1
+            AnswerMessages(Sub() F.BtnCheck.PerformClick())
             Assert.Contains("ทำการตรวจสอบเรียบร้อยแล้ว", Messages.Last())
             Assert.Equal(0, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_NEW").Rows(0)(0))
         Finally

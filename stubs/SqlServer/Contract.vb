@@ -46,6 +46,8 @@ End Class
 Public Interface ISqlSession
     Property Catalog As String
     ReadOnly Property InTransaction As Boolean
+    ''' <summary>True when the last transaction ended by a rollback (also one inside a procedure).</summary>
+    ReadOnly Property RolledBack As Boolean
     Sub BeginTransaction()
     Sub CommitTransaction()
     Sub RollbackTransaction()

@@ -21,7 +21,7 @@ Public Class SqliteEngine
         SyncLock GetType(SqliteEngine)
             If Not registered Then
                 For Each t In {GetType(TsqlCollation), GetType(TsDateCollation), GetType(FnAdd), GetType(FnConv), GetType(FnNow), GetType(FnPart), GetType(FnDateAdd),
-                               GetType(FnDateDiff), GetType(FnRight), GetType(FnRound), GetType(FnFloor), GetType(FnCeil), GetType(FnIsNum)}
+                               GetType(FnDateDiff), GetType(FnRight), GetType(FnRound), GetType(FnFloor), GetType(FnCeil), GetType(FnIsNum), GetType(FnUdf)}
                     SqliteFunction.RegisterFunction(t)
                 Next
                 registered = True
@@ -173,6 +173,7 @@ Friend Class ProcDef
     Public Text As String
     Public Params As New List(Of Object())   ' {name, TsType, default toks or Nothing, isOutput}
     Public Body As List(Of St)
+    Public RetType As TsType
 
     Shared Function Parse(text As String) As ProcDef
         Dim t = Lex(text), p = 0
@@ -216,11 +217,15 @@ Friend Class ProcDef
         If paren AndAlso t(p).K = TK.RP Then p += 1
         If d.IsFunc Then
             p += 1 ' RETURNS
-            p += 1
+            Dim rn = t(p).T, ra As New List(Of String) : p += 1
             If t(p).K = TK.LP Then
-                Do While t(p).K <> TK.RP : p += 1 : Loop
+                Do While t(p).K <> TK.RP
+                    If t(p).K <> TK.LP AndAlso t(p).K <> TK.Comma Then ra.Add(t(p).T)
+                    p += 1
+                Loop
                 p += 1
             End If
+            d.RetType = TsType.Make(rn, ra)
         End If
         Do While Not t(p).IsW("AS") : p += 1 : Loop
         p += 1
@@ -263,6 +268,12 @@ Friend Class SqlSession
     Private lastRows As Long
     Private ReadOnly tempCols As New Dictionary(Of String, TsType)(StringComparer.OrdinalIgnoreCase)
     Private depth As Integer
+    ''' <summary>#temp tables made inside procedures, with the nesting level that made them (dropped when it ends).</summary>
+    Private ReadOnly procTemps As New List(Of KeyValuePair(Of String, Integer))
+    ''' <summary>True when the last transaction ended by a rollback (the front end tells the client so).</summary>
+    Public Property RolledBack As Boolean Implements ISqlSession.RolledBack
+    ''' <summary>The session whose statement runs on this thread (for stored functions called from SQLite).</summary>
+    <ThreadStatic> Friend Shared Current As SqlSession
 
     Sub New(e As SqliteEngine, catalog As String, attachAccounts As Boolean)
         Eng = e : preAttach = attachAccounts
@@ -272,7 +283,7 @@ Friend Class SqlSession
     Private Sub Open(catalog As String)
         cat = catalog
         conn = SqliteEngine.Connect(Eng.PathOf(cat))
-        attached.Clear() : tempCols.Clear()
+        attached.Clear() : tempCols.Clear() : procTemps.Clear()
         If preAttach Then
             For Each c In SqliteEngine.Catalogs.Where(Function(x) x.StartsWith("ALVINOR_") AndAlso x <> cat)
                 Attach(c)
@@ -323,15 +334,15 @@ Friend Class SqlSession
     End Property
 
     Public Sub BeginTransaction() Implements ISqlSession.BeginTransaction
-        If tranCount = 0 Then Run("BEGIN")
+        If tranCount = 0 Then Run("BEGIN") : RolledBack = False
         tranCount += 1
     End Sub
     Public Sub CommitTransaction() Implements ISqlSession.CommitTransaction
-        If tranCount > 0 Then Run("COMMIT")
+        If tranCount > 0 Then Run("COMMIT") : RolledBack = False
         tranCount = 0
     End Sub
     Public Sub RollbackTransaction() Implements ISqlSession.RollbackTransaction
-        If tranCount > 0 Then Run("ROLLBACK")
+        If tranCount > 0 Then Run("ROLLBACK") : RolledBack = True
         tranCount = 0
     End Sub
     Public Sub Close() Implements ISqlSession.Close
@@ -350,11 +361,30 @@ Friend Class SqlSession
     End Function
     Friend Sub TableCreated(name As String, types As Dictionary(Of String, TsType), temp As Boolean)
         If temp Then
+            If depth > 0 Then procTemps.Add(New KeyValuePair(Of String, Integer)(name, depth))
             For Each kv In types : tempCols(kv.Key) = kv.Value : Next
         Else
             Eng.DropColMap(cat)
         End If
     End Sub
+
+    ''' <summary>Drops the #temp tables made at nesting level minDepth or deeper (their procedure has ended).</summary>
+    Private Sub DropTemps(minDepth As Integer)
+        For Each kv In procTemps.Where(Function(x) x.Value >= minDepth).ToList()
+            procTemps.Remove(kv)
+            Try
+                Run("DROP TABLE IF EXISTS temp." & QI(kv.Key))
+            Catch
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>A stored scalar function called from SQLite (tsudf) with row values.</summary>
+    Friend Function CallUdf(name As String, args As Object()) As Object
+        Dim d = Eng.FindProc(cat, name)
+        If d Is Nothing OrElse Not d.IsFunc Then Throw New TsError("Cannot find the user-defined function dbo." & name & ".", 4121)
+        Return Coerce(CallFunc(d, args.ToList()), d.RetType)
+    End Function
 
     ' ---- entry points ----
     Public Function ExecuteBatch(sql As String) As BatchResult Implements ISqlSession.ExecuteBatch
@@ -443,7 +473,8 @@ Friend Class SqlSession
 
     ''' <summary>Runs the work; an error ends it (SQL Server stops the batch) and undoes a transaction begun in it.</summary>
     Private Function Guard(res As BatchResult, work As Action) As BatchResult
-        Dim tc = tranCount
+        Dim tc = tranCount, prev = Current
+        Current = Me
         Try
             work()
         Catch ex As Exception
@@ -456,10 +487,12 @@ Friend Class SqlSession
                     Run("ROLLBACK")
                 Catch
                 End Try
-                tranCount = 0
+                tranCount = 0 : RolledBack = True
             End If
+            DropTemps(1)
         Finally
             PendingError = Nothing
+            Current = prev
         End Try
         Return res
     End Function
@@ -566,6 +599,7 @@ Friend Class SqlSession
     Private Function CallProc(d As ProcDef, args As List(Of Object()), sink As BatchResult, ByRef outs As Dictionary(Of String, Object)) As Integer
         depth += 1
         If depth > 32 Then depth = 0 : Throw New TsError("Maximum stored procedure nesting level exceeded (limit 32).", 217)
+        Dim myDepth = depth, tc0 = tranCount
         Try
             Dim sc As New Scope With {.Sink = sink}
             Dim given As New Dictionary(Of String, Object)
@@ -594,8 +628,10 @@ Friend Class SqlSession
             RunList(d.Body, sc)
             outs = sc.Vals
             If d.IsFunc Then Return 0
+            If tranCount <> tc0 Then Throw New TsError("Transaction count after EXECUTE indicates a mismatching number of BEGIN and COMMIT statements. Previous count = " & tc0 & ", current count = " & tranCount & ".", 266)
             Return If(sc.RetVal Is Nothing, 0, CInt(Coerce(sc.RetVal, TsType.Make("INT"))))
         Finally
+            DropTemps(myDepth)
             depth = Math.Max(0, depth - 1)
         End Try
     End Function
@@ -622,6 +658,8 @@ Friend Class SqlSession
                     j += 1
                 Loop
                 Dim argToks = toks.GetRange(i + 3, j - i - 4)
+                ' a name in the arguments may be a row column: then tsudf calls the function per row
+                If Enumerable.Range(0, argToks.Count).Any(Function(k) (argToks(k).K = TK.Word OrElse argToks(k).K = TK.QId) AndAlso Not argToks(k).IsW("NULL") AndAlso Not (k + 1 < argToks.Count AndAlso argToks(k + 1).K = TK.LP)) Then Continue For
                 Dim vals = If(argToks.Count = 0, New List(Of Object), SplitComma(Tree(argToks)).Select(Function(a) Eval(Flat(a), sc)).ToList())
                 Dim v = CallFunc(d, vals)
                 Dim lit = If(v Is Nothing, New Tok(TK.Word, "NULL"), If(TypeOf v Is String, New Tok(TK.Str, CStr(v)), New Tok(TK.Num, NumText(v))))

@@ -342,3 +342,11 @@ Friend Class FnIsNum
         Return If(Double.TryParse(CStr(a(0)).Trim(), NumberStyles.Float, CultureInfo.InvariantCulture, d), 1L, 0L)
     End Function
 End Class
+
+<SqliteFunction(Name:="tsudf", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+Friend Class FnUdf
+    Inherits TsFunc
+    Protected Overrides Function Run(a() As Object) As Object
+        Return SqlSession.Current.CallUdf(CStr(a(0)), a.Skip(1).ToArray())
+    End Function
+End Class

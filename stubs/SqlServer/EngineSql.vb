@@ -483,7 +483,7 @@ Friend Class Parser
                         Case "SET"
                             If first = "UPDATE" AndAlso Not sawSet Then sawSet = True Else Return j
                         Case Else
-                            If StmtKw.Contains(k.U) AndAlso Not (first = "DROP" AndAlso k.U = "IF") Then Return j
+                            If StmtKw.Contains(k.U) AndAlso Not (first = "DROP" AndAlso k.U = "IF" AndAlso prev.IsW("TABLE", "PROCEDURE", "PROC", "FUNCTION", "VIEW", "INDEX") AndAlso j + 1 < t.Count AndAlso t(j + 1).IsW("EXISTS")) Then Return j
                     End Select
                 End If
                 prev = k
@@ -523,7 +523,66 @@ Friend Class Tr
         If L.Count > 2 AndAlso L(0).IsW("CREATE") AndAlso L(1).IsW("TABLE") Then Return CreateTable(L)
         If L.Count > 2 AndAlso L(0).IsW("DROP") AndAlso L(1).IsW("TABLE") AndAlso Not L(2).IsW("IF") Then L.InsertRange(2, {W("IF"), W("EXISTS")})
         If L.Count > 2 AndAlso L(0).IsW("CREATE") Then L.RemoveAll(Function(n) n.IsW("CLUSTERED", "NONCLUSTERED"))
+        If L.Count > 3 AndAlso L(0).IsW("UPDATE", "DELETE") Then L = JoinDml(L)
         Return Level(L, True)
+    End Function
+
+    ''' <summary>
+    ''' SQL Server's UPDATE X SET ... FROM T X JOIN ... / DELETE X FROM T X JOIN ...: the target row is found
+    ''' through its rowid, values come from a correlated subquery over the same FROM and WHERE
+    ''' (UPDATE T AS __u SET (c, ..) = (SELECT e, .. FROM .. WHERE .. AND X.rowid = __u.rowid) WHERE __u.rowid IN (SELECT X.rowid ...)).
+    ''' </summary>
+    Private Function JoinDml(L As List(Of Nd)) As List(Of Nd)
+        Dim upd = L(0).IsW("UPDATE")
+        Dim a = If(Not upd AndAlso L(1).IsW("FROM"), 2, 1)
+        Dim setI = If(upd, L.FindIndex(Function(n) n.IsW("SET")), a)
+        If setI < 0 Then Return L
+        Dim fromI = L.FindIndex(setI + If(upd, 1, 0), Function(n) n.IsW("FROM"))
+        If fromI < 0 Then Return L
+        Dim whereI = L.FindIndex(fromI, Function(n) n.IsW("WHERE"))
+        If whereI < 0 Then whereI = L.Count
+        Dim tgt = L.GetRange(a, If(upd, setI, fromI) - a).TakeWhile(Function(n) n.Kids Is Nothing AndAlso Not n.IsW("WITH")).ToList()
+        Dim tname = tgt.Last().T.T
+        Dim F = L.GetRange(fromI + 1, whereI - fromI - 1), Wh = L.Skip(whereI + 1).ToList()
+        Dim real As List(Of Nd) = Nothing, corr = tname
+        For k = 0 To F.Count - 1
+            If Not (k = 0 OrElse F(k - 1).IsK(TK.Comma) OrElse F(k - 1).IsW("JOIN")) OrElse F(k).Kids IsNot Nothing Then Continue For
+            Dim e = k + 1
+            Do While e + 1 < F.Count AndAlso F(e).IsK(TK.Dot) : e += 2 : Loop
+            Dim nm = F.GetRange(k, e - k), al = If(e < F.Count AndAlso F(e).IsW("AS"), e + 1, e)
+            Dim alias1 = If(al < F.Count AndAlso (F(al).IsK(TK.QId) OrElse (F(al).IsK(TK.Word) AndAlso Not Kw.Contains(F(al).T.U) AndAlso Not F(al).IsW("WITH"))), F(al).T.T, Nothing)
+            If String.Equals(If(alias1, nm.Last().T.T), tname, StringComparison.OrdinalIgnoreCase) Then real = nm : Exit For
+        Next
+        If real Is Nothing Then
+            real = tgt
+            F.Add(New Nd With {.T = New Tok(TK.Comma, ",")}) : F.AddRange(tgt)
+        End If
+        Dim G = Function(kids As List(Of Nd)) New Nd With {.T = New Tok(TK.LP, "("), .Kids = kids}
+        Dim rid = RawNd(QI(corr) & ".rowid")
+        Dim inner As New List(Of Nd) From {W("SELECT"), rid, W("FROM")}
+        inner.AddRange(F)
+        If Wh.Count > 0 Then inner.Add(W("WHERE")) : inner.AddRange(Wh)
+        Dim r As New List(Of Nd)
+        If Not upd Then
+            r.Add(W("DELETE")) : r.Add(W("FROM")) : r.AddRange(real)
+            r.AddRange({W("WHERE"), RawNd("rowid"), W("IN"), G(inner)})
+            Return r
+        End If
+        Dim cols As New List(Of Nd), vals As New List(Of Nd) From {W("SELECT")}
+        For Each it In SplitComma(L.GetRange(setI + 1, fromI - setI - 1))
+            Dim o = it.FindIndex(Function(n) n.Kids Is Nothing AndAlso (n.T.IsOp("=") OrElse n.T.IsOp("+=") OrElse n.T.IsOp("-=")))
+            If o < 1 OrElse it(0).IsK(TK.Var) Then Throw New TsError("UPDATE ... FROM: only SET column = expression is supported by the stand-in.")
+            If cols.Count > 0 Then cols.Add(New Nd With {.T = New Tok(TK.Comma, ",")}) : vals.Add(New Nd With {.T = New Tok(TK.Comma, ",")})
+            cols.Add(it(o - 1))
+            If it(o).T.T <> "=" Then vals.AddRange({New Nd With {.T = New Tok(TK.QId, corr)}, New Nd With {.T = New Tok(TK.Dot, ".")}, it(o - 1), New Nd With {.T = New Tok(TK.Op, it(o).T.T.Substring(0, 1))}})
+            vals.Add(G(it.Skip(o + 1).ToList()))
+        Next
+        vals.Add(W("FROM")) : vals.AddRange(F) : vals.Add(W("WHERE"))
+        If Wh.Count > 0 Then vals.Add(G(Wh)) : vals.Add(W("AND"))
+        vals.AddRange({rid, RawNd("= __u.rowid")})
+        r.Add(W("UPDATE")) : r.AddRange(real)
+        r.AddRange({RawNd("AS __u"), W("SET"), G(cols), New Nd With {.T = New Tok(TK.Op, "=")}, G(vals), W("WHERE"), RawNd("__u.rowid"), W("IN"), G(inner)})
+        Return r
     End Function
 
     Private Shared Function W(s As String) As Nd
@@ -590,7 +649,8 @@ Friend Class Tr
                     If k.K = TK.Word AndAlso Kw.Contains(k.U) AndAlso Not (isFn AndAlso (k.U = "LEFT" OrElse k.U = "RIGHT")) Then
                         U.Add(New Un(k.U, k.U = "NULL")) : i += 1 : Continue Do
                     End If
-                    Dim parts As New List(Of String) From {If(k.K = TK.Word AndAlso k.T.StartsWith("#"), k.T, k.T)}
+                    Dim parts As New List(Of String) From {k.T}
+                    Dim afterInto = i > 0 AndAlso L(i - 1).IsW("INTO")
                     i += 1
                     Do While i < L.Count AndAlso L(i).IsK(TK.Dot)
                         i += 1
@@ -602,7 +662,7 @@ Friend Class Tr
                             parts.Add("")
                         End If
                     Loop
-                    If i < L.Count AndAlso L(i).Kids IsNot Nothing AndAlso k.K = TK.Word Then
+                    If i < L.Count AndAlso L(i).Kids IsNot Nothing AndAlso k.K = TK.Word AndAlso Not afterInto Then
                         U.Add(New Un(Func(parts, L(i).Kids), True)) : i += 1
                     Else
                         U.Add(New Un(NameRef(parts), True))
@@ -742,8 +802,9 @@ Friend Class Tr
         Dim args = SplitComma(argNodes)
         Dim A = Function(k As Integer) Level(args(k), False)
         Dim Part = Function(k As Integer) QS(String.Concat(args(k).Select(Function(x) x.T.T)).ToUpperInvariant())
-        If parts.Count > 1 AndAlso S.Eng.FindProc(S.Catalog, name) IsNot Nothing Then
-            Throw New TsError("dbo." & name & " can only take constants or variables in the stand-in.")
+        Dim udf = If(parts.Count > 1, S.Eng.FindProc(S.Catalog, name), Nothing)
+        If udf IsNot Nothing AndAlso udf.IsFunc Then
+            Return "tsudf('" & name & "'" & String.Concat(Enumerable.Range(0, If(args.Count = 1 AndAlso args(0).Count = 0, 0, args.Count)).Select(Function(k) ", " & A(k))) & ")"
         End If
         Select Case name
             Case "ISNULL" : Return "ifnull(" & A(0) & ", " & A(1) & ")"
@@ -903,7 +964,9 @@ Friend Class Tr
                         If t IsNot Nothing Then Return t
                     Next
                     Return Nothing
-                Case Else : Return TsType.Make("NVARCHAR")
+                Case Else
+                    Dim d = S.Eng.FindProc(S.Catalog, fn)
+                    Return If(d IsNot Nothing AndAlso d.IsFunc, d.RetType, TsType.Make("NVARCHAR"))
             End Select
         End If
         ' arithmetic: the operand of highest precedence

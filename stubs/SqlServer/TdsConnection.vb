@@ -234,7 +234,7 @@ Friend Class TdsConnection
     Private Sub Batch(m As Byte(), w As TdsWriter)
         Dim r As New TdsReader(m) : r.SkipAllHeaders()
         Dim sql = Encoding.Unicode.GetString(m, r.Pos, m.Length - r.Pos)
-        Dim res = Execute(w, Function() _session.ExecuteBatch(sql), False, "")
+        Dim res = Execute(w, Function() _session.ExecuteBatch(sql), False, "", sql)
         Done(w, &HFD, If(res.ErrorMessage Is Nothing, 0, 2), 0, 0)
     End Sub
 
@@ -262,7 +262,7 @@ Friend Class TdsConnection
             Loop
             Dim more = Not r.AtEnd
             If more Then r.U8()
-            Dim res = Execute(w, Function() _session.ExecuteRpc(name, passed), True, name)
+            Dim res = Execute(w, Function() _session.ExecuteRpc(name, passed), True, name, If(name = "sp_executesql" AndAlso passed.Count > 0, CStr(passed(0).Value), name))
             If res.ErrorMessage Is Nothing OrElse res.ReturnStatus.HasValue Then w.U8(&H79) : w.I32(If(res.ReturnStatus, 0))
             For i = 0 To sent.Count - 1
                 Dim p = sent(i), t = types(i), v = p.Value
@@ -302,7 +302,7 @@ Friend Class TdsConnection
     End Sub
 
     ''' <summary>Runs a batch or RPC and writes its result sets, counts, error and the changes of transaction or database.</summary>
-    Private Function Execute(w As TdsWriter, run As Func(Of BatchResult), inProc As Boolean, proc As String) As BatchResult
+    Private Function Execute(w As TdsWriter, run As Func(Of BatchResult), inProc As Boolean, proc As String, what As String) As BatchResult
         Dim wasTran = _session.InTransaction, wasCatalog = _session.Catalog
         Dim res As BatchResult
         Try
@@ -321,11 +321,13 @@ Friend Class TdsConnection
                 Done(w, tok, &H11, &HC5, it.RowCount)
             End If
         Next
+        ' Errors other than RAISERROR's go to the log, so the db/ writers see what the stand-in refused.
+        If res.ErrorMessage IsNot Nothing AndAlso res.ErrorNumber <> 50000 Then Console.Error.WriteLine("error " & res.ErrorNumber & ": " & res.ErrorMessage & " | " & Left(If(what, ""), 200).Replace(vbCr, " ").Replace(vbLf, " "))
         If res.ErrorMessage IsNot Nothing Then Err(w, res.ErrorNumber, 16, res.ErrorMessage, If(inProc AndAlso proc <> "sp_executesql", proc, ""))
         Try
             Dim nowTran = _session.InTransaction
             If nowTran AndAlso Not wasTran Then BeginEnv(w)
-            If wasTran AndAlso Not nowTran Then EndEnv(w, If(res.ErrorMessage Is Nothing, 9, 10))
+            If wasTran AndAlso Not nowTran Then EndEnv(w, If(res.ErrorMessage Is Nothing AndAlso Not _session.RolledBack, 9, 10))
             If Not String.Equals(wasCatalog, _session.Catalog, StringComparison.OrdinalIgnoreCase) Then EnvChange(w, 1, _session.Catalog, wasCatalog)
         Catch ex As Exception
             Console.Error.WriteLine("session: " & ex.Message)
