@@ -7,6 +7,7 @@ cd "$ROOT"
 [ -f src/bin/Debug/JALTETRA.exe ] && [ -f "$SQL_EXE" ] || dotnet build JALTETRA.sln -v q
 add_hosts
 start_sql
+office_tz
 trap stop_sql EXIT
 cd src/bin/Debug
 export MONO_IOMAP=all

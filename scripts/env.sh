@@ -26,4 +26,16 @@ start_sql() {
   echo "SQL Server stand-in did not start:"; cat "$DATA_DIR/sqlserver.log"; return 1
 }
 
-stop_sql() { [ -n "$SQL_PID" ] && kill $SQL_PID 2>/dev/null; wait $SQL_PID 2>/dev/null; true; }
+stop_sql() { [ -n "$SQL_PID" ] && kill $SQL_PID 2>/dev/null; wait $SQL_PID 2>/dev/null || true; }
+
+# The office's Windows time zone (UTC+7, "SE Asia Standard Time"), which CSP32_OFFLINE asks for:
+# a one-zone TZif file with that name, given to the program through TZ.
+office_tz() {
+  mkdir -p "$DATA_DIR"
+  python3 - "$DATA_DIR/office.tzif" <<'PY'
+import struct, sys
+abbr = b"SE Asia Standard Time\0"
+open(sys.argv[1], "wb").write(b"TZif" + bytes(16) + struct.pack(">6l", 0, 0, 0, 0, 1, len(abbr)) + struct.pack(">lBB", 25200, 0, 0) + abbr)
+PY
+  export TZ="$DATA_DIR/office.tzif"
+}
