@@ -10,7 +10,7 @@ Public Class ZENRATOR020A
 
  
     Private Sub ZENRATOR020A_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        MainMenu.mnuZENRATOR020_EXCEL.Enabled = True
+        MainMenu.mnuZENRATOR020A_EXCEL.Enabled = True
     End Sub
 
     Private Sub ZENRATOR020A_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

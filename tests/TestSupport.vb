@@ -45,7 +45,7 @@ Public Module TestSupport
     Public Function OpenMainWindow() As JALTETRA.MainMenu
         UseFirstServer()
         JALTETRA.Configuration.AuthenStatus = True
-        Dim M As New JALTETRA.MainMenu()
+        Dim M As JALTETRA.MainMenu = JALTETRA.My.MyProject.Forms.MainMenu
         AnswerMessages(Sub() M.Show(), GetType(JALTETRA.selectServerForm))
         Return M
     End Function

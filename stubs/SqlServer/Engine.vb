@@ -481,7 +481,7 @@ Friend Class SqlSession
             Dim te = TryCast(ex, TsError)
             res.ErrorMessage = ex.Message
             If te IsNot Nothing Then res.ErrorNumber = te.Number
-            If TypeOf ex Is SqliteException Then res.ErrorMessage = SqliteText(CType(ex, SqliteException))
+            If TypeOf ex Is SqliteException Then res.ErrorMessage = SqliteText(CType(ex, SqliteException), res.ErrorNumber)
             If tranCount > tc Then
                 Try
                     Run("ROLLBACK")
@@ -496,8 +496,11 @@ Friend Class SqlSession
         End Try
         Return res
     End Function
-    Private Shared Function SqliteText(ex As SqliteException) As String
+    Private Shared Function SqliteText(ex As SqliteException, ByRef num As Integer) As String
         Dim m = ex.Message
+        num = If(m.Contains("UNIQUE constraint"), 2627, If(m.Contains("NOT NULL constraint"), 515, If(m.Contains("no such column"), 207, If(m.Contains("no such table"), 208, 8180))))
+        Dim nm = Text.RegularExpressions.Regex.Match(m, "no such (column|table): (\S+)")
+        If nm.Success Then Return If(num = 207, "Invalid column name '", "Invalid object name '") & nm.Groups(2).Value & "'. (" & m.Replace(vbCrLf, " ").Replace(vbLf, " ") & ")"
         If m.Contains("UNIQUE constraint failed") Then Return "Violation of PRIMARY KEY constraint. Cannot insert duplicate key. (" & m.Replace(vbCrLf, " ").Replace(vbLf, " ") & ")"
         If m.Contains("NOT NULL constraint failed") Then Return "Cannot insert the value NULL into column. (" & m.Replace(vbLf, " ") & ")"
         Return m.Replace(vbCrLf, " ").Replace(vbLf, " ")

@@ -220,7 +220,9 @@ Friend Class FnConv
     Inherits TsFunc
     Shared ReadOnly Types As New Concurrent.ConcurrentDictionary(Of String, TsType)
     Protected Overrides Function Run(a() As Object) As Object
-        Dim t = Types.GetOrAdd(CStr(a(0)), Function(k) TsType.FromSpec(k))
+        Dim spec = CStr(a(0)), at = spec.IndexOf("@"c)
+        Dim t = Types.GetOrAdd(If(at < 0, spec, spec.Substring(0, at)), Function(k) TsType.FromSpec(k))
+        If at > 0 AndAlso (TypeOf a(1) Is Double OrElse TypeOf a(1) Is Long) Then a(1) = Math.Round(ToDec(a(1)), CInt(spec.Substring(at + 1)), MidpointRounding.AwayFromZero).ToString("F" & spec.Substring(at + 1), CultureInfo.InvariantCulture)
         Return Coerce(a(1), t, If(a(2) Is Nothing, -1, CInt(ToDbl(a(2)))))
     End Function
 End Class

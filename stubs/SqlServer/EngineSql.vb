@@ -252,7 +252,8 @@ Friend Module TSql
     End Function
 
     Function QI(s As String) As String
-        Return """" & s.Replace("""", """""") & """"
+        ' Back-quoted: SQLite takes an unknown "name" for a string literal, `name` is an error as on SQL Server.
+        Return "`" & s.Replace("`", "``") & "`"
     End Function
     Function QS(s As String) As String
         Return "'" & s.Replace("'", "''") & "'"
@@ -811,11 +812,11 @@ Friend Class Tr
             Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : Return "tsnow()"
             Case "CONVERT"
                 Dim t = TypeOfNodes(args(0))
-                Return "CAST(tsconv('" & t.Spec() & "', " & A(1) & ", " & If(args.Count > 2, A(2), "NULL") & ") AS " & t.Aff() & ")"
+                Return "CAST(tsconv('" & t.Spec() & DecScale(t, args(1)) & "', " & A(1) & ", " & If(args.Count > 2, A(2), "NULL") & ") AS " & t.Aff() & ")"
             Case "CAST"
                 Dim k = args(0).FindLastIndex(Function(x) x.IsW("AS"))
                 Dim t = TypeOfNodes(args(0), k + 1)
-                Return "CAST(tsconv('" & t.Spec() & "', " & Level(args(0).GetRange(0, k), False) & ", NULL) AS " & t.Aff() & ")"
+                Return "CAST(tsconv('" & t.Spec() & DecScale(t, args(0).GetRange(0, k)) & "', " & Level(args(0).GetRange(0, k), False) & ", NULL) AS " & t.Aff() & ")"
             Case "YEAR", "MONTH", "DAY" : Return "CAST(tspart('" & name & "', " & A(0) & ") AS INTEGER)"
             Case "DATEPART" : Return "CAST(tspart(" & Part(0) & ", " & A(1) & ") AS INTEGER)"
             Case "DATEADD" : Return "tsdateadd(" & Part(0) & ", " & A(1) & ", " & A(2) & ")"
@@ -835,6 +836,13 @@ Friend Class Tr
                 Return "(SELECT 1 FROM (SELECT name FROM sqlite_master UNION ALL SELECT name FROM sqlite_temp_master) WHERE name = " & obj & " COLLATE NOCASE LIMIT 1)"
         End Select
         Return name.ToLowerInvariant() & "(" & String.Join(", ", Enumerable.Range(0, If(args.Count = 1 AndAlso args(0).Count = 0, 0, args.Count)).Select(Function(k) A(k))) & ")"
+    End Function
+
+    ''' <summary>"@scale" when a decimal becomes text: SQL Server writes all its decimals (160.50).</summary>
+    Private Function DecScale(t As TsType, src As List(Of Nd)) As String
+        If Not t.IsChar Then Return ""
+        Dim st = Infer(src)
+        Return If(st IsNot Nothing AndAlso st.Name = "DECIMAL", "@" & st.S, "")
     End Function
 
     ''' <summary>CREATE TABLE with the T-SQL types kept as declared types (see TsType.Decl).</summary>

@@ -321,8 +321,8 @@ Friend Class TdsConnection
                 Done(w, tok, &H11, &HC5, it.RowCount)
             End If
         Next
-        ' Errors other than RAISERROR's go to the log, so the db/ writers see what the stand-in refused.
-        If res.ErrorMessage IsNot Nothing AndAlso res.ErrorNumber <> 50000 Then Console.Error.WriteLine("error " & res.ErrorNumber & ": " & res.ErrorMessage & " | " & Left(If(what, ""), 200).Replace(vbCr, " ").Replace(vbLf, " "))
+        ' Errors go to the log too, so the db/ writers see what the stand-in refused.
+        If res.ErrorMessage IsNot Nothing Then Console.Error.WriteLine("error " & res.ErrorNumber & ": " & res.ErrorMessage & " | " & Left(If(what, ""), 200).Replace(vbCr, " ").Replace(vbLf, " "))
         If res.ErrorMessage IsNot Nothing Then Err(w, res.ErrorNumber, 16, res.ErrorMessage, If(inProc AndAlso proc <> "sp_executesql", proc, ""))
         Try
             Dim nowTran = _session.InTransaction

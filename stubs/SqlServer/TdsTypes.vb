@@ -357,7 +357,7 @@ Friend Class TdsType
             Case &H6A, &H6C
                 Dim d = Math.Round(CDec(v), Math.Min(CInt(Scale), 28), MidpointRounding.AwayFromZero)
                 Dim bits = Decimal.GetBits(d)
-                Dim mag = (New BigInteger(CUInt(bits(2))) << 64) Or (New BigInteger(CUInt(bits(1))) << 32) Or New BigInteger(CUInt(bits(0)))
+                Dim mag = (New BigInteger(CUInt(bits(2) And &HFFFFFFFFL)) << 64) Or (New BigInteger(CUInt(bits(1) And &HFFFFFFFFL)) << 32) Or New BigInteger(CUInt(bits(0) And &HFFFFFFFFL))
                 mag *= BigInteger.Pow(10, Scale - ((bits(3) >> 16) And &HFF))
                 Dim raw = mag.ToByteArray()
                 w.U8(17) : w.U8(If(d < 0, 0, 1))

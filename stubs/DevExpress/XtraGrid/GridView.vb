@@ -798,6 +798,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>A check box column: the box drawn from the value (ValueChecked / ValueUnchecked).</summary>
         Private Sub dgv_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 AndAlso Appearance.HeaderPanel.Options.UseTextOptions Then
+                ' Column headers aligned as the view's HeaderPanel says.
+                e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine
+                Select Case Appearance.HeaderPanel.TextOptions.HAlignment
+                    Case HorzAlignment.Center : flags = flags Or TextFormatFlags.HorizontalCenter
+                    Case HorzAlignment.Far : flags = flags Or TextFormatFlags.Right
+                End Select
+                TextRenderer.DrawText(e.Graphics, Convert.ToString(e.FormattedValue), e.CellStyle.Font, Rectangle.Inflate(e.CellBounds, -3, 0), e.CellStyle.ForeColor, flags)
+                e.Handled = True
+                Return
+            End If
             If e.RowIndex < 0 Then Return
             Dim c = ColOf(e.ColumnIndex)
             Dim ce = If(c Is Nothing, Nothing, TryCast(c.ColumnEdit, RepositoryItemCheckEdit))
