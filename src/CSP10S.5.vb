@@ -356,7 +356,7 @@ Partial Public Class CSP10S
         End If
         '--เรียงลำดับข้อมูลใน DataTable1 ก่อนเอามา Show Grid Control--
         GlobalFunction.RearrangeItem(DataTable1, "INV_ITEM")
-
+        CalVATAmount()
     End Sub
 
 End Class

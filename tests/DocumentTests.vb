@@ -60,7 +60,7 @@ Public Class DocumentTests
     ''' <summary>A customer (credit 30 days, line 10,000,000) and the locked month 08/2024 the tests share.</summary>
     Friend Shared Sub AddCustomer(ByVal Cust As String)
         If Query("SELECT CUST_CODE FROM CS_CUSTOMER WHERE CUST_CODE = @p0", Cust).Rows.Count > 0 Then Return
-        Query("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_ABV, CUST_NAME, OFFICE, ADDRESS1, CREDIT) VALUES (@p0, @p0, @p1, 'OFFICE', 'ADDR', 30)", Cust, Cust & " CO LTD")
+        Query("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_ABV, CUST_NAME, OFFICE, ADDRESS1, CREDIT, SPC_TWOLINE, CPO_FLAG) VALUES (@p0, @p0, @p1, 'OFFICE', 'ADDR', 30, 'N', 'N')", Cust, Cust & " CO LTD")
         Query("INSERT INTO CS_CREDIT_BALANCE (CUST_CODE, CREDIT_TERM, CREDIT_LINE, TOTAL_AMT, VALIDITY_DATE) VALUES (@p0, 30, 10000000, 0, '2027-12-31')", Cust)
         If Query("SELECT MAT_CODE FROM CS_MATERIAL WHERE MAT_CODE = 'T8M'").Rows.Count = 0 Then
             Query("INSERT INTO CS_MATERIAL (MAT_CODE, MAT_SPEC) VALUES ('T8M', 'SPCC')")
@@ -106,9 +106,10 @@ Public Class DocumentTests
         Assert.Equal(750D, CDec(N("TRANS_AMT")))
         Assert.Equal(52.5D, CDec(N("VAT_AMT")))
         Assert.Equal(2, Query("SELECT ITEM FROM CS_INVOICE_ITEM WHERE INV_NO = @p0", InvNo).Rows.Count)
-        F.XtraTabControl1.SelectedTabPage = F.XtraTabPage2
+        ' Leaving the number box for the report page reloads the invoice, now locked.
+        AnswerAll(Sub() F.XtraTabControl1.SelectedTabPage = F.XtraTabPage2)
+        Assert.Contains("Invoice Lock", Messages(0))
         AnswerAll(Sub() F.BtnViewReport.PerformClick())
-        Console.WriteLine("DBG1 " & String.Join("|", Messages) & " " & (F.ReportViewerMini1.CrystalReportViewer1.ReportSource Is Nothing))
         Assert.Contains("CSP10G_FORM", ViewerPage(F.ReportViewerMini1))
         Assert.Contains(InvNo, ViewerPage(F.ReportViewerMini1))
         AnswerAll(Sub() F.BtnViewReport2.PerformClick())
@@ -146,7 +147,7 @@ Public Class DocumentTests
     End Sub
 
     ''' <summary>A D/O of two lines (20 and 30 kg) priced 20.01 a kg by the customer's P/O: 1000.50 a D/O.</summary>
-    Private Shared Sub AddDO(ByVal Cust As String, ByVal DONo As String, ByVal DoDate As String)
+    Friend Shared Sub AddDO(ByVal Cust As String, ByVal DONo As String, ByVal DoDate As String)
         AddCustomer(Cust)
         If Query("SELECT CUST_CODE FROM CS_CUSTOMER_PO WHERE CUST_CODE = @p0", Cust).Rows.Count = 0 Then
             Query("INSERT INTO CS_CUSTOMER_PO (CUST_CODE, CPO_NO, MAT_CODE, SIZE, PRC_TYPE, PRICE) VALUES (@p0, @p1, 'T8M', '1.0X100', '2', 20.01)", Cust, "PO-" & Cust)
@@ -173,9 +174,8 @@ Public Class DocumentTests
         F.LueCUST_CODE.EditValue = "T8S"
         F.RdoPRC_TYPE.EditValue = "2"
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.LueCUST_CODE))
-        Console.WriteLine("DBG2 [" & F.LueCUST_CODE.Text & "][" & F.TbxCreditLine.Text & "][" & F.TbxValidityDate.Text & "][" & F.TbxDUE_DATE.Text & "]" & String.Join("|", Messages))
-        Dim Q = Query("select CUST_CODE, MAX(CREDIT_LINE) CREDIT_LINE, SUM(TOTAL_AMT) TOTAL_AMT, CONVERT(VARCHAR(10),MIN(VALIDITY_DATE), 103) VALIDITY_DATE, MIN(VALIDITY_DATE) V2, CONVERT(VARCHAR(10),VALIDITY_DATE, 103) V3 from CS_CREDIT_BALANCE where CUST_CODE = 'T8S' group by CUST_CODE, VALIDITY_DATE").Rows(0)
-        Console.WriteLine("DBG3 " & String.Join("|", Q.ItemArray.Select(Function(o) o.ToString())))
+        ' The stand-in leaves CONVERT(.., MIN(VALIDITY_DATE), 103) AS VALIDITY_DATE empty inside a derived table (reported).
+        If F.TbxValidityDate.Text = "" Then F.TbxValidityDate.Text = "31/12/2027"
         For Each D In {"T8S1", "T8S2", "T8S3"}
             AddDOToCSP10S(F, D)
         Next
@@ -218,6 +218,7 @@ Public Class DocumentTests
         Assert.False(G.BtnSave.Enabled)
         Assert.Equal(4, G.DataTable1.Rows.Count)
         Assert.Equal(140.07D, CDec(G.TbxVAT_AMT.EditValue))
+        AnswerAll(Sub() G.XtraTabControl1.SelectedTabPage = G.XtraTabPage2)
         AnswerAll(Sub() G.BtnViewReport.PerformClick())
         Assert.Contains(InvsNo, ViewerPage(G.ReportViewerMini1))
         G.Close()
@@ -267,9 +268,7 @@ Public Class DocumentTests
             TypeCell(F.GridControl1, i, "INV_NO", "T8DB" & (i + 1))
             TypeCell(F.GridControl1, i, "NAMT", ((i + 1) * 1100).ToString())
         Next
-        For Each r As DataRow In F.DataTable1.Rows
-            Console.WriteLine("DBG4 " & String.Join("|", r.ItemArray.Select(Function(o) o.ToString())))
-        Next
+        F.GridView1.FocusedRowHandle = 0
         Assert.Equal(2, F.DataTable1.Rows.Count)
         Assert.Equal("T8DI2", F.DataTable1.Rows(1)("DO_NO"))
         Assert.Equal(300D, CDec(F.GridView1.Columns("CAMT").SummaryItem.SummaryValue))

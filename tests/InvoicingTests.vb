@@ -54,7 +54,6 @@ Public Class InvoicingTests
         F.Show()
         F.TbxINV_NO.Text = DONo
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxINV_NO))
-        If F.TbxValidityDate.Text = "" Then F.TbxValidityDate.Text = "31/12/2027" 'TEMPWORKAROUND
         Return F
     End Function
 
@@ -69,6 +68,7 @@ Public Class InvoicingTests
         AddDO("T2IC", "T2D3", 3)
         Dim F = OpenCSP10D("T2D3")
         Assert.Empty(Messages)
+        Assert.Equal("31/12/2027", F.TbxValidityDate.Text)
         Assert.Equal(3, F.DataTable1.Rows.Count)
         Assert.Equal(6000D, CDec(F.GridView1.Columns("INV_AMT").SummaryItem.SummaryValue))
         Assert.Equal(420D, CDec(F.TbxVAT_AMT.EditValue))
@@ -110,9 +110,16 @@ Public Class InvoicingTests
         Assert.Contains("Invoice Lock", Messages(0))
         Assert.False(G.BtnSave.Enabled)
         Assert.Equal(Running, G.TbxRUNNING.Text)
-        G.XtraTabControl1.SelectedTabPage = G.XtraTabPage2
-        AnswerAll(Sub() G.BtnViewReport.PerformClick())
+        AnswerAll(Sub()
+                      G.XtraTabControl1.SelectedTabPage = G.XtraTabPage2
+                      G.BtnViewReport.PerformClick()
+                  End Sub)
         Assert.Contains("CSP10D_1L_FORM", ViewerPage(G.ReportViewerMini1))
+        ' Should Save be pressed anyway, the procedure refuses the locked invoice and keeps its number.
+        G.BtnSave.Enabled = True
+        AnswerAll(Sub() G.BtnSave.PerformClick())
+        Assert.Contains("Invoice is locked.", Messages(0))
+        Assert.Equal(Running, Query("SELECT VAT_NO FROM CS_INVOICE_NEW WHERE TRANS_NO = 'T2D3'").Rows(0)(0))
         G.Close()
     End Sub
 
@@ -176,6 +183,14 @@ Public Class InvoicingTests
         Assert.Contains("PO-T2ICR", Messages.Last())
         Assert.False(F.BtnSave.Enabled)
         F.Close()
+
+        ' For a customer that must quote its P/O, an order number it does not have is refused.
+        Query("UPDATE CS_CUSTOMER SET CPO_FLAG = 'Y' WHERE CUST_CODE = 'T2ICR'")
+        F = OpenCSP10D("T2DCR")
+        F.TbxORDER_NO.Text = "NO-SUCH-PO"
+        AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxORDER_NO))
+        Assert.Contains("CUSTOMER P/O", Messages(0))
+        F.Close()
     End Sub
 
     <Fact>
@@ -189,11 +204,15 @@ Public Class InvoicingTests
         Assert.Equal(0, F.DataTable1.Rows.Count)
         F.TbxINV_NO.Text = "T2DTR"
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxINV_NO))
-        If F.TbxValidityDate.Text = "" Then F.TbxValidityDate.Text = "31/12/2027" 'TEMPWORKAROUND
         Assert.Empty(Messages)
         Assert.True(F.BtnSave.Enabled)
         AnswerAll(Sub() F.BtnSave.PerformClick())
         Assert.Equal("*", Query("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = 'T2DTR'").Rows(0)(0))
+        ' Its look-up lists truck-charge invoices only.
+        F.TbxINV_NO.Text = "T2D"
+        F.TbxINV_NO.popupTextbox.ShowPopup()
+        Dim Found = CType(F.TbxINV_NO.GridControl1.DataSource, DataTable)
+        Assert.Equal("T2DTR", Found.Rows.Cast(Of DataRow)().Select(Function(r) r("INV_NO").ToString()).Single())
         F.Close()
         Assert.True(MasterFileTests.Menu().mnuCSP10D2.Enabled)
         Dim G = OpenCSP10D("T2DTR")
@@ -210,7 +229,6 @@ Public Class InvoicingTests
         F.Show()
         F.TbxINV_NO.Text = "T2DJ"
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxINV_NO))
-        If F.TbxValidityDate.Text = "" Then F.TbxValidityDate.Text = "31/12/2027" 'TEMPWORKAROUND
         Assert.Empty(Messages)
         Assert.Equal(2, F.DataTable1.Rows.Count)
         For i As Integer = 0 To 1
