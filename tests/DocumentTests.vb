@@ -52,6 +52,19 @@ Public Class DocumentTests
         D.EndEdit()
     End Sub
 
+    ''' <summary>Presses the grid's embedded-navigator button showing Glyph ("+" append, "OK" post the row).</summary>
+    Friend Shared Sub Nav(ByVal G As Control, ByVal Glyph As String)
+        Dim Found As Button = Nothing
+        Dim Look As Action(Of Control) = Nothing
+        Look = Sub(P)
+                   For Each x As Control In P.Controls
+                       If TypeOf x Is Button AndAlso x.Text = Glyph Then Found = CType(x, Button) Else Look(x)
+                   Next
+               End Sub
+        Look(G)
+        Found.PerformClick()
+    End Sub
+
     Friend Shared Function ViewerPage(ByVal V As JALTETRA.ReportViewerMini) As String
         Dim R As ReportDocument = CType(V.CrystalReportViewer1.ReportSource, ReportDocument)
         Return String.Join(vbLf, R.PageLines(V.CrystalReportViewer1.ParameterFieldInfo))

@@ -90,6 +90,18 @@ Public Class ReportGridTests
         Return String.Join(vbLf, R.PageLines(V.CrystalReportViewer1.ParameterFieldInfo))
     End Function
 
+    ''' <summary>Presses a grid's VIEW button; no message may come up.</summary>
+    Private Shared Sub View(ByVal Btn As Button)
+        AnswerMessages(Sub() Btn.PerformClick())
+        Assert.Empty(Messages)
+    End Sub
+
+    ''' <summary>Presses the VIEW button of a screen that reads every branch; all of them must answer.</summary>
+    Private Shared Sub AllBranches(ByVal Btn As Button)
+        AnswerMessages(Sub() Btn.PerformClick())
+        Assert.Contains("ดึงข้อมูลจากทุกสาขามาเรียบร้อยแล้ว", Assert.Single(Messages))
+    End Sub
+
     Private Shared Function Col(ByVal V As DevExpress.XtraGrid.Views.Grid.GridView, ByVal Field As String) As List(Of String)
         Return Enumerable.Range(0, V.RowCount).Select(Function(i) Convert.ToString(V.GetRowCellValue(i, Field))).ToList()
     End Function
@@ -101,10 +113,10 @@ Public Class ReportGridTests
         Dim F As New JALTETRA.ZENRATOR020()
         F.Show()
         F.TbxYEAR.Text = "2031"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Assert.Equal(0, F.GridView1.RowCount)
         F.TbxMONTH.Text = "1"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Dim i As Integer = Col(F.GridView1, "MAT_NO").IndexOf("MCZ20")
         Assert.True(i >= 0)
         Assert.Equal(200000D, CDec(F.GridView1.GetRowCellValue(i, "MATERIAL_COST")))
@@ -121,7 +133,7 @@ Public Class ReportGridTests
         Dim F As New JALTETRA.ZENRATOR020A()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "2" : F.TbxConsign.Text = "1"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Dim Packs = Col(F.GridView1, "PACK_NO")
         Assert.Contains("P1Z2A", Packs)
         Assert.DoesNotContain("P2Z2A", Packs)
@@ -131,14 +143,14 @@ Public Class ReportGridTests
         Assert.Equal(81300D, CDec(F.GridView1.GetRowCellValue(i, "TOTAL_COST")))
         Assert.Equal(0.3D, CDec(F.GridView1.GetRowCellValue(i, "PROCESS_COST_KGS")))
         F.TbxConsign.Text = ""
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Assert.Contains("P2Z2A", Col(F.GridView1, "PACK_NO"))
         Assert.Contains("P2Z2A", Export(F.SaveFileDialog1, F.BtnExport))
 
         Dim B As New JALTETRA.ZENRATOR020B()
         B.Show()
         B.TbxYEAR.Text = "2031" : B.TbxMONTH.Text = "2"
-        B.BtnView.PerformClick()
+        View(B.BtnView)
         Assert.Equal({"S1Z2A"}, Col(B.GridView1, "PACK_NO").ToArray())
         Assert.Equal("SCRAP", B.GridView1.GetRowCellValue(0, "MAT_TYPE_NAME"))
         Assert.Equal(4040D, CDec(B.GridView1.GetRowCellValue(0, "TOTAL_COST")))
@@ -153,8 +165,7 @@ Public Class ReportGridTests
         Dim F As New JALTETRA.ZENRATOR020A_ALL_EXCEL()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "3"
-        AnswerMessages(Sub() F.BtnView.PerformClick())
-        Assert.Contains("ดึงข้อมูลจากทุกสาขามาเรียบร้อยแล้ว", Messages(0))
+        AllBranches(F.BtnView)
         Dim Rows = Enumerable.Range(0, F.GridView1.RowCount).ToDictionary(Function(i) CStr(F.GridView1.GetRowCellValue(i, "PACK_NO")), Function(i) CStr(F.GridView1.GetRowCellValue(i, "BRANCH_CODE")))
         Assert.Equal("SRI", Rows("P1Z2S"))
         Assert.Equal("WELLGROW", Rows("P1Z2SW"))
@@ -163,7 +174,7 @@ Public Class ReportGridTests
         Dim S As New JALTETRA.ZENRATOR020A_SUM()
         S.Show()
         S.TbxYEAR.Text = "2031" : S.TbxMONTH.Text = "3" : S.TbxConsign.Text = "1"
-        AnswerMessages(Sub() S.BtnView.PerformClick())
+        AllBranches(S.BtnView)
         Assert.Equal({"SRI", "WELLGROW"}, Col(S.GridView1, "BRANCH_CODE").OrderBy(Function(x) x).ToArray())
         For i As Integer = 0 To 1
             Assert.Equal(81300D, CDec(S.GridView1.GetRowCellValue(i, "TOTAL_COST")))
@@ -175,7 +186,7 @@ Public Class ReportGridTests
         Dim B As New JALTETRA.ZENRATOR020B_SUM()
         B.Show()
         B.TbxYEAR.Text = "2031" : B.TbxMONTH.Text = "3"
-        AnswerMessages(Sub() B.BtnView.PerformClick())
+        AllBranches(B.BtnView)
         Assert.Equal(2, B.GridView1.RowCount)
         Assert.Equal(8080D, Enumerable.Range(0, 2).Sum(Function(i) CDec(B.GridView1.GetRowCellValue(i, "TOTAL_COST"))))
     End Sub
@@ -184,16 +195,23 @@ Public Class ReportGridTests
     Public Sub ZENRATOR020_CHECK_FlagsCostsOffThePurchase_AndOpensThePurchaseReport()
         UseFirstServer()
         Seed("", "Z2C", 2031, 4)
-        Query("UPDATE CS_FINISH_GOODS SET MATERIAL_COST = 0 WHERE PACK_NO = @p0", "P2Z2C")
+        Query("UPDATE CS_FINISH_GOODS SET MATERIAL_COST = 0 WHERE PACK_NO = @p0 " &
+              "INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_DATE, IN_QTY, IN_WT, MATERIAL_COST) VALUES ('MCZ2C2', 'MZ2C', '2031-04-06', 1, 500, 0)", "P2Z2C")
         Dim F As New JALTETRA.ZENRATOR020_CHECK()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "4"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Dim i As Integer = Col(F.GridView1, "MAT_NO").IndexOf("MCZ2C")
         Assert.Equal(190000D, CDec(F.GridView1.GetRowCellValue(i, "CAL_COST")))
         Assert.Equal("3", F.GridView1.GetRowCellValue(i, "PROBLEM_ID"))
         Assert.Equal("RPIZ2C", F.GridView1.GetRowCellValue(i, "REPORT_NO"))
+        Assert.Equal("1", F.GridView1.GetRowCellValue(1 - i, "PROBLEM_ID"))
+        ' The screen takes the row's report number only while the grid has the focus.
+        F.Activate()
         F.GridControl1.Focus()
+        Application.DoEvents()
+        Assert.True(F.GridControl1.IsFocused)
+        F.GridView1.FocusedRowHandle = 1 - i
         F.GridView1.FocusedRowHandle = i
         F.btnViewReport2.PerformClick()
         Assert.Contains("RPIZ2C", Page(F.ReportViewerMini2))
@@ -202,7 +220,7 @@ Public Class ReportGridTests
         Dim A As New JALTETRA.ZENRATOR020A_CHECK()
         A.Show()
         A.TbxYEAR.Text = "2031" : A.TbxMONTH.Text = "4"
-        A.BtnView.PerformClick()
+        View(A.BtnView)
         Dim Packs = Col(A.GridView1, "PACK_NO")
         Assert.True(IsDBNull(A.GridView1.GetRowCellValue(Packs.IndexOf("P1Z2C"), "PROBLEM_ID")))
         Assert.Equal("2", A.GridView1.GetRowCellValue(Packs.IndexOf("P2Z2C"), "PROBLEM_ID"))
@@ -217,7 +235,7 @@ Public Class ReportGridTests
         Dim F As New JALTETRA.ZENRATOR021_EXCEL()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "5"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Dim i As Integer = Col(F.GridView1, "PACK_NO").IndexOf("P1Z21")
         ' 2000 kg of a pack costing 20/kg material and (800 + 400 + 100) / 4000 = 0.325/kg process, sold for 60000.
         Assert.Equal(40000D, CDec(F.GridView1.GetRowCellValue(i, "MATERIAL_COST")))
@@ -229,13 +247,13 @@ Public Class ReportGridTests
         Dim B As New JALTETRA.ZENRATOR021_BRIVAVIO_EXCEL()
         B.Show()
         B.TbxYEAR.Text = "2031" : B.TbxMONTH.Text = "5" : B.TbxConsign.Text = "2"
-        B.BtnView.PerformClick()
+        View(B.BtnView)
         Assert.DoesNotContain("P1Z21", Col(B.GridView1, "PACK_NO"))
 
         Dim S As New JALTETRA.ZENRATOR021_SUM()
         S.Show()
         S.TbxYEAR.Text = "2031" : S.TbxMONTH.Text = "5"
-        AnswerMessages(Sub() S.BtnView.PerformClick())
+        AllBranches(S.BtnView)
         Dim Custs = Col(S.GridView1, "CUST_CODE")
         Dim w As Integer = Custs.IndexOf("CZ21W")
         Assert.Equal("WELLGROW", S.GridView1.GetRowCellValue(w, "BRANCH_CODE"))
@@ -311,14 +329,14 @@ Public Class ReportGridTests
         Dim F As New JALTETRA.CSR093_EXCEL()
         F.Show()
         F.TbxYEAR.Text = "2031" : F.TbxMONTH.Text = "9" : F.TbxCONSIGN.Text = "1" : F.TbxType.Text = ""
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Assert.Contains("S1C93", Col(F.GridView1, "PACK_NO"))
         Assert.DoesNotContain("P1C93", Col(F.GridView1, "PACK_NO"))
         F.TbxType.Text = "2"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Assert.DoesNotContain("S1C93", Col(F.GridView1, "PACK_NO"))
         F.TbxType.Text = "1"
-        F.BtnView.PerformClick()
+        View(F.BtnView)
         Assert.Contains("S1C93", Export(F.SaveFileDialog1, F.BtnExport))
     End Sub
 

@@ -696,13 +696,13 @@ Friend Class SqlSession
         Dim rows As New List(Of Object())
         Using cmd = Prepare(sql, tl, sc), r = cmd.ExecuteReader()
             Dim n = r.FieldCount
-            Dim types(n - 1) As TsType
+            Dim types(n - 1) As TsType, inferred(n - 1) As Boolean
             Dim useItems = tl.Items IsNot Nothing AndAlso tl.Items.Count = n AndAlso Not tl.Items.Any(Function(x) x.Star)
             If item IsNot Nothing Then
                 item.Columns = New List(Of ResultColumn)
                 For i = 0 To n - 1
                     types(i) = TsType.FromDecl(r.GetDataTypeName(i))
-                    If types(i) Is Nothing AndAlso useItems Then types(i) = tl.Infer(tl.Items(i).Expr)
+                    If types(i) Is Nothing AndAlso useItems Then types(i) = tl.Infer(tl.Items(i).Expr) : inferred(i) = types(i) IsNot Nothing
                     item.Columns.Add(New ResultColumn With {.Name = If(useItems, tl.Items(i).Name, r.GetName(i))})
                 Next
             End If
@@ -717,7 +717,8 @@ Friend Class SqlSession
             CheckPending()
             If item IsNot Nothing Then
                 For i = 0 To n - 1
-                    If types(i) Is Nothing Then types(i) = RuntimeType(rows, i)
+                    ' A type guessed from a name (e.g. a derived table's column) gives way to text values that do not fit it.
+                    If types(i) Is Nothing OrElse (inferred(i) AndAlso Not FitsType(rows, i, types(i))) Then types(i) = RuntimeType(rows, i)
                     Dim c = item.Columns(i), t = types(i)
                     c.TypeName = t.ClientName()
                     If t.Name = "DECIMAL" Then c.Precision = CByte(Math.Min(38, Math.Max(t.P, 1))) : c.Scale = CByte(Math.Min(t.S, c.Precision))
@@ -728,6 +729,14 @@ Friend Class SqlSession
         End Using
         lastRows = rows.Count
         Return rows
+    End Function
+
+    Private Shared ReadOnly StoredDate As New Text.RegularExpressions.Regex("^\d{4}-\d{2}-\d{2}([ T]\d{2}:\d{2}(:\d{2}(\.\d+)?)?)?$")
+    Private Shared Function FitsType(rows As List(Of Object()), i As Integer, t As TsType) As Boolean
+        If Not t.IsDate AndAlso Not t.IsNum Then Return True
+        Dim d As Double
+        Return rows.All(Function(r) Not TypeOf r(i) Is String OrElse CStr(r(i)).Trim() = "" OrElse
+                            If(t.IsDate, StoredDate.IsMatch(CStr(r(i))), Double.TryParse(CStr(r(i)), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d)))
     End Function
 
     Private Shared Function RuntimeType(rows As List(Of Object()), i As Integer) As TsType
