@@ -167,7 +167,7 @@ Public Class NewScreenTests
         Return InvNo
     End Function
 
-    <Fact(Skip:="Grid stand-in: a value typed into a new row of CSP18's grid stays in the cell and never reaches the row (GetRowCellValue gives empty), so the row is dropped - reported")>
+    <Fact>
     Public Sub CSP18_GeneralInvoice_SavedLockedAndFoundAgain()
         DocumentTests.AddCustomer("T15S")
         Dim M As JALTETRA.MainMenu = Nothing
@@ -177,7 +177,7 @@ Public Class NewScreenTests
         CloseAll(F, M, M.mnuCSP18)
     End Sub
 
-    <Fact(Skip:="Grid stand-in: a value typed into a new row of CSP18's grid stays in the cell and never reaches the row (GetRowCellValue gives empty), so the row is dropped - reported")>
+    <Fact>
     Public Sub CSP18T_TruckFeeInvoice_EachLineOnALiveDO_RepeatedDORefused()
         DocumentTests.AddDO("T15T", "T15TD1", "2026-12-12")
         DocumentTests.AddDO("T15T", "T15TD2", "2026-12-12")

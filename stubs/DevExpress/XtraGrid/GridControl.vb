@@ -205,16 +205,19 @@ Namespace DevExpress.XtraGrid
             If fMain Is Nothing Then Return
             binding = True
             Try
-                BindViews()
+                isBound = BindViews()
             Finally
                 binding = False
             End Try
-            isBound = True
             LayoutViews()
         End Sub
 
-        Private Sub BindViews()
-            If fSource Is Nothing Then
+        ''' <summary>False while DataMember names a table the DataSet does not hold yet (tables added at its EndInit): bound again later.</summary>
+        Private Function BindViews() As Boolean
+            Dim ls = TryCast(fSource, IListSource)
+            Dim pending = fMember <> "" AndAlso ls IsNot Nothing AndAlso ls.ContainsListCollection _
+                AndAlso ListBindingHelper.GetListItemProperties(fSource).Find(fMember.Split("."c)(0), True) Is Nothing
+            If fSource Is Nothing OrElse pending Then
                 bs = Nothing
             ElseIf bs Is Nothing OrElse boundSource IsNot fSource OrElse boundMember <> fMember Then
                 Try
@@ -241,7 +244,8 @@ Namespace DevExpress.XtraGrid
                 End If
                 node.LevelTemplate.Bind(detail)
             Next
-        End Sub
+            Return Not pending
+        End Function
 
         ''' <summary>Places the MainView (filling), detail levels and navigator (bottom) in the panel.</summary>
         Private Sub LayoutViews()
