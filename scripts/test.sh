@@ -14,6 +14,6 @@ trap stop_sql EXIT
 RUNNER="$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe"
 cd tests/bin/Debug
 rc=0
-MONO_IOMAP=all timeout "${TEST_TIMEOUT:-2400}" xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" JALTETRA.Tests.dll -parallel none -noshadow -xml "$DATA_DIR/results.xml" "$@" || rc=$?
+MONO_IOMAP=all timeout "${TEST_TIMEOUT:-2400}" xvfb-run -a -s "-screen 0 1280x1024x24" mono "$RUNNER" JALTETRA.Tests.dll -parallel none -noshadow -noappdomain -xml "$DATA_DIR/results.xml" "$@" || rc=$?
 python3 -c "import sys,xml.etree.ElementTree as E; a=E.parse(sys.argv[1]).getroot().find('assembly'); print('%s passed, %s failed, %s skipped' % (a.get('passed'), int(a.get('failed'))+int(a.get('errors')), a.get('skipped')))" "$DATA_DIR/results.xml"
 exit $rc

@@ -271,7 +271,7 @@ Public Class CostingTests
         Sale("Z39IV1", "Z39PK1", "2031-09-12", 100, 3000)
         Dim F As New JALTETRA.ZENRATOR039_EXCEL()
         F.Show()
-        F.TbxBDATEMC.Text = "01/09/2031" : F.TbxEDATEMC.Text = "30/09/2031"
+        F.TbxBDATEMC.Text = "01/09/2031" : F.TbxEDATEMC.Text = "30/09/2031" : F.TbxBDATEFG.Text = "01/09/2031" : F.TbxEDATEFG.Text = "30/09/2031"
         F.TbxYEARMC.Text = "2031" : F.TbxMONTHMC.Text = "9" : F.TbxYEARFG.Text = "2031" : F.TbxMONTHFG.Text = "9"
         AnswerMessages(Sub() F.BtnViewMC.PerformClick())
         Front(F.BtnViewFG)

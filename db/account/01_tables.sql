@@ -299,16 +299,14 @@ CREATE TABLE CSR49_1 (
   MD_BOOKING_DATE VARCHAR(20), PRICE_UNIT VARCHAR(50), SUP_CODE VARCHAR(50), REMARK NVARCHAR(255), BAHT_CUSTOM DECIMAL(19,2),
   BAHT_TODAY DECIMAL(19,2), BAHT_MD DECIMAL(19,2), DIFF_AMT DECIMAL(19,2), USER_ID VARCHAR(20), UPDATE_TIME DATETIME)
 GO
--- Cost details of each mother coil and finished-goods pack (written by the costing runs, read by the
--- ZENRATOR020/021/036 grids and reports). Amounts in baht; MATERIAL_COST on the coil/pack is per kg.
--- CS_FG_COST_DETAIL.MAT_TYPE: 'F' finished goods, '1' scrap, '2' second grade, '3' top-end.
-CREATE TABLE CS_MC_COST_DETAIL (
-  MAT_NO VARCHAR(30) NOT NULL PRIMARY KEY, PROCESS_COST DECIMAL(19,2), DISCOUNT_COST DECIMAL(19,2), ROOT_MAT_NO VARCHAR(30))
-GO
+-- What production recorded of a finished-goods pack (with the pack, like CS_FINISH_GOODS itself): its grade MAT_TYPE
+-- ('F' finished goods, '1' scrap, '2' second grade, '3' top-end; no row = 'F'), the machines that cut it, the coil
+-- size, the scrap weight cut with it (kg) and the recoil flag. The costs are not here: the ZENRATOR020/021/036 grids
+-- read them where the costing steps write them (CSP52: MATERIAL_COST per kg on the coil / pack, the pack's cutting
+-- cost in CS_FINISH_GOODS.PROCESS_COST, the scrap price per kg in CS_SCRAP_PRICE).
 CREATE TABLE CS_FG_COST_DETAIL (
   PACK_NO VARCHAR(30) NOT NULL PRIMARY KEY, MAT_TYPE VARCHAR(1), MC_CODE1 VARCHAR(20), MC_CODE2 VARCHAR(20), MC_CODE3 VARCHAR(20),
-  PROCESS_COST1 DECIMAL(19,2), PROCESS_COST2 DECIMAL(19,2), PROCESS_COST3 DECIMAL(19,2), OTHER_COST DECIMAL(19,2),
-  MC_SIZE VARCHAR(50), S_WT DECIMAL(18,2), S_COST DECIMAL(19,2), RECOIL VARCHAR(1))
+  MC_SIZE VARCHAR(50), S_WT DECIMAL(18,2), RECOIL VARCHAR(1))
 GO
 CREATE TABLE ZENRATOR005_ALL_TEMP (
   BRANCH_CODE VARCHAR(20), MAT_NO VARCHAR(30), MAT_CODE VARCHAR(30), MAT_ABV VARCHAR(10), MAT_SPEC VARCHAR(50), SIZE VARCHAR(50),

@@ -1,5 +1,5 @@
 -- CSR074E: the month's scrap ('1'), second-grade ('2') and top-end ('3') packs of a branch into CSR074 (read by the
--- CSR074 reports): weight and cost made (packs in), weight and amount sold. @BRANCH is ALVINOR_BRANCH.ACC_BRANCH_CODE;
+-- CSR074 reports): weight and cost made (packs in, at CSP52's material and cutting cost), weight and amount sold. @BRANCH is ALVINOR_BRANCH.ACC_BRANCH_CODE;
 -- the branch's data is read from its catalog ALVINOR_<BRANCH_CODE>.
 CREATE PROCEDURE CSR074_EXEC
   @YEAR VARCHAR(4),
@@ -27,8 +27,7 @@ BEGIN
   SET @SQL = @SQL + 'SELECT ' + CONVERT(VARCHAR(4), @Y) + ', ' + CONVERT(VARCHAR(2), @M) + ', ''' + CONVERT(VARCHAR(2), @B) + ''', ''' + @CODE + ''', '
   SET @SQL = @SQL + 'X.GRADE, X.MAT_ABV, SUM(X.IN_WT), SUM(X.IN_COST), SUM(X.SALE_WT), SUM(X.SALE_AMT) FROM ('
   SET @SQL = @SQL + 'SELECT GRADE = D.MAT_TYPE, MAT_ABV = ISNULL(M.MAT_ABV, ''''), IN_WT = ISNULL(F.IN_WT, 0), '
-  SET @SQL = @SQL + 'IN_COST = ROUND(ISNULL(F.IN_WT, 0) * ISNULL(F.MATERIAL_COST, 0), 2) + ISNULL(D.PROCESS_COST1, 0) + ISNULL(D.PROCESS_COST2, 0) '
-  SET @SQL = @SQL + '+ ISNULL(D.PROCESS_COST3, 0) + ISNULL(D.OTHER_COST, 0), SALE_WT = 0, SALE_AMT = 0 '
+  SET @SQL = @SQL + 'IN_COST = ROUND(ISNULL(F.IN_WT, 0) * ISNULL(F.MATERIAL_COST, 0), 2) + ISNULL(F.PROCESS_COST, 0), SALE_WT = 0, SALE_AMT = 0 '
   SET @SQL = @SQL + 'FROM ' + @CAT + 'CS_FINISH_GOODS F INNER JOIN ' + @CAT + 'CS_FG_COST_DETAIL D ON D.PACK_NO = F.PACK_NO '
   SET @SQL = @SQL + 'LEFT JOIN ' + @CAT + 'CS_MATERIAL M ON M.MAT_CODE = F.MAT_CODE '
   SET @SQL = @SQL + 'WHERE F.CANCEL_FLAG IS NULL AND D.MAT_TYPE IN (''1'', ''2'', ''3'') AND YEAR(F.IN_DATE) = ' + REPLACE(@YM, '@D', 'F.IN_DATE')
