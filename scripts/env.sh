@@ -26,7 +26,9 @@ start_sql() {
   echo "SQL Server stand-in did not start:"; cat "$DATA_DIR/sqlserver.log"; return 1
 }
 
-stop_sql() { [ -n "$SQL_PID" ] && kill $SQL_PID 2>/dev/null; wait $SQL_PID 2>/dev/null || true; }
+stop_sql() {
+  if [ -n "$SQL_PID" ]; then kill $SQL_PID 2>/dev/null || true; wait $SQL_PID 2>/dev/null || true; SQL_PID=; fi
+}
 
 # The office's Windows time zone (UTC+7, "SE Asia Standard Time"), which CSP32_OFFLINE asks for:
 # a one-zone TZif file with that name, given to the program through TZ.

@@ -249,8 +249,7 @@ Public Class NewScreenTests
         Click(F.BtnSave)
         Assert.Contains("กรุณากรอก New Cost ก่อนสั่งบันทึก", Messages(0))
         DocumentTests.TypeCell(F.GridControl1, Row, "NEW_COST", "98765.43")
-        F.GridView1.FocusedRowHandle = If(Row = 0, 1, 0) ' the user moves to the other coil, which posts the cost typed
-        MasterFileTests.AnswerYes(Sub() F.BtnSave.PerformClick())
+        MasterFileTests.AnswerYes(Sub() F.BtnSave.PerformClick()) ' the click takes the focus from the grid, which posts the cost typed
         Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages.Last())
         Assert.Equal(98765.43D, CDec(Query("SELECT MATERIAL_COST FROM CS_MOTHER_COIL WHERE MAT_NO = 'T15MC9'").Rows(0)(0)))
         DT = CType(F.GridControl1.DataSource, DataTable)

@@ -67,6 +67,12 @@ Namespace DevExpress.XtraEditors
             UseVisualStyleBackColor = True
         End Sub
 
+        ''' <summary>A click takes the focus, so a grid holding it posts its pending edit before the Click handlers run.</summary>
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            If AllowFocus Then DevExpress.XtraGrid.GridControl.PostFocusedGrid(FindForm())
+            MyBase.OnClick(e)
+        End Sub
+
         Public Property ButtonStyle As BorderStyles
             Get
                 Return fStyle

@@ -1,7 +1,8 @@
 ' Stand-in for DevExpress.XtraGrid.GridControl (with its ViewCollection, RepositoryItems,
 ' LevelTree/GridLevelNode and EmbeddedNavigator): a panel that binds its views to
 ' DataSource/DataMember, shows the MainView, each detail level (rows of the focused master row
-' through the level's relation) below it, and a navigator bar.
+' through the level's relation) below it, and a navigator bar. Also a part of
+' DevExpress.XtraEditors.SimpleButton: its click first posts the pending edit of a focused grid.
 Imports System.ComponentModel
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository
@@ -313,6 +314,18 @@ Namespace DevExpress.XtraGrid
             MyBase.OnCreateControl()
             Dim unbound = LevelTree.Nodes.Any(Function(n) n.LevelTemplate IsNot Nothing AndAlso n.LevelTemplate.Source Is Nothing)
             If fSource IsNot Nothing AndAlso (unbound OrElse fMain Is Nothing OrElse fMain.Source Is Nothing) Then BindNow() Else LayoutViews()
+        End Sub
+
+        ''' <summary>The grid that holds the focus on the form (if any) posts its editor and current row, as when the focus leaves it.</summary>
+        Friend Shared Sub PostFocusedGrid(ByVal f As Form)
+            Dim c = If(f Is Nothing, Nothing, f.ActiveControl)
+            While c IsNot Nothing AndAlso Not TypeOf c Is GridControl
+                c = c.Parent
+            End While
+            If c Is Nothing Then Return
+            For Each v In DirectCast(c, GridControl).ViewCollection.OfType(Of GridView)()
+                v.CloseEditorAndPost()
+            Next
         End Sub
 
         ''' <summary>Writes the MainView's shown columns and rows to an Excel .xls file.</summary>

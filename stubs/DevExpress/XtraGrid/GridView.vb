@@ -247,9 +247,32 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property OddRow As New AppearanceObject
     End Class
 
+    ''' <summary>The view's DataGridView; Leaving is set while the focus goes out of it (the editor is then closed by that).</summary>
+    Friend Class GridGrid
+        Inherits DataGridView
+        Friend Leaving As Boolean
+
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            Leaving = True
+            Try
+                MyBase.OnLeave(e)
+            Finally
+                Leaving = False
+            End Try
+        End Sub
+    End Class
+
     ''' <summary>A grid cell: the text typed is turned into the field's value by the view (lookup text to key, numbers, dates).</summary>
     Friend Class GridCell
         Inherits DataGridViewTextBoxCell
+
+        ''' <summary>A closing editor that has the focus hands it to the grid first, so the focus stays in the grid (not on the next control of the form).</summary>
+        Public Overrides Sub DetachEditingControl()
+            Dim g = TryCast(DataGridView, GridGrid)
+            Dim ec = If(g Is Nothing, Nothing, g.EditingControl)
+            If ec IsNot Nothing AndAlso Not g.Leaving AndAlso ec.ContainsFocus Then g.Focus()
+            MyBase.DetachEditingControl()
+        End Sub
 
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
             Dim c = If(OwningColumn Is Nothing, Nothing, TryCast(OwningColumn.Tag, GridColumn))
@@ -291,7 +314,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
     ''' <summary>The table view: designer columns, captions, formats, editors, totals and the editing events.</summary>
     Public Class GridView
         Inherits BaseView
-        Private ReadOnly dgv As New DataGridView
+        Private ReadOnly dgv As New GridGrid
         Private ReadOnly footer As New Panel
         Private ReadOnly pnl As New Panel
         Private bs As BindingSource
@@ -356,6 +379,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler dgv.CellMouseClick, Sub(s, e) If e.Button = MouseButtons.Left Then ToggleCheck(e.RowIndex, e.ColumnIndex)
             AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Space AndAlso dgv.CurrentCell IsNot Nothing Then ToggleCheck(dgv.CurrentCell.RowIndex, dgv.CurrentCell.ColumnIndex)
             AddHandler dgv.RowValidated, Sub() PostRow()
+            AddHandler dgv.Leave, Sub() CloseEditorAndPost()
             AddHandler dgv.DataError, AddressOf dgv_DataError
             AddHandler dgv.Click, Sub(s, e) RaiseEvent Click(Me, e)
             AddHandler dgv.Scroll, Sub() footer.Invalidate()
@@ -537,6 +561,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub MarkDirty(ByVal rowHandle As Integer)
             rowDirty = True
             dirtyRow = RowAt(rowHandle)
+        End Sub
+
+        ''' <summary>The focus leaving the grid: the editor's value goes to its row, the row's edit is ended (a new row added) and RowUpdated raised.</summary>
+        Friend Sub CloseEditorAndPost()
+            If dgv.IsCurrentCellInEditMode AndAlso Not dgv.EndEdit() Then Return
+            If bs Is Nothing OrElse Not rowDirty Then Return
+            bs.EndEdit()
+            PostRow()
         End Sub
 
         ''' <summary>RowUpdated for the row changed since the last post (raised when the focus leaves it).</summary>
