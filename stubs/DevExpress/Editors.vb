@@ -304,7 +304,7 @@ Namespace DevExpress.XtraEditors
                 value = If(value, "")
                 If Box.Text <> value Then
                     Box.Text = value
-                ElseIf fEditValue Is Nothing AndAlso value <> "" Then
+                ElseIf fEditValue Is Nothing Then
                     SetEditValue(Properties.ParseEditText(value), False)
                 End If
                 fLastGood = Box.Text
