@@ -208,9 +208,10 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The caption; while it is hidden the group box (which paints Text) gets none.</summary>
         Public Overrides Property Text As String
             Get
-                Return fText
+                Return If(fShowCaption, fText, "")
             End Get
             Set(ByVal value As String)
                 fText = If(value, "")
