@@ -806,7 +806,6 @@ Partial Class PFP010
         Me.BtnSave.Size = New System.Drawing.Size(95, 39)
         Me.BtnSave.TabIndex = 4
         Me.BtnSave.Text = "SAVE"
-        Me.BtnSave.Visible = False
         '
         'GroupControl3
         '

@@ -509,7 +509,6 @@ Partial Class PFP011
         Me.BtnSave.Size = New System.Drawing.Size(95, 39)
         Me.BtnSave.TabIndex = 5
         Me.BtnSave.Text = "SAVE"
-        Me.BtnSave.Visible = False
         '
         'GroupControl3
         '

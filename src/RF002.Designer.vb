@@ -182,7 +182,6 @@ Partial Class RF002
         Me.BtnSave.Size = New System.Drawing.Size(95, 39)
         Me.BtnSave.TabIndex = 21
         Me.BtnSave.Text = "SAVE"
-        Me.BtnSave.Visible = False
         '
         'PanelControl2
         '

@@ -98,6 +98,7 @@ Public Class RF002
                 TbxUpdateTime.Text = drcus("UPDATE_TIME").ToString
 
                 BtnSave.Text = "Update"
+                BtnCancel.Visible = True
                 If ChkCANCEL.Checked = True Then
                     BtnCancel.Text = "RE-USE"
                     ChkCANCEL.Checked = True

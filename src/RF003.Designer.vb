@@ -189,7 +189,6 @@ Partial Class RF003
         Me.BtnSave.Size = New System.Drawing.Size(95, 39)
         Me.BtnSave.TabIndex = 28
         Me.BtnSave.Text = "SAVE"
-        Me.BtnSave.Visible = False
         '
         'PanelControl2
         '

@@ -167,6 +167,7 @@ Public Class RF003
                 ' NULL.
                 ChkCANCEL.Checked = IIf(Rdr("CANCEL_FLAG").ToString = "*", True, False)
                 BtnCancel.Text = IIf(ChkCANCEL.Checked, "RE-USE", "DELETE")
+                BtnCancel.Visible = True
             Else
                 BtnSave.Text = "ADD"
 
