@@ -40,12 +40,9 @@ Public Class MasterFileTests
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Presses a button that the screen's designer hides (Save and Cancel on RF002, RF003, PFP010 and
-    ''' PFP011 ship with Visible = False, so as shipped these screens only look up): shows it, then clicks.
-    ''' </summary>
+    ''' <summary>Presses a button, which the screen must be showing.</summary>
     Friend Shared Sub Press(ByVal B As Button)
-        B.Visible = True
+        Assert.True(B.Visible, B.Name & " is not shown")
         B.PerformClick()
     End Sub
 
