@@ -89,14 +89,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
-        ''' <summary>Sets the current value of a parameter field, adding the field if the report does not list it.</summary>
-        Public Sub SetParameterValue(ByVal name As String, ByVal val As Object)
-            Dim f As ParameterFieldDefinition = DataDefinition.ParameterFields(name)
-            Dim vals As New ParameterValues
-            vals.AddValue(val)
-            f.ApplyCurrentValues(vals)
-        End Sub
-
         ''' <summary>Opens (and closes) a connection with each table's logon; a failing logon throws.</summary>
         Public Sub VerifyDatabase()
             For Each t As Table In Database.Tables
@@ -105,12 +97,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Dim b As New SqlConnectionStringBuilder()
                 b.DataSource = ci.ServerName
                 b.InitialCatalog = ci.DatabaseName
-                If ci.IntegratedSecurity Then
-                    b.IntegratedSecurity = True
-                Else
-                    b.UserID = ci.UserID
-                    b.Password = ci.Password
-                End If
+                b.UserID = ci.UserID
+                b.Password = ci.Password
                 b.ConnectTimeout = 15
                 Using cn As New SqlConnection(b.ConnectionString)
                     cn.Open()
@@ -128,7 +116,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 lines.Add("Table     : " & t.Name & If(t.Location <> t.Name, "  (" & t.Location & ")", ""))
                 lines.Add("Server    : " & ci.ServerName)
                 lines.Add("Catalog   : " & ci.DatabaseName)
-                lines.Add("User      : " & If(ci.IntegratedSecurity, "(integrated security)", ci.UserID))
+                lines.Add("User      : " & ci.UserID)
             Next
             If PrintOptions.PrinterName <> "" Then lines.Add("Printer   : " & PrintOptions.PrinterName)
             If PrintOptions.PaperSize <> PaperSize.DefaultPaperSize Then lines.Add("Paper     : " & PrintOptions.PaperSize.ToString())
@@ -275,25 +263,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ParameterFieldDefinition
         Implements IParameterField
-        Private _name As String
         Private _values As New ParameterValues
         Friend Sub New(ByVal fieldName As String)
-            _name = fieldName
+            Name = fieldName
         End Sub
-        Public ReadOnly Property Name As String Implements IParameterField.Name
-            Get
-                Return _name
-            End Get
-        End Property
-        Public Property ParameterFieldName As String Implements IParameterField.ParameterFieldName
-            Get
-                Return _name
-            End Get
-            Set(ByVal value As String)
-                _name = value
-            End Set
-        End Property
-        Public Property CurrentValues As ParameterValues Implements IParameterField.CurrentValues
+        Public ReadOnly Property Name As String
+        Public Property CurrentValues As ParameterValues
             Get
                 Return _values
             End Get
@@ -301,9 +276,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 _values = If(value, New ParameterValues)
             End Set
         End Property
-        Public Sub ApplyCurrentValues(ByVal currentValues As ParameterValues)
-            Me.CurrentValues = currentValues
-        End Sub
     End Class
 
     Public Class ReportDefinition
@@ -321,7 +293,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Default Public Overloads ReadOnly Property Item(ByVal index As Integer) As Section
             Get
                 While Count <= index
-                    Add(New Section("Section" & (Count + 1).ToString()))
+                    Add(New Section)
                 End While
                 Return MyBase.Item(index)
             End Get
@@ -329,10 +301,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class Section
-        Friend Sub New(ByVal sectionName As String)
-            Name = sectionName
-        End Sub
-        Public ReadOnly Property Name As String
     End Class
 
     ''' <summary>Draws a report's page lines, page after page, for printing and preview.</summary>

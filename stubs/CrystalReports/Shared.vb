@@ -5,30 +5,17 @@ Imports System.Collections.Generic
 Namespace CrystalDecisions.Shared
 
     Public Enum ConnectionInfoType
-        Unknown = 0
         SQL = 1
-        CRQE = 2
     End Enum
 
     ' Numbers follow the printer paper numbers, as ReportViewerMini.ForcePaperSize casts them.
     Public Enum PaperSize
         DefaultPaperSize = 0
-        PaperLetter = 1
-        PaperLegal = 5
-        PaperA3 = 8
         PaperA4 = 9
-        PaperA5 = 11
-        PaperB4 = 12
-        PaperB5 = 13
         PaperFanfoldUS = 39
     End Enum
 
     Public Enum PaperSource
-        Upper = 1
-        Lower = 2
-        Middle = 3
-        Manual = 4
-        Envelope = 5
         Auto = 7
         Tractor = 8
     End Enum
@@ -39,7 +26,6 @@ Namespace CrystalDecisions.Shared
         Public Property DatabaseName As String = ""
         Public Property UserID As String = ""
         Public Property Password As String = ""
-        Public Property IntegratedSecurity As Boolean
         Public Property AllowCustomConnection As Boolean
         Public Property Type As ConnectionInfoType = ConnectionInfoType.SQL
     End Class
@@ -49,18 +35,9 @@ Namespace CrystalDecisions.Shared
         Public Property ConnectionInfo As New ConnectionInfo
     End Class
 
-    Public Class TableLogOnInfos
-        Inherits List(Of TableLogOnInfo)
-    End Class
-
-    Public MustInherit Class ParameterValue
-        Public MustOverride ReadOnly Property Text As String
-    End Class
-
     Public Class ParameterDiscreteValue
-        Inherits ParameterValue
         Public Property Value As Object
-        Public Overrides ReadOnly Property Text As String
+        Public ReadOnly Property Text As String
             Get
                 If Value Is Nothing OrElse IsDBNull(Value) Then Return ""
                 If TypeOf Value Is Date Then Return CDate(Value).ToString("dd/MM/yyyy")
@@ -70,7 +47,7 @@ Namespace CrystalDecisions.Shared
     End Class
 
     Public Class ParameterValues
-        Inherits List(Of ParameterValue)
+        Inherits List(Of ParameterDiscreteValue)
         Public Overloads Sub AddValue(ByVal value As Object)
             Dim v As New ParameterDiscreteValue
             v.Value = value
@@ -80,7 +57,7 @@ Namespace CrystalDecisions.Shared
         Public ReadOnly Property Text As String
             Get
                 Dim parts As New List(Of String)
-                For Each v As ParameterValue In Me
+                For Each v As ParameterDiscreteValue In Me
                     parts.Add(v.Text)
                 Next
                 Return String.Join(", ", parts.ToArray())
@@ -88,22 +65,14 @@ Namespace CrystalDecisions.Shared
         End Property
     End Class
 
+    ''' <summary>What the typed report classes' Parameter_X properties return.</summary>
     Public Interface IParameterField
-        ReadOnly Property Name As String
-        Property ParameterFieldName As String
-        Property CurrentValues As ParameterValues
     End Interface
 
     ''' <summary>A parameter name with the values a caller gives it.</summary>
     Public Class ParameterField
-        Implements IParameterField
-        Public Property ParameterFieldName As String = "" Implements IParameterField.ParameterFieldName
-        Public Property CurrentValues As New ParameterValues Implements IParameterField.CurrentValues
-        Public ReadOnly Property Name As String Implements IParameterField.Name
-            Get
-                Return ParameterFieldName
-            End Get
-        End Property
+        Public Property ParameterFieldName As String = ""
+        Public Property CurrentValues As New ParameterValues
     End Class
 
     Public Class ParameterFields
@@ -119,19 +88,6 @@ Namespace CrystalDecisions.Shared
             Next
             Return Nothing
         End Function
-        Default Public Overloads ReadOnly Property Item(ByVal fieldName As String) As ParameterField
-            Get
-                Return Find(fieldName)
-            End Get
-        End Property
-        Default Public Overloads Property Item(ByVal index As Integer) As ParameterField
-            Get
-                Return MyBase.Item(index)
-            End Get
-            Set(ByVal value As ParameterField)
-                MyBase.Item(index) = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>Named in the report classes' toolbox attributes only.</summary>

@@ -103,7 +103,7 @@ Namespace CrystalDecisions.Windows.Forms
                 Return
             End If
             For Each pf As ParameterField In _parameterFieldInfo
-                If pf.CurrentValues.Count > 0 Then rpt.DataDefinition.ParameterFields(pf.ParameterFieldName).ApplyCurrentValues(pf.CurrentValues)
+                If pf.CurrentValues.Count > 0 Then rpt.DataDefinition.ParameterFields(pf.ParameterFieldName).CurrentValues = pf.CurrentValues
             Next
             _page.Text = String.Join(Environment.NewLine, rpt.PageLines(_parameterFieldInfo).ToArray())
         End Sub

@@ -10,55 +10,39 @@ Namespace DevExpress.XtraBars
 
     Public Enum BarItemVisibility
         Always = 0
-        Never = 1
         OnlyInCustomizing = 2
         OnlyInRuntime = 3
     End Enum
 
     Public Enum BarItemLinkAlignment
         [Default] = 0
-        Left = 1
         Right = 2
     End Enum
 
     Public Enum BarDockStyle
         None = 0
-        Left = 1
         Top = 2
-        Right = 3
         Bottom = 4
-        Standalone = 5
     End Enum
 
     <Flags>
     Public Enum BarCanDockStyle
         None = 0
-        Floating = 1
-        Left = 2
-        Top = 4
-        Right = 8
         Bottom = 16
-        Standalone = 32
         All = 63
     End Enum
 
     <Flags>
     Public Enum BarLinkUserDefines
         None = 0
-        Caption = 1
-        Glyph = 2
-        PaintStyle = 4
-        Width = 8
-        KeyTip = 16
     End Enum
 
     Public Class ItemClickEventArgs
         Inherits EventArgs
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
 
-        Public Sub New(ByVal item As BarItem, ByVal link As BarItemLink)
-            Me.Item = item : Me.Link = link
+        Public Sub New(ByVal item As BarItem)
+            Me.Item = item
         End Sub
     End Class
 
@@ -67,26 +51,17 @@ Namespace DevExpress.XtraBars
     ''' <summary>One appearance of an item in a bar or a sub menu, with the strip entry showing it.</summary>
     Public Class BarItemLink
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
         Public Property StripItem As ToolStripItem
 
         Public Sub New(ByVal item As BarItem)
             Me.Item = item
         End Sub
-
-        Public ReadOnly Property Caption As String
-            Get
-                Return Item.Caption
-            End Get
-        End Property
     End Class
 
     ''' <summary>A link as the designer lists it: the item, and whether a separator comes before it.</summary>
     Public Class LinkPersistInfo
         Public Property Item As BarItem
         Public Property BeginGroup As Boolean
-        Public Property UserDefine As BarLinkUserDefines
-        Public Property Visible As Boolean = True
 
         Public Sub New(ByVal item As BarItem)
             Me.Item = item
@@ -96,9 +71,9 @@ Namespace DevExpress.XtraBars
             Me.Item = item : Me.BeginGroup = beginGroup
         End Sub
 
-        ''' <summary>The flag values count only where userDefine names them (None: the item's own settings).</summary>
+        ''' <summary>The designer passes None (the item's own settings) for userDefine.</summary>
         Public Sub New(ByVal userDefine As BarLinkUserDefines, ByVal beginGroup As Boolean, ByVal item As BarItem, ByVal visible As Boolean)
-            Me.UserDefine = userDefine : Me.Item = item : Me.BeginGroup = beginGroup
+            Me.Item = item : Me.BeginGroup = beginGroup
         End Sub
     End Class
 
@@ -113,7 +88,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Menu As New AppearanceObject
         Public ReadOnly Property MenuBar As New AppearanceObject
         Public ReadOnly Property MenuCaption As New AppearanceObject
-        Public ReadOnly Property SideStrip As New AppearanceObject
     End Class
 
     ''' <summary>Base of the bar items: Caption, Enabled, Visibility and ItemClick, shown by every link.</summary>
@@ -128,8 +102,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public Property Id As Integer
         Public Property Tag As Object
-        Public Property Hint As String = ""
-        Public Property Glyph As Image
         Public Property Alignment As BarItemLinkAlignment
         Public Property Manager As BarManager
         Public ReadOnly Property Appearance As New AppearanceObject
@@ -169,12 +141,6 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Public ReadOnly Property Links As ReadOnlyCollection(Of BarItemLink)
-            Get
-                Return fLinks.AsReadOnly()
-            End Get
-        End Property
-
         ''' <summary>Makes the strip entry for a new link of this item.</summary>
         Friend Function CreateLink(ByVal inMenuBar As Boolean) As BarItemLink
             Dim link As New BarItemLink(Me)
@@ -186,7 +152,7 @@ Namespace DevExpress.XtraBars
 
         Protected Overridable Function CreateStripItem(ByVal link As BarItemLink, ByVal inMenuBar As Boolean) As ToolStripItem
             Dim mi As New ToolStripMenuItem(fCaption)
-            AddHandler mi.Click, Sub() PerformClick(link)
+            AddHandler mi.Click, Sub() PerformClick()
             Return mi
         End Function
 
@@ -200,15 +166,12 @@ Namespace DevExpress.XtraBars
             si.Text = fCaption.Replace("&", "&&")
             si.Enabled = fEnabled
             si.Visible = IsVisibleAtRuntime
-            If Glyph IsNot Nothing Then si.Image = Glyph
-            If Not String.IsNullOrEmpty(Hint) Then si.ToolTipText = Hint
         End Sub
 
         ''' <summary>Raises ItemClick (as a click on the item's entry does) when the item is enabled.</summary>
-        Public Sub PerformClick(Optional ByVal link As BarItemLink = Nothing)
+        Public Sub PerformClick()
             If Not fEnabled Then Return
-            If link Is Nothing AndAlso fLinks.Count > 0 Then link = fLinks(0)
-            Dim e As New ItemClickEventArgs(Me, link)
+            Dim e As New ItemClickEventArgs(Me)
             OnItemClick(e)
         End Sub
 
@@ -254,7 +217,7 @@ Namespace DevExpress.XtraBars
             Dim lbl As New ToolStripStatusLabel(Caption)
             lbl.TextAlign = If(TextAlignment = StringAlignment.Far, ContentAlignment.MiddleRight, If(TextAlignment = StringAlignment.Center, ContentAlignment.MiddleCenter, ContentAlignment.MiddleLeft))
             lbl.Spring = Not inMenuBar
-            AddHandler lbl.Click, Sub() PerformClick(link)
+            AddHandler lbl.Click, Sub() PerformClick()
             Return lbl
         End Function
     End Class
@@ -296,7 +259,6 @@ Namespace DevExpress.XtraBars
         Public Property UseWholeRow As Boolean
         Public Property MultiLine As Boolean
         Public Property DrawDragBorder As Boolean = True
-        Public Property DrawSizeGrip As Boolean
     End Class
 
     ''' <summary>A bar of the manager (main menu, status bar or tool bar) and its links.</summary>
@@ -312,8 +274,6 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property OptionsBar As New OptionsBar
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LinksPersistInfo As New LinksInfo
-        ''' <summary>The strip built for this bar at the manager's EndInit.</summary>
-        Public Property Strip As ToolStrip
     End Class
 
     Public Class Bars
@@ -359,7 +319,6 @@ Namespace DevExpress.XtraBars
         Public Property StatusBar As Bar
         Public Property MaxItemId As Integer
         Public Property DockWindowTabFont As Font
-        Public Property AllowCustomization As Boolean = True
         Public ReadOnly Property Bars As New Bars
         Public ReadOnly Property Items As New BarItems
         Public ReadOnly Property DockControls As New BarDockControls
@@ -390,7 +349,6 @@ Namespace DevExpress.XtraBars
                     target.Add(New ToolStripSeparator)
                 End If
                 Dim link = lp.Item.CreateLink(inMenuBar)
-                link.BeginGroup = lp.BeginGroup
                 If lp.Item.Alignment = BarItemLinkAlignment.Right Then link.StripItem.Alignment = ToolStripItemAlignment.Right
                 target.Add(link.StripItem)
             Next
@@ -426,7 +384,6 @@ Namespace DevExpress.XtraBars
                     strip.Text = b.Text
                     If b.Appearance.Font IsNot Nothing Then strip.Font = b.Appearance.Font
                     AddLinks(strip.Items, b.LinksPersistInfo, b IsNot StatusBar)
-                    b.Strip = strip
                     Form.Controls.Add(strip)
                     Dim f = TryCast(Form, Form)
                     If f IsNot Nothing AndAlso TypeOf strip Is MenuStrip Then f.MainMenuStrip = DirectCast(strip, MenuStrip)

@@ -1,6 +1,6 @@
-' Stand-in for DevExpress.XtraEditors XtraForm, XtraUserControl, SimpleButton, LabelControl
-' (LabelAutoSizeMode), PanelControl, GroupControl, SplitContainerControl, ProgressBarControl
-' (RepositoryItemProgressBar), MarqueeProgressBarControl, XtraMessageBox, NavigatorButton and
+' Stand-in for DevExpress.XtraEditors XtraForm, SimpleButton, LabelControl
+' (LabelAutoSizeMode), PanelControl, GroupControl, ProgressBarControl
+' (RepositoryItemProgressBar), NavigatorButton and
 ' NavigatorButtonClickEventArgs: the plain Windows Forms control nearest to each.
 Imports System.ComponentModel
 Imports DevExpress.LookAndFeel
@@ -33,24 +33,6 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Function GetAllowSkin() As Boolean
             Return Not DesignMode AndAlso LookAndFeel.UseDefaultLookAndFeel
         End Function
-
-        ''' <summary>True when the form would be drawn with a skin.</summary>
-        Public ReadOnly Property AllowSkin As Boolean
-            Get
-                Return GetAllowSkin()
-            End Get
-        End Property
-    End Class
-
-    Public Class XtraUserControl
-        Inherits UserControl
-
-        Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-
-        Public Sub New()
-            AddHandler Appearance.Changed, Sub() Appearance.ApplyTo(Me)
-        End Sub
     End Class
 
     Public Class SimpleButton
@@ -155,7 +137,6 @@ Namespace DevExpress.XtraEditors
         Private fInit As Integer
         Public ReadOnly Property Appearance As New AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
-        Public Property ContentImage As Image
 
         Public Sub New()
             MyBase.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -235,55 +216,11 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>Two panels (Panel1, Panel2) with a splitter between them.</summary>
-    Public Class SplitContainerControl
-        Inherits SplitContainer
-        Implements ISupportInitialize
-
-        Private fInit As Integer
-        Public Property Horizontal As Boolean
-            Get
-                Return Orientation = Orientation.Vertical
-            End Get
-            Set(ByVal value As Boolean)
-                Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
-            End Set
-        End Property
-
-        Public Property SplitterPosition As Integer
-            Get
-                Return SplitterDistance
-            End Get
-            Set(ByVal value As Integer)
-                If value > 0 Then SplitterDistance = value
-            End Set
-        End Property
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            fInit += 1
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-            fInit = Math.Max(0, fInit - 1)
-        End Sub
-    End Class
-
-    ''' <summary>A progress bar: Position between Properties.Minimum and Maximum, Increment, Reset.</summary>
+    ''' <summary>A progress bar: Position between Minimum and Maximum, Increment, Reset.</summary>
     Public Class ProgressBarControl
         Inherits ProgressBar
 
         Public ReadOnly Property Properties As New Repository.RepositoryItemProgressBar
-
-        Public Sub New()
-            AddHandler Properties.PropertiesChanged, AddressOf ApplyRange
-            ApplyRange(Me, EventArgs.Empty)
-        End Sub
-
-        Private Sub ApplyRange(ByVal sender As Object, ByVal e As EventArgs)
-            Minimum = Properties.Minimum
-            Maximum = Math.Max(Properties.Minimum, Properties.Maximum)
-            MyBase.Step = Properties.Step
-        End Sub
 
         Public Property Position As Integer
             Get
@@ -313,38 +250,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Class MarqueeProgressBarControl
-        Inherits ProgressBar
-
-        Public Sub New()
-            Style = ProgressBarStyle.Marquee
-            MarqueeAnimationSpeed = 50
-        End Sub
-    End Class
-
-    ''' <summary>Message boxes as MessageBox shows them.</summary>
-    Public NotInheritable Class XtraMessageBox
-        Public Shared Function Show(ByVal text As String) As DialogResult
-            Return MessageBox.Show(text)
-        End Function
-
-        Public Shared Function Show(ByVal text As String, ByVal caption As String) As DialogResult
-            Return MessageBox.Show(text, caption)
-        End Function
-
-        Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
-        End Function
-
-        Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(text, caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(ByVal owner As IWin32Window, ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon)
-        End Function
-    End Class
-
     Public Enum NavigatorButtonType
         First = 0
         PrevPage = 1
@@ -357,7 +262,6 @@ Namespace DevExpress.XtraEditors
         Edit = 8
         EndEdit = 9
         CancelEdit = 10
-        Custom = 11
     End Enum
 
     ''' <summary>A button of a data navigator (a grid's embedded navigator).</summary>
@@ -365,12 +269,9 @@ Namespace DevExpress.XtraEditors
         Public Property ButtonType As NavigatorButtonType
         Public Property Visible As Boolean = True
         Public Property Enabled As Boolean = True
-        Public Property Hint As String = ""
-        Public Property Tag As Object
 
         Public Sub New(ByVal type As NavigatorButtonType)
             ButtonType = type
-            Hint = type.ToString()
         End Sub
     End Class
 
@@ -393,29 +294,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemProgressBar
         Inherits RepositoryItem
-        Private fMax As Integer = 100
-        Private fMin As Integer
-        Public Property [Step] As Integer = 10
-        Public Property ShowTitle As Boolean
-        Public Property PercentView As Boolean = True
-
-        Public Property Maximum As Integer
-            Get
-                Return fMax
-            End Get
-            Set(ByVal value As Integer)
-                fMax = value : RaisePropertiesChanged()
-            End Set
-        End Property
-
-        Public Property Minimum As Integer
-            Get
-                Return fMin
-            End Get
-            Set(ByVal value As Integer)
-                fMin = value : RaisePropertiesChanged()
-            End Set
-        End Property
     End Class
 
 End Namespace

@@ -10,19 +10,12 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum ButtonPredefines
         Glyph = 0
         Close = 1
-        Right = 2
-        Left = 3
-        Up = 4
         Down = 5
         Ellipsis = 6
         Combo = 7
         Minus = 8
         Plus = 9
-        OK = 10
         Delete = 11
-        Undo = 12
-        Redo = 13
-        Search = 14
         Clear = 15
         DropDown = 16
     End Enum
@@ -30,7 +23,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum TextEditStyles
         Standard = 0
         DisableTextEditor = 1
-        HideTextEditor = 2
     End Enum
 
     Public Enum BorderStyles
@@ -41,7 +33,6 @@ Namespace DevExpress.XtraEditors.Controls
         HotFlat = 4
         UltraFlat = 5
         Style3D = 6
-        Office2003 = 7
     End Enum
 
     Public Enum StyleIndeterminate
@@ -58,9 +49,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
         Public Property IsLeft As Boolean
-        Public Property Alignment As DevExpress.Utils.HorzAlignment
         Public Property Image As Image
-        Public Property Tag As Object
 
         Public Sub New()
             Me.New(ButtonPredefines.Ellipsis)
@@ -72,7 +61,7 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public Sub New(ByVal kind As ButtonPredefines, ByVal caption As String, ByVal width As Integer, ByVal enabled As Boolean, ByVal visible As Boolean, ByVal isLeft As Boolean, ByVal alignment As DevExpress.Utils.HorzAlignment, ByVal image As Image)
             Me.Kind = kind : Me.Caption = caption : Me.Width = width : Me.Enabled = enabled
-            Me.Visible = visible : Me.IsLeft = isLeft : Me.Alignment = alignment : Me.Image = image
+            Me.Visible = visible : Me.IsLeft = isLeft : Me.Image = image
         End Sub
 
         ''' <summary>What the button shows: its caption, else a sign for its kind.</summary>
@@ -120,7 +109,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property FormatString As String = ""
         Public Property Visible As Boolean = True
         Public Property Alignment As DevExpress.Utils.HorzAlignment
-        Public Property SortOrder As DevExpress.Data.ColumnSortOrder
 
         Public Sub New()
             Me.New("")
@@ -141,7 +129,7 @@ Namespace DevExpress.XtraEditors.Controls
         Public Sub New(ByVal fieldName As String, ByVal caption As String, ByVal width As Integer, ByVal formatType As DevExpress.Utils.FormatType, ByVal formatString As String, ByVal visible As Boolean, ByVal alignment As DevExpress.Utils.HorzAlignment, ByVal sortOrder As DevExpress.Data.ColumnSortOrder)
             Me.New(fieldName, caption, width)
             Me.FormatType = formatType : Me.FormatString = formatString : Me.Visible = visible
-            Me.Alignment = alignment : Me.SortOrder = sortOrder
+            Me.Alignment = alignment
         End Sub
     End Class
 
@@ -166,7 +154,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Value As Object
         Public Property Description As String = ""
         Public Property Enabled As Boolean = True
-        Public Property Tag As Object
 
         Public Sub New()
             Me.New(Nothing, "")
@@ -217,14 +204,13 @@ Namespace DevExpress.XtraEditors.Controls
         End Function
     End Class
 
-    ''' <summary>EditValueChanging data: the value in place, the one coming, and Cancel to refuse it.</summary>
+    ''' <summary>EditValueChanging data: the value coming, and Cancel to refuse it.</summary>
     Public Class ChangingEventArgs
         Inherits CancelEventArgs
-        Public ReadOnly Property OldValue As Object
         Public Property NewValue As Object
 
-        Public Sub New(ByVal oldValue As Object, ByVal newValue As Object)
-            Me.OldValue = oldValue : Me.NewValue = newValue
+        Public Sub New(ByVal newValue As Object)
+            Me.NewValue = newValue
         End Sub
     End Class
 
@@ -265,15 +251,11 @@ Namespace DevExpress.XtraEditors.Mask
         Numeric = 3
         RegEx = 4
         Regular = 5
-        Simple = 6
-        Custom = 7
     End Enum
 
     Public Enum AutoCompleteType
         [Default] = 0
         None = 1
-        Strong = 2
-        Optimistic = 3
     End Enum
 
     ''' <summary>An editor's input mask: the kind (MaskType) and the mask itself (EditMask).</summary>
@@ -282,10 +264,6 @@ Namespace DevExpress.XtraEditors.Mask
         Private fMask As String = ""
         Public Property ShowPlaceHolders As Boolean = True
         Public Property AutoComplete As AutoCompleteType = AutoCompleteType.Default
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
-        Public Property SaveLiteral As Boolean = True
-        Public Property UseMaskAsDisplayFormat As Boolean
         Public Event Changed As EventHandler
 
         Public Property MaskType As MaskType
@@ -309,7 +287,7 @@ Namespace DevExpress.XtraEditors.Mask
         Public Sub Assign(ByVal source As MaskProperties)
             If source Is Nothing Then Return
             fType = source.fType : fMask = source.fMask : ShowPlaceHolders = source.ShowPlaceHolders
-            AutoComplete = source.AutoComplete : UseMaskAsDisplayFormat = source.UseMaskAsDisplayFormat
+            AutoComplete = source.AutoComplete
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 

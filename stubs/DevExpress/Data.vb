@@ -32,10 +32,7 @@ Namespace DevExpress.Data
         Public Property FieldValue As Object
         Public Property TotalValue As Object
         Public Property RowHandle As Integer
-        Public Property GroupRowHandle As Integer
-        Public Property GroupLevel As Integer
         Public Property Row As Object
-        Public Property TotalValueReady As Boolean
 
         Public Sub New()
             Me.New(CustomSummaryProcess.Start, Nothing, Nothing, Nothing, 0)

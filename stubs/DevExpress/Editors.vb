@@ -108,7 +108,7 @@ Namespace DevExpress.XtraEditors
                 If fromCode Then RefreshDisplay()
                 Return True
             End If
-            Dim e As New ChangingEventArgs(fEditValue, value)
+            Dim e As New ChangingEventArgs(value)
             OnEditValueChanging(e)
             If e.Cancel Then
                 RefreshDisplay()
@@ -194,12 +194,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public ReadOnly Property IsEditorActive As Boolean
-            Get
-                Return ContainsFocus
-            End Get
-        End Property
-
         Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
             MyBase.OnGotFocus(e)
             Dim t = FocusTarget()
@@ -248,10 +242,6 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing AndAlso fProperties IsNot Nothing AndAlso fProperties.OwnerEdit Is Me Then fProperties.Dispose()
             MyBase.Dispose(disposing)
-        End Sub
-
-        Public Overridable Sub SelectAll()
-            Me.Select()
         End Sub
     End Class
 
@@ -392,10 +382,6 @@ Namespace DevExpress.XtraEditors
             Return False
         End Function
 
-        Public Overrides Sub SelectAll()
-            Box.SelectAll()
-        End Sub
-
         Public Shadows Sub [Select](ByVal start As Integer, ByVal length As Integer)
             Box.Select(Math.Min(start, Box.TextLength), Math.Max(0, Math.Min(length, Box.TextLength - Math.Min(start, Box.TextLength))))
         End Sub
@@ -403,43 +389,6 @@ Namespace DevExpress.XtraEditors
         Public Sub ScrollToCaret()
             Box.ScrollToCaret()
         End Sub
-
-        Public Sub DeselectAll()
-            Box.DeselectAll()
-        End Sub
-
-        Public Property SelectionStart As Integer
-            Get
-                Return Box.SelectionStart
-            End Get
-            Set(ByVal value As Integer)
-                Box.SelectionStart = value
-            End Set
-        End Property
-
-        Public Property SelectionLength As Integer
-            Get
-                Return Box.SelectionLength
-            End Get
-            Set(ByVal value As Integer)
-                Box.SelectionLength = value
-            End Set
-        End Property
-
-        Public Property SelectedText As String
-            Get
-                Return Box.SelectedText
-            End Get
-            Set(ByVal value As String)
-                Box.SelectedText = value
-            End Set
-        End Property
-
-        Public ReadOnly Property MaskBox As TextBox
-            Get
-                Return Box
-            End Get
-        End Property
     End Class
 
     Public Class MemoEdit
@@ -551,8 +500,6 @@ Namespace DevExpress.XtraEditors
 
         Private fDrop As ToolStripDropDown
         Public Event Popup As EventHandler
-        Public Event QueryPopUp As CancelEventHandler
-        Public Event Closed As EventHandler
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemPopupContainerEdit
@@ -586,16 +533,12 @@ Namespace DevExpress.XtraEditors
         Public Sub ShowPopup()
             Dim pc = Properties.PopupControl
             If pc Is Nothing OrElse IsPopupOpen Then Return
-            Dim q As New CancelEventArgs
-            RaiseEvent QueryPopUp(Me, q)
-            If q.Cancel Then Return
             If fDrop Is Nothing Then
                 If pc.Parent IsNot Nothing Then pc.Parent.Controls.Remove(pc)
                 pc.Visible = True
                 Dim host As New ToolStripControlHost(pc) With {.AutoSize = False, .Margin = Padding.Empty, .Padding = Padding.Empty, .Size = pc.Size}
                 fDrop = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty}
                 fDrop.Items.Add(host)
-                AddHandler fDrop.Closed, Sub() RaiseEvent Closed(Me, EventArgs.Empty)
             End If
             pc.Visible = True
             RaiseEvent Popup(Me, EventArgs.Empty)
@@ -604,10 +547,6 @@ Namespace DevExpress.XtraEditors
 
         Public Sub ClosePopup()
             If fDrop IsNot Nothing AndAlso fDrop.Visible Then fDrop.Close()
-        End Sub
-
-        Public Sub CancelPopup()
-            ClosePopup()
         End Sub
     End Class
 
@@ -622,7 +561,6 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private fInit As Integer
-        Public Property OwnerEdit As PopupContainerEdit
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             fInit += 1

@@ -16,7 +16,6 @@ Namespace DevExpress.XtraEditors
         Protected ReadOnly Combo As ComboBox
         Private fLastIndex As Integer = -1
         Public Event SelectedIndexChanged As EventHandler
-        Public Event SelectedValueChanged As EventHandler
 
         Public Sub New()
             Combo = New ComboBox With {.Dock = DockStyle.Fill, .DropDownStyle = ComboBoxStyle.DropDown, .IntegralHeight = True}
@@ -87,16 +86,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property SelectedItem As Object
-            Get
-                Dim i = SelectedIndex
-                Return If(i >= 0, Properties.Items(i), Nothing)
-            End Get
-            Set(ByVal value As Object)
-                EditValue = value
-            End Set
-        End Property
-
         Public Overrides Property Text As String
             Get
                 If Combo Is Nothing Then Return MyBase.Text
@@ -122,7 +111,6 @@ Namespace DevExpress.XtraEditors
             If i = fLastIndex Then Return
             fLastIndex = i
             RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnPropertiesChanged()
@@ -164,11 +152,6 @@ Namespace DevExpress.XtraEditors
             Finally
                 fUpdating -= 1
             End Try
-        End Sub
-
-        Public Sub ShowPopup()
-            If Combo.CanFocus Then Combo.Focus()
-            Combo.DroppedDown = True
         End Sub
 
         Public Sub ClosePopup()
@@ -222,23 +205,6 @@ Namespace DevExpress.XtraEditors
             If row Is Nothing Then Return Nothing
             Return RepositoryItemLookUpEdit.GetRowField(row, fieldName)
         End Function
-
-        Public Function GetColumnValue(ByVal column As LookUpColumnInfo) As Object
-            Return GetColumnValue(column.FieldName)
-        End Function
-
-        Public Function GetSelectedDataRow() As Object
-            Return Properties.GetDataSourceRowByKeyValue(fEditValue)
-        End Function
-
-        Public Property ItemIndex As Integer
-            Get
-                Return Properties.GetRowIndexByKeyValue(fEditValue)
-            End Get
-            Set(ByVal value As Integer)
-                EditValue = If(value >= 0, Properties.GetKeyValue(value), Nothing)
-            End Set
-        End Property
 
         Public Overrides Property Text As String
             Get
@@ -367,12 +333,6 @@ Namespace DevExpress.XtraEditors
             End Try
         End Sub
 
-        Public Sub ShowPopup()
-            EnsureItems()
-            If Combo.CanFocus Then Combo.Focus()
-            Combo.DroppedDown = True
-        End Sub
-
         Public Sub ClosePopup()
             Combo.DroppedDown = False
         End Sub
@@ -386,7 +346,6 @@ Namespace DevExpress.XtraEditors
         Protected ReadOnly Box As CheckBox
         Private fLastState As CheckState = CheckState.Unchecked
         Public Event CheckedChanged As EventHandler
-        Public Event CheckStateChanged As EventHandler
 
         Public Sub New()
             fEditValue = False
@@ -456,7 +415,6 @@ Namespace DevExpress.XtraEditors
             If st = fLastState Then Return
             Dim wasChecked = fLastState = CheckState.Checked
             fLastState = st
-            RaiseEvent CheckStateChanged(Me, EventArgs.Empty)
             If wasChecked <> (st = CheckState.Checked) Then RaiseEvent CheckedChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -464,7 +422,6 @@ Namespace DevExpress.XtraEditors
             If Box Is Nothing Then Return
             Box.Text = Properties.Caption
             Box.AutoCheck = Not Properties.ReadOnly
-            Box.ThreeState = Properties.AllowGrayed
             MyBase.OnPropertiesChanged()
         End Sub
 
@@ -478,10 +435,6 @@ Namespace DevExpress.XtraEditors
             Finally
                 fUpdating -= 1
             End Try
-        End Sub
-
-        Public Sub Toggle()
-            Checked = Not Checked
         End Sub
     End Class
 

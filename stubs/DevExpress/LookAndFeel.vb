@@ -8,9 +8,6 @@ Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
         Flat = 0
-        UltraFlat = 1
-        Style3D = 2
-        Office2003 = 3
         Skin = 4
     End Enum
 
@@ -19,24 +16,10 @@ Namespace DevExpress.LookAndFeel
         Public Property SkinName As String = "DevExpress Style"
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
-        Public Event StyleChanged As EventHandler
 
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
             Get
                 Return fDefault
-            End Get
-        End Property
-
-        Public Sub SetSkinStyle(ByVal skinName As String)
-            Me.SkinName = skinName : Style = LookAndFeelStyle.Skin : UseDefaultLookAndFeel = False
-            RaiseEvent StyleChanged(Me, EventArgs.Empty)
-        End Sub
-
-        ''' <summary>The settings in force: this object's, or the application default's.</summary>
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                Return If(UseDefaultLookAndFeel AndAlso Me IsNot fDefault, fDefault.SkinName, SkinName)
             End Get
         End Property
     End Class
@@ -66,7 +49,6 @@ Namespace DevExpress.XtraTabbedMdi
 
     Public Class MdiPageAppearance
         Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
         Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 

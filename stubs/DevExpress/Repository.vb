@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress.XtraEditors.Repository (RepositoryItem and RepositoryItemTextEdit,
 ' ButtonEdit, MemoEdit, ComboBox, LookUpEdit, PopupContainerEdit, CheckEdit, RadioGroup) and
 ' DevExpress.XtraEditors.Controls.ComboBoxItemCollection: the settings ("Properties") an editor
-' works by, shared by an editor on a form and by grid cells (CreateEditor).
+' works by, shared by an editor on a form and by grid cells.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Globalization
@@ -77,11 +77,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AutoHeight As Boolean = True
         Public Property AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Public Property Tag As Object
-        Public Property AllowFocused As Boolean = True
         Public ReadOnly Property Appearance As New AppearanceObject
-        Public ReadOnly Property AppearanceDisabled As New AppearanceObject
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property EditFormat As New FormatInfo
         ''' <summary>The editor these settings belong to (Nothing for a grid's repository item).</summary>
@@ -110,25 +106,8 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public ReadOnly Property IsLoading As Boolean
-            Get
-                Return fInit > 0
-            End Get
-        End Property
-
-        Public Overridable ReadOnly Property EditorTypeName As String
-            Get
-                Return "TextEdit"
-            End Get
-        End Property
-
         Protected Sub OnPropertiesChanged()
             If fInit = 0 Then RaiseEvent PropertiesChanged(Me, EventArgs.Empty)
-        End Sub
-
-        ''' <summary>Lets a derived item (or a grid) signal that settings changed.</summary>
-        Public Sub RaisePropertiesChanged()
-            OnPropertiesChanged()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -139,27 +118,6 @@ Namespace DevExpress.XtraEditors.Repository
             If fInit > 0 Then fInit -= 1
             OnPropertiesChanged()
         End Sub
-
-        Public Sub BeginUpdate()
-            fInit += 1
-        End Sub
-
-        Public Sub EndUpdate()
-            EndInit()
-        End Sub
-
-        ''' <summary>A new editor of the matching kind, its Properties copied from these (data sources shared).</summary>
-        Public Overridable Function CreateEditor() As BaseEdit
-            Dim ed = NewEditor()
-            ed.Properties.BeginInit()
-            ed.Properties.Assign(Me)
-            ed.Properties.EndInit()
-            Return ed
-        End Function
-
-        Protected Overridable Function NewEditor() As BaseEdit
-            Return New TextEdit
-        End Function
 
         Public Overridable Sub Assign(ByVal item As RepositoryItem)
             If item Is Nothing Then Return
@@ -201,7 +159,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private fMaxLength As Integer
         Public ReadOnly Property Mask As New DevExpress.XtraEditors.Mask.MaskProperties
         Public Property CharacterCasing As CharacterCasing = CharacterCasing.Normal
-        Public Property ValidateOnEnterKey As Boolean
 
         Public Sub New()
             AddHandler Mask.Changed, Sub() OnPropertiesChanged()
@@ -224,10 +181,6 @@ Namespace DevExpress.XtraEditors.Repository
                 fMaxLength = value : OnPropertiesChanged()
             End Set
         End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New TextEdit
-        End Function
 
         Public Overrides Sub Assign(ByVal item As RepositoryItem)
             Dim t = TryCast(item, RepositoryItemTextEdit)
@@ -314,16 +267,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "ButtonEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New ButtonEdit
-        End Function
-
         Friend Sub RaiseButtonClick(ByVal sender As Object, ByVal e As ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
         End Sub
@@ -343,43 +286,16 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemTextEdit
         Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
         Public Property WordWrap As Boolean = True
-        Public Property AcceptsReturn As Boolean = True
 
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "MemoEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New MemoEdit
-        End Function
-    End Class
-
-    Public Class RepositoryItemPopupBase
-        Inherits RepositoryItemButtonEdit
-        Public Property DropDownRows As Integer = 7
-        Public Property ShowPopupCloseButton As Boolean = True
-        Public Property PopupSizeable As Boolean = True
     End Class
 
     Public Class RepositoryItemComboBox
-        Inherits RepositoryItemPopupBase
+        Inherits RepositoryItemButtonEdit
         Public ReadOnly Property Items As New ComboBoxItemCollection
 
         Public Sub New()
             AddHandler Items.CollectionChanged, Sub() OnPropertiesChanged()
         End Sub
-
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "ComboBoxEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New ComboBoxEdit
-        End Function
 
         Public Overrides Sub Assign(ByVal item As RepositoryItem)
             Dim c = TryCast(item, RepositoryItemComboBox)
@@ -394,18 +310,8 @@ Namespace DevExpress.XtraEditors.Repository
     End Class
 
     Public Class RepositoryItemPopupContainerEdit
-        Inherits RepositoryItemPopupBase
+        Inherits RepositoryItemButtonEdit
         Public Property PopupControl As PopupContainerControl
-
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "PopupContainerEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New PopupContainerEdit
-        End Function
 
         Public Overrides Sub Assign(ByVal item As RepositoryItem)
             Dim p = TryCast(item, RepositoryItemPopupContainerEdit)
@@ -416,7 +322,7 @@ Namespace DevExpress.XtraEditors.Repository
 
     ''' <summary>Lookup settings: the rows of DataSource, the key field (ValueMember) and the shown field (DisplayMember).</summary>
     Public Class RepositoryItemLookUpEdit
-        Inherits RepositoryItemPopupBase
+        Inherits RepositoryItemButtonEdit
         Private fSource As Object
         Private fValueMember As String = ""
         Private fDisplayMember As String = ""
@@ -425,20 +331,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowFooter As Boolean = True
         Public Property ShowHeader As Boolean = True
         Public Property ShowLines As Boolean = True
-        Public Property BestFitMode As Integer
-        Public Property SearchMode As Integer
-        Public Property PopupWidth As Integer
-        Public Event DataSourceChanged As EventHandler
-
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "LookUpEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New LookUpEdit
-        End Function
 
         Public Property DataSource As Object
             Get
@@ -476,7 +368,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
 
         Private Sub DataChanged()
-            RaiseEvent DataSourceChanged(Me, EventArgs.Empty)
             OnPropertiesChanged()
         End Sub
 
@@ -577,10 +468,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return GetRowField(fList(rowIndex), fieldName)
         End Function
 
-        Public Function GetDataSourceValue(ByVal column As LookUpColumnInfo, ByVal rowIndex As Integer) As Object
-            Return GetDataSourceValue(column.FieldName, rowIndex)
-        End Function
-
         ''' <summary>One column per field of the data source.</summary>
         Public Sub PopulateColumns()
             Columns.Clear()
@@ -637,10 +524,7 @@ Namespace DevExpress.XtraEditors.Repository
         Private fCaption As String = ""
         Public Property ValueChecked As Object = True
         Public Property ValueUnchecked As Object = False
-        Public Property ValueGrayed As Object
         Public Property NullStyle As StyleIndeterminate = StyleIndeterminate.Grayed
-        Public Property AllowGrayed As Boolean
-        Public Property GlyphAlignment As HorzAlignment = HorzAlignment.Default
 
         Public Property Caption As String
             Get
@@ -651,22 +535,12 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "CheckEdit"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New CheckEdit
-        End Function
-
         ''' <summary>The check state a value stands for (ValueChecked / ValueUnchecked / other).</summary>
         Public Function ValueToCheckState(ByVal value As Object) As CheckState
             If RadioGroupItemCollection.ValuesEqual(value, ValueChecked) Then Return CheckState.Checked
             If RadioGroupItemCollection.ValuesEqual(value, ValueUnchecked) Then Return CheckState.Unchecked
             If TypeOf value Is Boolean Then Return If(CBool(value), CheckState.Checked, CheckState.Unchecked)
-            If AllowGrayed OrElse NullStyle = StyleIndeterminate.Grayed Then Return CheckState.Indeterminate
+            If NullStyle = StyleIndeterminate.Grayed Then Return CheckState.Indeterminate
             Return CheckState.Unchecked
         End Function
 
@@ -675,7 +549,7 @@ Namespace DevExpress.XtraEditors.Repository
                 Case CheckState.Checked : Return ValueChecked
                 Case CheckState.Unchecked : Return ValueUnchecked
             End Select
-            Return ValueGrayed
+            Return Nothing
         End Function
 
         Public Overrides Function GetDisplayText(ByVal editValue As Object) As String
@@ -686,7 +560,7 @@ Namespace DevExpress.XtraEditors.Repository
             Dim c = TryCast(item, RepositoryItemCheckEdit)
             If c IsNot Nothing Then
                 fCaption = c.fCaption : ValueChecked = c.ValueChecked : ValueUnchecked = c.ValueUnchecked
-                ValueGrayed = c.ValueGrayed : NullStyle = c.NullStyle : AllowGrayed = c.AllowGrayed
+                NullStyle = c.NullStyle
             End If
             MyBase.Assign(item)
         End Sub
@@ -700,16 +574,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub New()
             AddHandler Items.CollectionChanged, Sub() OnPropertiesChanged()
         End Sub
-
-        Public Overrides ReadOnly Property EditorTypeName As String
-            Get
-                Return "RadioGroup"
-            End Get
-        End Property
-
-        Protected Overrides Function NewEditor() As BaseEdit
-            Return New RadioGroup
-        End Function
 
         Public Overrides Function GetDisplayText(ByVal editValue As Object) As String
             Dim i = Items.GetItemIndexByValue(editValue)

@@ -1,5 +1,5 @@
-' Stand-in for DevExpress.XtraTab (XtraTabControl, XtraTabPage, XtraTabPageCollection,
-' TabPageChangedEventArgs) on a Windows Forms TabControl; a page with PageVisible = False is taken
+' Stand-in for DevExpress.XtraTab (XtraTabControl, XtraTabPage, XtraTabPageCollection)
+' on a Windows Forms TabControl; a page with PageVisible = False is taken
 ' off the tabs and put back at its place when shown again.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -9,7 +9,6 @@ Namespace DevExpress.XtraTab
 
     Public Class PageAppearance
         Public ReadOnly Property Header As New AppearanceObject
-        Public ReadOnly Property HeaderActive As New AppearanceObject
         Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 
@@ -17,7 +16,6 @@ Namespace DevExpress.XtraTab
         Inherits TabPage
 
         Private fVisible As Boolean = True
-        Private fEnabled As Boolean = True
         Public ReadOnly Property Appearance As New PageAppearance
         Public Property Image As Image
         Public Property TabControl As XtraTabControl
@@ -30,16 +28,6 @@ Namespace DevExpress.XtraTab
                 If fVisible = value Then Return
                 fVisible = value
                 If TabControl IsNot Nothing Then TabControl.SyncPages()
-            End Set
-        End Property
-
-        Public Property PageEnabled As Boolean
-            Get
-                Return fEnabled
-            End Get
-            Set(ByVal value As Boolean)
-                fEnabled = value
-                For Each c As Control In Controls : c.Enabled = value : Next
             End Set
         End Property
     End Class
@@ -85,18 +73,6 @@ Namespace DevExpress.XtraTab
         End Sub
     End Class
 
-    Public Class TabPageChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property PrevPage As XtraTabPage
-        Public ReadOnly Property Page As XtraTabPage
-
-        Public Sub New(ByVal prevPage As XtraTabPage, ByVal page As XtraTabPage)
-            Me.PrevPage = prevPage : Me.Page = page
-        End Sub
-    End Class
-
-    Public Delegate Sub TabPageChangedEventHandler(ByVal sender As Object, ByVal e As TabPageChangedEventArgs)
-
     Public Class XtraTabControl
         Inherits TabControl
         Implements ISupportInitialize
@@ -104,14 +80,11 @@ Namespace DevExpress.XtraTab
         Private ReadOnly fPages As XtraTabPageCollection
         Private fSyncing As Integer
         Private fInit As Integer
-        Private fLast As XtraTabPage
         Private fPendingSelect As XtraTabPage
         Public ReadOnly Property AppearancePage As New PageAppearance
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property HeaderAutoFill As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowTabHeader As DefaultBoolean = DefaultBoolean.Default
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Event SelectedPageChanged As TabPageChangedEventHandler
 
         Public Sub New()
             fPages = New XtraTabPageCollection(Me)
@@ -152,7 +125,6 @@ Namespace DevExpress.XtraTab
             Finally
                 fSyncing -= 1
             End Try
-            CheckSelection()
         End Sub
 
         Friend Sub RemoveShown(ByVal p As XtraTabPage)
@@ -173,32 +145,8 @@ Namespace DevExpress.XtraTab
                 If Not value.PageVisible Then Return
                 If Not MyBase.TabPages.Contains(value) Then SyncPages()
                 If MyBase.TabPages.Contains(value) Then MyBase.SelectedTab = value
-                CheckSelection()
             End Set
         End Property
-
-        Public Property SelectedTabPageIndex As Integer
-            Get
-                Return fPages.IndexOf(SelectedTabPage)
-            End Get
-            Set(ByVal value As Integer)
-                If value >= 0 AndAlso value < fPages.Count Then SelectedTabPage = fPages(value)
-            End Set
-        End Property
-
-        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
-            MyBase.OnSelectedIndexChanged(e)
-            CheckSelection()
-        End Sub
-
-        Private Sub CheckSelection()
-            If fSyncing > 0 Then Return
-            Dim cur = SelectedTabPage
-            If cur Is fLast Then Return
-            Dim prev = fLast
-            fLast = cur
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, cur))
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             fInit += 1

@@ -1,5 +1,5 @@
 ' Stand-in for DevExpress.Utils (AppearanceObject, AppearanceOptions, TextOptions, FormatInfo,
-' FormatType, HorzAlignment, VertAlignment, WordWrap, DefaultBoolean): plain holders of the
+' FormatType, HorzAlignment, DefaultBoolean): plain holders of the
 ' designer's look settings, and FormatInfo which really formats display values.
 Imports System.ComponentModel
 Imports System.Globalization
@@ -13,22 +13,8 @@ Namespace DevExpress.Utils
         Far = 3
     End Enum
 
-    Public Enum VertAlignment
-        [Default] = 0
-        Top = 1
-        Center = 2
-        Bottom = 3
-    End Enum
-
-    Public Enum WordWrap
-        [Default] = 0
-        [Wrap] = 1
-        NoWrap = 2
-    End Enum
-
     Public Enum DefaultBoolean
         [True] = 0
-        [False] = 1
         [Default] = 2
     End Enum
 
@@ -45,13 +31,10 @@ Namespace DevExpress.Utils
         Public Property UseBackColor As Boolean
         Public Property UseBorderColor As Boolean
         Public Property UseTextOptions As Boolean
-        Public Property UseImage As Boolean
     End Class
 
     Public Class TextOptions
         Public Property HAlignment As HorzAlignment = HorzAlignment.Default
-        Public Property VAlignment As VertAlignment = VertAlignment.Default
-        Public Property WordWrap As WordWrap = WordWrap.Default
 
         ''' <summary>The WinForms alignment for HAlignment (Default counts as Near unless told).</summary>
         Public Function ToHorizontal(Optional ByVal dflt As HorizontalAlignment = HorizontalAlignment.Left) As HorizontalAlignment
@@ -126,8 +109,7 @@ Namespace DevExpress.Utils
             fFont = source.fFont : fFore = source.fFore : fBack = source.fBack
             Options.UseFont = source.Options.UseFont : Options.UseForeColor = source.Options.UseForeColor
             Options.UseBackColor = source.Options.UseBackColor : Options.UseTextOptions = source.Options.UseTextOptions
-            TextOptions.HAlignment = source.TextOptions.HAlignment : TextOptions.VAlignment = source.TextOptions.VAlignment
-            TextOptions.WordWrap = source.TextOptions.WordWrap
+            TextOptions.HAlignment = source.TextOptions.HAlignment
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
     End Class

@@ -21,7 +21,7 @@ Public Class SqliteEngine
         SyncLock GetType(SqliteEngine)
             If Not registered Then
                 For Each t In {GetType(TsqlCollation), GetType(TsDateCollation), GetType(FnAdd), GetType(FnConv), GetType(FnNow), GetType(FnPart), GetType(FnDateAdd),
-                               GetType(FnDateDiff), GetType(FnRight), GetType(FnRound), GetType(FnFloor), GetType(FnCeil), GetType(FnIsNum), GetType(FnUdf)}
+                               GetType(FnDateDiff), GetType(FnRight), GetType(FnRound), GetType(FnUdf)}
                     SqliteFunction.RegisterFunction(t)
                 Next
                 registered = True
@@ -178,8 +178,7 @@ Friend Class ProcDef
     Shared Function Parse(text As String) As ProcDef
         Dim t = Lex(text), p = 0
         Dim d As New ProcDef With {.Text = text}
-        p += 1 ' CREATE / ALTER
-        If t(p).IsW("OR") Then p += 2
+        p += 1 ' CREATE
         d.IsFunc = t(p).IsW("FUNCTION") : p += 1
         Do
             d.Name = t(p).T.ToUpperInvariant() : p += 1
@@ -201,15 +200,13 @@ Friend Class ProcDef
                 p += 1
             End If
             Dim def As List(Of Tok) = Nothing, isOut = False
-            If t(p).IsW("VARYING") Then p += 1
             If t(p).IsOp("=") Then
                 p += 1 : def = New List(Of Tok)
                 If t(p).IsOp("-") Then def.Add(t(p)) : p += 1
                 def.Add(t(p)) : p += 1
             End If
-            Do While t(p).IsW("OUTPUT", "OUT", "READONLY")
-                If Not t(p).IsW("READONLY") Then isOut = True
-                p += 1
+            Do While t(p).IsW("OUTPUT", "OUT")
+                isOut = True : p += 1
             Loop
             d.Params.Add(New Object() {nm, TsType.Make(tn, args), def, isOut})
             If t(p).K = TK.Comma Then p += 1
@@ -393,7 +390,7 @@ Friend Class SqlSession
                                   Dim toks = Lex(sql)
                                   Dim i = 0
                                   Do While i < toks.Count AndAlso toks(i).K = TK.Semi : i += 1 : Loop
-                                  If i + 1 < toks.Count AndAlso toks(i).IsW("CREATE", "ALTER") AndAlso toks(i + 1).IsW("PROC", "PROCEDURE", "FUNCTION") Then
+                                  If i + 1 < toks.Count AndAlso toks(i).IsW("CREATE") AndAlso toks(i + 1).IsW("PROC", "PROCEDURE", "FUNCTION") Then
                                       Dim d = Eng.AddProc(cat, sql.Trim())
                                       Using cmd = conn.CreateCommand()
                                           cmd.CommandText = "INSERT OR REPLACE INTO __ts_objects (name, kind, body) VALUES (@n, @k, @b)"
@@ -513,7 +510,7 @@ Friend Class SqlSession
         Next
     End Sub
 
-    ''' <summary>0 = go on, 1 = BREAK, 2 = CONTINUE, 3 = RETURN.</summary>
+    ''' <summary>0 = go on, 1 = BREAK, 3 = RETURN.</summary>
     Private Function Exec(s As St, sc As Scope) As Integer
         Select Case s.Kind
             Case "BLOCK"
@@ -556,18 +553,16 @@ Friend Class SqlSession
                 Dim args As New List(Of Object())
                 For Each a In s.Args
                     Dim vt = CType(a(1), List(Of Tok))
-                    Dim v As Object = If(vt.Count = 1 AndAlso vt(0).K = TK.Word AndAlso Not vt(0).IsW("NULL"), vt(0).T, Eval(vt, sc))
-                    args.Add(New Object() {a(0), v})
+                    args.Add(New Object() {a(0), Eval(vt, sc)})
                 Next
                 Dim outs As Dictionary(Of String, Object) = Nothing
-                Dim rc = CallProc(d, args, sc.Sink, outs)
+                CallProc(d, args, sc.Sink, outs)
                 For i = 0 To s.Args.Count - 1
                     Dim a = s.Args(i), vt = CType(a(1), List(Of Tok))
                     If CBool(a(2)) AndAlso vt.Count = 1 AndAlso vt(0).K = TK.Var Then
                         sc.SetVar(vt(0).T, outs.GetValueOrDefault(If(CStr(a(0)), CStr(d.Params(i)(0)))))
                     End If
                 Next
-                If s.Toks IsNot Nothing Then sc.SetVar(s.Toks(0).T, rc)
             Case "EXECSTR"
                 Dim sql = CStr(Eval(s.Toks, sc))
                 If sql IsNot Nothing Then RunList(New Parser(Lex(sql)).ParseAll(), New Scope With {.Sink = sc.Sink, .NoCount = sc.NoCount})
@@ -575,14 +570,7 @@ Friend Class SqlSession
                 Dim args = SplitComma(Tree(s.Toks))
                 Dim msg = CStr(Coerce(Eval(Flat(args(0)), sc), TsType.Make("NVARCHAR")))
                 Dim sev = If(args.Count > 1, CInt(Coerce(Eval(Flat(args(1)), sc), TsType.Make("INT"))), 16)
-                Dim k = 3
-                Dim rx As New Text.RegularExpressions.Regex("%[-+ 0#]*\d*(\.\d+)?[sdiuxX]")
-                msg = rx.Replace(If(msg, ""), Function(m)
-                                                  If k >= args.Count Then Return m.Value
-                                                  k += 1
-                                                  Return NumText(If(Eval(Flat(args(k - 1)), sc), "(null)"))
-                                              End Function)
-                If sev >= 11 Then Throw New TsError(msg, 50000)
+                If sev >= 11 Then Throw New TsError(If(msg, ""), 50000)
             Case "BEGINTRAN"
                 BeginTransaction()
             Case "COMMIT"
@@ -593,7 +581,6 @@ Friend Class SqlSession
                 If tranCount = 0 Then Throw New TsError("The ROLLBACK TRANSACTION request has no corresponding BEGIN TRANSACTION.", 3903)
                 RollbackTransaction()
             Case "BREAK" : Return 1
-            Case "CONTINUE" : Return 2
         End Select
         Return 0
     End Function

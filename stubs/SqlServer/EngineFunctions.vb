@@ -10,18 +10,16 @@ Friend Module Conv
     ReadOnly DateFormats As String() = {"yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm",
         "yyyyMMdd", "yyyyMMdd HH:mm:ss", "yyyy/MM/dd", "yyyy/MM/dd HH:mm:ss", "MMM d yyyy h:mmtt", "MMM d yyyy", "d MMM yyyy HH:mm:ss:fff", "d MMM yyyy HH:mm:ss", "d MMM yyyy",
         "M/d/yyyy", "M/d/yyyy H:mm:ss", "M/d/yyyy h:mm:ss tt", "HH:mm:ss"}
-    ReadOnly DateFormats103 As String() = {"d/M/yyyy", "d/M/yyyy H:mm:ss", "d/M/yyyy H:mm"}
 
     Function IsNull(o As Object) As Boolean
         Return o Is Nothing OrElse TypeOf o Is DBNull
     End Function
 
-    Function TryDate(o As Object, ByRef d As DateTime, Optional style As Integer = -1) As Boolean
+    Function TryDate(o As Object, ByRef d As DateTime) As Boolean
         If TypeOf o Is DateTime Then d = CDate(o) : Return True
         If Not TypeOf o Is String Then Return False
         Dim s = CStr(o).Trim()
         If s = "" Then d = New DateTime(1900, 1, 1) : Return True
-        If style = 103 AndAlso DateTime.TryParseExact(s, DateFormats103, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return True
         Return DateTime.TryParseExact(s, DateFormats, Inv, DateTimeStyles.AllowWhiteSpaces, d)
     End Function
     Function DateText(d As DateTime) As String
@@ -88,7 +86,7 @@ Friend Module Conv
             Dim d As DateTime
             If TypeOf o Is Long OrElse TypeOf o Is Double OrElse TypeOf o Is Integer Then
                 d = New DateTime(1900, 1, 1).AddDays(Convert.ToDouble(o))
-            ElseIf Not TryDate(o, d, style) Then
+            ElseIf Not TryDate(o, d) Then
                 Throw New TsError("Conversion failed when converting date and/or time from character string.", 241)
             End If
             If t.Name = "DATE" Then d = d.Date
@@ -117,15 +115,7 @@ Friend Module Conv
     Function DateStyle(d As DateTime, style As Integer) As String
         Select Case style
             Case 103 : Return d.ToString("dd/MM/yyyy", Inv)
-            Case 101 : Return d.ToString("MM/dd/yyyy", Inv)
-            Case 104 : Return d.ToString("dd.MM.yyyy", Inv)
-            Case 105 : Return d.ToString("dd-MM-yyyy", Inv)
-            Case 111 : Return d.ToString("yyyy/MM/dd", Inv)
-            Case 112 : Return d.ToString("yyyyMMdd", Inv)
-            Case 23 : Return d.ToString("yyyy-MM-dd", Inv)
-            Case 108 : Return d.ToString("HH:mm:ss", Inv)
-            Case 20, 120 : Return d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
-            Case 21, 121 : Return d.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
+            Case 20 : Return d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
             Case 13, 113 : Return d.ToString("dd ", Inv) & Mon(d.Month - 1) & d.ToString(" yyyy HH:mm:ss:fff", Inv)
             Case Else
                 Dim h = d.Hour Mod 12
@@ -243,15 +233,8 @@ Friend Class FnPart
         If a(1) Is Nothing Then Return Nothing
         If Not TryDate(a(1), d) Then Throw New TsError("Conversion failed when converting date and/or time from character string.", 241)
         Select Case CStr(a(0))
-            Case "YEAR", "YY", "YYYY" : Return CLng(d.Year)
-            Case "MONTH", "MM", "M" : Return CLng(d.Month)
-            Case "DAY", "DD", "D" : Return CLng(d.Day)
-            Case "HOUR", "HH" : Return CLng(d.Hour)
-            Case "MINUTE", "MI", "N" : Return CLng(d.Minute)
-            Case "SECOND", "SS", "S" : Return CLng(d.Second)
-            Case "WEEKDAY", "DW" : Return CLng(d.DayOfWeek) + 1
-            Case "DAYOFYEAR", "DY", "Y" : Return CLng(d.DayOfYear)
-            Case "QUARTER", "QQ", "Q" : Return CLng((d.Month - 1) \ 3 + 1)
+            Case "YEAR" : Return CLng(d.Year)
+            Case "MONTH" : Return CLng(d.Month)
         End Select
         Throw New TsError("Invalid date part " & CStr(a(0)) & ".")
     End Function
@@ -266,13 +249,7 @@ Friend Class FnDateAdd
         If Not TryDate(a(2), d) Then Throw New TsError("Conversion failed when converting date and/or time from character string.", 241)
         Dim n = CInt(Math.Truncate(ToDbl(a(1))))
         Select Case CStr(a(0))
-            Case "YEAR", "YY", "YYYY" : d = d.AddYears(n)
-            Case "MONTH", "MM", "M" : d = d.AddMonths(n)
-            Case "QUARTER", "QQ", "Q" : d = d.AddMonths(3 * n)
-            Case "HOUR", "HH" : d = d.AddHours(n)
-            Case "MINUTE", "MI", "N" : d = d.AddMinutes(n)
-            Case "SECOND", "SS", "S" : d = d.AddSeconds(n)
-            Case "WEEK", "WK", "WW" : d = d.AddDays(7 * n)
+            Case "MONTH" : d = d.AddMonths(n)
             Case Else : d = d.AddDays(n)
         End Select
         Return DateText(d)
@@ -286,14 +263,7 @@ Friend Class FnDateDiff
         Dim d1, d2 As DateTime
         If a(1) Is Nothing OrElse a(2) Is Nothing Then Return Nothing
         If Not TryDate(a(1), d1) OrElse Not TryDate(a(2), d2) Then Throw New TsError("Conversion failed when converting date and/or time from character string.", 241)
-        Select Case CStr(a(0))
-            Case "YEAR", "YY", "YYYY" : Return CLng(d2.Year - d1.Year)
-            Case "MONTH", "MM", "M" : Return CLng((d2.Year - d1.Year) * 12 + d2.Month - d1.Month)
-            Case "HOUR", "HH" : Return CLng(Math.Floor((d2 - d1).TotalHours))
-            Case "MINUTE", "MI", "N" : Return CLng(Math.Floor((d2 - d1).TotalMinutes))
-            Case "SECOND", "SS", "S" : Return CLng(Math.Floor((d2 - d1).TotalSeconds))
-            Case Else : Return CLng((d2.Date - d1.Date).TotalDays)
-        End Select
+        Return CLng((d2.Date - d1.Date).TotalDays)
     End Function
 End Class
 
@@ -313,35 +283,8 @@ Friend Class FnRound
     Protected Overrides Function Run(a() As Object) As Object
         If a(0) Is Nothing OrElse a(1) Is Nothing Then Return Nothing
         Dim n = CInt(ToDbl(a(1))), v = ToDec(a(0))
-        If n >= 0 Then v = Math.Round(v, Math.Min(n, 28), MidpointRounding.AwayFromZero) Else v = Math.Round(v / CDec(10 ^ -n), MidpointRounding.AwayFromZero) * CDec(10 ^ -n)
+        v = Math.Round(v, Math.Min(n, 28), MidpointRounding.AwayFromZero)
         Return If(TypeOf a(0) Is Long, CObj(CLng(v)), CObj(CDbl(v)))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsfloor", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Friend Class FnFloor
-    Inherits TsFunc
-    Protected Overrides Function Run(a() As Object) As Object
-        Return If(a(0) Is Nothing, Nothing, CObj(Math.Floor(ToDbl(a(0)))))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsceil", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Friend Class FnCeil
-    Inherits TsFunc
-    Protected Overrides Function Run(a() As Object) As Object
-        Return If(a(0) Is Nothing, Nothing, CObj(Math.Ceiling(ToDbl(a(0)))))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsisnum", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Friend Class FnIsNum
-    Inherits TsFunc
-    Protected Overrides Function Run(a() As Object) As Object
-        Dim d As Double
-        If a(0) Is Nothing Then Return 0L
-        If Not TypeOf a(0) Is String Then Return 1L
-        Return If(Double.TryParse(CStr(a(0)).Trim(), NumberStyles.Float, CultureInfo.InvariantCulture, d), 1L, 0L)
     End Function
 End Class
 

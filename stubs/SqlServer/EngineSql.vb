@@ -53,12 +53,11 @@ Friend Class TsType
         Dim t As New TsType With {.Name = name.ToUpperInvariant()}
         Select Case t.Name
             Case "INTEGER" : t.Name = "INT"
-            Case "NUMERIC", "DEC" : t.Name = "DECIMAL"
+            Case "NUMERIC" : t.Name = "DECIMAL"
             Case "MONEY" : t.Name = "DECIMAL" : t.P = 19 : t.S = 4
             Case "SMALLMONEY" : t.Name = "DECIMAL" : t.P = 10 : t.S = 4
-            Case "REAL", "DOUBLE" : t.Name = "FLOAT"
-            Case "SMALLDATETIME", "DATETIME2", "DATETIMEOFFSET" : t.Name = "DATETIME"
-            Case "SYSNAME" : t.Name = "NVARCHAR" : t.Len = 128
+            Case "REAL" : t.Name = "FLOAT"
+            Case "SMALLDATETIME" : t.Name = "DATETIME"
         End Select
         If args IsNot Nothing AndAlso args.Count > 0 Then
             If t.Name = "DECIMAL" Then
@@ -74,12 +73,12 @@ Friend Class TsType
     End Function
     ReadOnly Property IsChar As Boolean
         Get
-            Return Name.Contains("CHAR") OrElse Name.Contains("TEXT") OrElse Name = "UNIQUEIDENTIFIER" OrElse Name = "XML"
+            Return Name.Contains("CHAR") OrElse Name.Contains("TEXT")
         End Get
     End Property
     ReadOnly Property IsDate As Boolean
         Get
-            Return Name = "DATETIME" OrElse Name = "DATE" OrElse Name = "TIME"
+            Return Name = "DATETIME" OrElse Name = "DATE"
         End Get
     End Property
     ReadOnly Property IsInt As Boolean
@@ -211,7 +210,7 @@ Friend Module TSql
                     Case ";"c : r.Add(New Tok(TK.Semi, ";"))
                     Case Else
                         Dim two = If(i + 1 < n, s.Substring(i, 2), "")
-                        If two = "<=" OrElse two = ">=" OrElse two = "<>" OrElse two = "!=" OrElse two = "!<" OrElse two = "!>" OrElse two = "||" OrElse two = "+=" OrElse two = "-=" Then
+                        If two = "<=" OrElse two = ">=" OrElse two = "<>" OrElse two = "!=" Then
                             r.Add(New Tok(TK.Op, two)) : i += 1
                         Else
                             r.Add(New Tok(TK.Op, c.ToString()))
@@ -309,7 +308,6 @@ Friend Class Parser
             Case "BEGIN"
                 p += 1
                 If Cur().IsW("TRAN", "TRANSACTION") Then p += 1 : SkipName() : s.Kind = "BEGINTRAN" : Return s
-                If Cur().IsW("TRY", "CATCH") Then Throw New TsError("TRY/CATCH is not supported by the stand-in.")
                 s.Kind = "BLOCK" : s.Body = New List(Of St)
                 Do
                     Do While p < t.Count AndAlso Cur().K = TK.Semi : p += 1 : Loop
@@ -353,12 +351,7 @@ Friend Class Parser
                     s.Name = Cur().T : p += 1
                     Dim op = Cur().T : p += 1
                     s.Toks = Expr(False)
-                    If op = "+=" OrElse op = "-=" Then
-                        s.Toks.Insert(0, New Tok(TK.LP, "(")) : s.Toks.Add(New Tok(TK.RP, ")"))
-                        s.Toks.InsertRange(0, {New Tok(TK.Var, s.Name), New Tok(TK.Op, op.Substring(0, 1))})
-                    ElseIf op <> "=" Then
-                        Throw Err()
-                    End If
+                    If op <> "=" Then Throw Err()
                 Else
                     s.Kind = "SETOPT" : s.Name = Cur().U : p += 1
                     s.Toks = Expr(False)
@@ -378,7 +371,6 @@ Friend Class Parser
                     s.Toks = t.GetRange(a, p - a) : p += 1
                     Return s
                 End If
-                If Cur().K = TK.Var AndAlso p + 1 < t.Count AndAlso t(p + 1).IsOp("=") Then s.Toks = New List(Of Tok) From {Cur()} : p += 2
                 Do
                     If Cur().K = TK.Word OrElse Cur().K = TK.QId Then s.Name = Cur().T : p += 1 Else Throw Err()
                     If Cur().K = TK.Dot Then p += 1 Else Exit Do
@@ -405,21 +397,13 @@ Friend Class Parser
                     p += 1
                 Loop While d > 0
                 s.Toks = t.GetRange(a, p - a - 1)
-                If Cur().IsW("WITH") Then
-                    p += 1
-                    Do While Cur().IsW("NOWAIT", "LOG", "SETERROR") OrElse Cur().K = TK.Comma : p += 1 : Loop
-                End If
-            Case "PRINT"
-                p += 1 : s.Toks = Expr(False)
             Case "COMMIT", "ROLLBACK"
                 p += 1
-                If Cur().IsW("TRAN", "TRANSACTION", "WORK") Then p += 1
+                If Cur().IsW("TRAN", "TRANSACTION") Then p += 1
                 SkipName()
-            Case "BREAK", "CONTINUE"
+            Case "BREAK"
                 p += 1
-            Case "USE"
-                p += 2 : s.Kind = "NOP"
-            Case "SELECT", "INSERT", "UPDATE", "DELETE", "TRUNCATE", "CREATE", "DROP", "ALTER", "WITH"
+            Case "SELECT", "INSERT", "UPDATE", "DELETE", "TRUNCATE", "CREATE", "DROP"
                 s.Kind = "SQL"
                 Dim e = StmtEnd(p)
                 s.Toks = t.GetRange(p, e - p) : p = e
@@ -484,7 +468,7 @@ Friend Class Parser
                         Case "SET"
                             If first = "UPDATE" AndAlso Not sawSet Then sawSet = True Else Return j
                         Case Else
-                            If StmtKw.Contains(k.U) AndAlso Not (first = "DROP" AndAlso k.U = "IF" AndAlso prev.IsW("TABLE", "PROCEDURE", "PROC", "FUNCTION", "VIEW", "INDEX") AndAlso j + 1 < t.Count AndAlso t(j + 1).IsW("EXISTS")) Then Return j
+                            If StmtKw.Contains(k.U) Then Return j
                     End Select
                 End If
                 prev = k
@@ -513,7 +497,6 @@ Friend Class Tr
         "EXISTS", "CASE", "WHEN", "THEN", "ELSE", "END", "AS", "ON", "JOIN", "LEFT", "RIGHT", "INNER", "OUTER", "FULL", "CROSS", "GROUP", "ORDER",
         "BY", "HAVING", "UNION", "ALL", "DISTINCT", "INSERT", "INTO", "VALUES", "UPDATE", "SET", "DELETE", "ASC", "DESC", "ESCAPE", "TABLE",
         "CREATE", "DROP", "EXCEPT", "INTERSECT", "LIMIT", "INDEX", "UNIQUE", "IF", "COLLATE", "TOP"})
-    Private Shared ReadOnly Hints As New HashSet(Of String)({"NOLOCK", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "READPAST", "TABLOCK", "TABLOCKX", "NOWAIT", "READUNCOMMITTED", "XLOCK", "PAGLOCK", "READCOMMITTED"})
 
     Sub New(s As SqlSession, v As Scope)
         Me.S = s : Vars = v
@@ -523,7 +506,6 @@ Friend Class Tr
         Dim L = Tree(toks)
         If L.Count > 2 AndAlso L(0).IsW("CREATE") AndAlso L(1).IsW("TABLE") Then Return CreateTable(L)
         If L.Count > 2 AndAlso L(0).IsW("DROP") AndAlso L(1).IsW("TABLE") AndAlso Not L(2).IsW("IF") Then L.InsertRange(2, {W("IF"), W("EXISTS")})
-        If L.Count > 2 AndAlso L(0).IsW("CREATE") Then L.RemoveAll(Function(n) n.IsW("CLUSTERED", "NONCLUSTERED"))
         If L.Count > 3 AndAlso L(0).IsW("UPDATE", "DELETE") Then L = JoinDml(L)
         Return Level(L, True)
     End Function
@@ -542,7 +524,7 @@ Friend Class Tr
         If fromI < 0 Then Return L
         Dim whereI = L.FindIndex(fromI, Function(n) n.IsW("WHERE"))
         If whereI < 0 Then whereI = L.Count
-        Dim tgt = L.GetRange(a, If(upd, setI, fromI) - a).TakeWhile(Function(n) n.Kids Is Nothing AndAlso Not n.IsW("WITH")).ToList()
+        Dim tgt = L.GetRange(a, If(upd, setI, fromI) - a).TakeWhile(Function(n) n.Kids Is Nothing).ToList()
         Dim tname = tgt.Last().T.T
         Dim F = L.GetRange(fromI + 1, whereI - fromI - 1), Wh = L.Skip(whereI + 1).ToList()
         Dim real As List(Of Nd) = Nothing, corr = tname
@@ -551,7 +533,7 @@ Friend Class Tr
             Dim e = k + 1
             Do While e + 1 < F.Count AndAlso F(e).IsK(TK.Dot) : e += 2 : Loop
             Dim nm = F.GetRange(k, e - k), al = If(e < F.Count AndAlso F(e).IsW("AS"), e + 1, e)
-            Dim alias1 = If(al < F.Count AndAlso (F(al).IsK(TK.QId) OrElse (F(al).IsK(TK.Word) AndAlso Not Kw.Contains(F(al).T.U) AndAlso Not F(al).IsW("WITH"))), F(al).T.T, Nothing)
+            Dim alias1 = If(al < F.Count AndAlso (F(al).IsK(TK.QId) OrElse (F(al).IsK(TK.Word) AndAlso Not Kw.Contains(F(al).T.U))), F(al).T.T, Nothing)
             If String.Equals(If(alias1, nm.Last().T.T), tname, StringComparison.OrdinalIgnoreCase) Then real = nm : Exit For
         Next
         If real Is Nothing Then
@@ -571,11 +553,10 @@ Friend Class Tr
         End If
         Dim cols As New List(Of Nd), vals As New List(Of Nd) From {W("SELECT")}
         For Each it In SplitComma(L.GetRange(setI + 1, fromI - setI - 1))
-            Dim o = it.FindIndex(Function(n) n.Kids Is Nothing AndAlso (n.T.IsOp("=") OrElse n.T.IsOp("+=") OrElse n.T.IsOp("-=")))
+            Dim o = it.FindIndex(Function(n) n.Kids Is Nothing AndAlso n.T.IsOp("="))
             If o < 1 OrElse it(0).IsK(TK.Var) Then Throw New TsError("UPDATE ... FROM: only SET column = expression is supported by the stand-in.")
             If cols.Count > 0 Then cols.Add(New Nd With {.T = New Tok(TK.Comma, ",")}) : vals.Add(New Nd With {.T = New Tok(TK.Comma, ",")})
             cols.Add(it(o - 1))
-            If it(o).T.T <> "=" Then vals.AddRange({New Nd With {.T = New Tok(TK.QId, corr)}, New Nd With {.T = New Tok(TK.Dot, ".")}, it(o - 1), New Nd With {.T = New Tok(TK.Op, it(o).T.T.Substring(0, 1))}})
             vals.Add(G(it.Skip(o + 1).ToList()))
         Next
         vals.Add(W("FROM")) : vals.AddRange(F) : vals.Add(W("WHERE"))
@@ -602,12 +583,6 @@ Friend Class Tr
 
     Function Level(src As List(Of Nd), top As Boolean) As String
         Dim L As New List(Of Nd)(src)
-        For h = L.Count - 1 To 0 Step -1
-            If L(h).Kids IsNot Nothing AndAlso L(h).Kids.Count > 0 AndAlso L(h).Kids.All(Function(x) x.IsK(TK.Comma) OrElse (x.Kids Is Nothing AndAlso x.T.K = TK.Word AndAlso Hints.Contains(x.T.U))) Then
-                L.RemoveAt(h)
-                If h > 0 AndAlso L(h - 1).IsW("WITH") Then L.RemoveAt(h - 1)
-            End If
-        Next
         If L.Count > 1 Then
             If L(0).IsW("DELETE") AndAlso Not L(1).IsW("FROM") Then L.Insert(1, W("FROM"))
             If L(0).IsW("INSERT") AndAlso Not L(1).IsW("INTO") Then L.Insert(1, W("INTO"))
@@ -633,7 +608,7 @@ Friend Class Tr
                 Case TK.Num : U.Add(New Un(k.T, True))
                 Case TK.Var : U.Add(New Un(VarRef(k.T), True))
                 Case TK.Op
-                    U.Add(New Un(If(k.T = "!<", ">=", If(k.T = "!>", "<=", k.T)), False, k.T))
+                    U.Add(New Un(k.T, False, k.T))
                 Case TK.Comma : U.Add(New Un(",", False))
                 Case TK.Semi, TK.Dot
                 Case TK.Word, TK.QId
@@ -693,7 +668,7 @@ Friend Class Tr
     Private Shared Function TermStart(U As List(Of Un), p As Integer) As Boolean
         If p >= U.Count Then Return False
         If U(p).Opnd Then Return True
-        Return (U(p).Op = "-" OrElse U(p).Op = "+" OrElse U(p).Op = "~") AndAlso (p = 0 OrElse Not U(p - 1).Opnd) AndAlso TermStart(U, p + 1)
+        Return (U(p).Op = "-" OrElse U(p).Op = "+") AndAlso (p = 0 OrElse Not U(p - 1).Opnd) AndAlso TermStart(U, p + 1)
     End Function
     Private Shared Function Term(U As List(Of Un), ByRef p As Integer) As String
         Dim sb As New StringBuilder
@@ -721,9 +696,8 @@ Friend Class Tr
         If j < L.Count AndAlso L(j).IsW("DISTINCT", "ALL") Then j += 1
         Dim lim As String = Nothing
         If j + 1 < L.Count AndAlso L(j).IsW("TOP") Then
-            lim = If(L(j + 1).Kids Is Nothing, L(j + 1).T.T, "(" & Level(L(j + 1).Kids, False) & ")")
+            lim = L(j + 1).T.T
             L.RemoveRange(j, 2)
-            If j < L.Count AndAlso L(j).IsW("PERCENT") Then L.RemoveAt(j)
         End If
         Dim e = j
         Do While e < L.Count AndAlso Not IsEndOfList(L(e)) : e += 1 : Loop
@@ -768,8 +742,6 @@ Friend Class Tr
         Select Case v
             Case "@@ROWCOUNT" : Used.Add("@__ROWCOUNT") : Return "@__ROWCOUNT"
             Case "@@TRANCOUNT" : Used.Add("@__TRANCOUNT") : Return "@__TRANCOUNT"
-            Case "@@ERROR", "@@SPID" : Return "0"
-            Case "@@IDENTITY" : Return "last_insert_rowid()"
         End Select
         Dim t = If(Vars Is Nothing, Nothing, Vars.TypeFor(v))
         If t Is Nothing Then Throw New TsError("Must declare the scalar variable """ & v & """.", 137)
@@ -809,7 +781,7 @@ Friend Class Tr
         End If
         Select Case name
             Case "ISNULL" : Return "ifnull(" & A(0) & ", " & A(1) & ")"
-            Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : Return "tsnow()"
+            Case "GETDATE" : Return "tsnow()"
             Case "CONVERT"
                 Dim t = TypeOfNodes(args(0))
                 Return "CAST(tsconv('" & t.Spec() & DecScale(t, args(1)) & "', " & A(1) & ", " & If(args.Count > 2, A(2), "NULL") & ") AS " & t.Aff() & ")"
@@ -817,8 +789,7 @@ Friend Class Tr
                 Dim k = args(0).FindLastIndex(Function(x) x.IsW("AS"))
                 Dim t = TypeOfNodes(args(0), k + 1)
                 Return "CAST(tsconv('" & t.Spec() & DecScale(t, args(0).GetRange(0, k)) & "', " & Level(args(0).GetRange(0, k), False) & ", NULL) AS " & t.Aff() & ")"
-            Case "YEAR", "MONTH", "DAY" : Return "CAST(tspart('" & name & "', " & A(0) & ") AS INTEGER)"
-            Case "DATEPART" : Return "CAST(tspart(" & Part(0) & ", " & A(1) & ") AS INTEGER)"
+            Case "YEAR", "MONTH" : Return "CAST(tspart('" & name & "', " & A(0) & ") AS INTEGER)"
             Case "DATEADD" : Return "tsdateadd(" & Part(0) & ", " & A(1) & ", " & A(2) & ")"
             Case "DATEDIFF" : Return "CAST(tsdatediff(" & Part(0) & ", " & A(1) & ", " & A(2) & ") AS INTEGER)"
             Case "SUBSTRING" : Return "substr(" & A(0) & ", " & A(1) & ", " & A(2) & ")"
@@ -827,9 +798,6 @@ Friend Class Tr
             Case "LEN" : Return "length(rtrim(" & A(0) & "))"
             Case "CHARINDEX" : Return "instr(" & A(1) & ", " & A(0) & ")"
             Case "ROUND" : Return "tsround(" & A(0) & ", " & A(1) & ")"
-            Case "FLOOR" : Return "tsfloor(" & A(0) & ")"
-            Case "CEILING" : Return "tsceil(" & A(0) & ")"
-            Case "ISNUMERIC" : Return "tsisnum(" & A(0) & ")"
             Case "OBJECT_ID"
                 Dim nm = A(0).Trim("'"c), nmParts = nm.Split("."c)
                 Dim obj = QS(nmParts(nmParts.Length - 1).Trim("["c, "]"c))
@@ -854,54 +822,27 @@ Friend Class Tr
         Dim cols As New List(Of String), types As New Dictionary(Of String, TsType)(StringComparer.OrdinalIgnoreCase)
         For Each c In SplitComma(L(gi).Kids)
             If c.Count = 0 Then Continue For
-            Dim k = 0
-            If c(0).IsW("CONSTRAINT") Then k = 2
-            If c(k).IsW("PRIMARY", "UNIQUE") Then
+            If c(0).IsW("PRIMARY") Then
                 Dim g = c.First(Function(n) n.Kids IsNot Nothing)
                 Dim ks = SplitComma(g.Kids).Select(Function(x) QI(x(0).T.T))
-                cols.Add(If(c(k).IsW("PRIMARY"), "PRIMARY KEY", "UNIQUE") & " (" & String.Join(", ", ks) & ")")
+                cols.Add("PRIMARY KEY (" & String.Join(", ", ks) & ")")
                 Continue For
             End If
-            If c(k).IsW("FOREIGN", "CHECK", "INDEX") Then Continue For
             Dim cn = c(0).T.T
             Dim t = TypeOfNodes(c, 1)
-            Dim sb As New StringBuilder, ident = False, pk = False
+            Dim sb As New StringBuilder, pk = False
             Dim j = If(c.Count > 2 AndAlso c(2).Kids IsNot Nothing, 3, 2)
             Do While j < c.Count
                 Dim n = c(j)
                 If n.IsW("NOT") Then
                     sb.Append(" NOT NULL") : j += 1
-                ElseIf n.IsW("IDENTITY") Then
-                    ident = True : If j + 1 < c.Count AndAlso c(j + 1).Kids IsNot Nothing Then j += 1
                 ElseIf n.IsW("PRIMARY") Then
                     pk = True : j += 1
-                ElseIf n.IsW("UNIQUE") Then
-                    sb.Append(" UNIQUE")
-                ElseIf n.IsW("CONSTRAINT", "COLLATE") Then
-                    j += 1
-                ElseIf n.IsW("DEFAULT") Then
-                    j += 1
-                    Dim dv = c(j)
-                    Do While dv.Kids IsNot Nothing AndAlso dv.Kids.Count = 1 AndAlso dv.Kids(0).Kids IsNot Nothing : dv = dv.Kids(0) : Loop
-                    Dim inner = If(dv.Kids IsNot Nothing, dv.Kids, New List(Of Nd) From {dv})
-                    If inner.Count > 0 AndAlso inner(0).IsW("GETDATE") Then
-                        sb.Append(" DEFAULT (datetime('now','localtime'))")
-                    ElseIf inner.Count = 2 AndAlso inner(0).IsK(TK.Op) Then
-                        sb.Append(" DEFAULT " & inner(0).T.T & inner(1).T.T)
-                    ElseIf inner.Count = 1 AndAlso inner(0).IsK(TK.Str) Then
-                        sb.Append(" DEFAULT " & QS(inner(0).T.T))
-                    ElseIf inner.Count = 1 Then
-                        sb.Append(" DEFAULT " & inner(0).T.T)
-                    End If
                 End If
                 j += 1
             Loop
             types(cn) = t
-            If ident AndAlso pk Then
-                cols.Add(QI(cn) & " INTEGER PRIMARY KEY AUTOINCREMENT")
-            Else
-                cols.Add(QI(cn) & " " & t.Decl() & If(pk, " PRIMARY KEY", "") & sb.ToString())
-            End If
+            cols.Add(QI(cn) & " " & t.Decl() & If(pk, " PRIMARY KEY", "") & sb.ToString())
         Next
         S.TableCreated(tname, types, temp)
         Return "CREATE " & If(temp, "TEMP ", "") & "TABLE " & QI(tname) & " (" & String.Join(", ", cols) & ")"
@@ -958,15 +899,12 @@ Friend Class Tr
                 Case "CAST"
                     Dim k = args(0).FindLastIndex(Function(x) x.IsW("AS"))
                     Return TypeOfNodes(args(0), k + 1)
-                Case "COUNT", "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "LEN", "CHARINDEX", "ISNUMERIC" : Return TsType.Make("INT")
+                Case "COUNT", "YEAR", "MONTH", "DATEDIFF", "LEN", "CHARINDEX" : Return TsType.Make("INT")
                 Case "GETDATE", "DATEADD" : Return TsType.Make("DATETIME")
-                Case "AVG"
-                    Dim t = Infer(args(0))
-                    Return If(t IsNot Nothing AndAlso t.IsNum AndAlso t.Name <> "FLOAT", TsType.Dec(38, Math.Max(6, t.S)), t)
                 Case "SUM"
                     Dim t = Infer(args(0))
                     Return If(t IsNot Nothing AndAlso t.Name = "DECIMAL", TsType.Dec(38, t.S), t)
-                Case "MIN", "MAX", "ISNULL", "COALESCE", "ABS", "ROUND", "FLOOR", "CEILING", "NULLIF"
+                Case "MIN", "MAX", "ISNULL", "ABS", "ROUND", "NULLIF"
                     For Each a In args
                         Dim t = Infer(a)
                         If t IsNot Nothing Then Return t

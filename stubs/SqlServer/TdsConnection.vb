@@ -244,7 +244,7 @@ Friend Class TdsConnection
             Dim nameLen = r.U16(), name As String
             If nameLen = &HFFFF Then
                 Dim id = r.U16()
-                name = If(id = 10, "sp_executesql", If(id = 11, "sp_prepare", If(id = 12, "sp_execute", If(id = 13, "sp_prepexec", "sp_proc" & id))))
+                name = If(id = 10, "sp_executesql", "sp_proc" & id)
             Else
                 name = r.UStr(nameLen)
             End If

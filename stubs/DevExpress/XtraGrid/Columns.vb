@@ -14,8 +14,6 @@ Namespace DevExpress.XtraGrid
     Public Enum ColumnSortMode
         [Default] = 0
         Value = 1
-        DisplayText = 2
-        Custom = 3
     End Enum
 
     Public Enum FormatConditionEnum
@@ -23,7 +21,6 @@ Namespace DevExpress.XtraGrid
         Equal = 1
         NotEqual = 2
         Between = 3
-        NotBetween = 4
         Less = 5
         Greater = 6
         GreaterOrEqual = 7
@@ -174,8 +171,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property [ReadOnly] As Boolean
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowMove As Boolean = True
-        Public Property AllowSize As Boolean = True
 
         Public Property AllowEdit As Boolean
             Get
@@ -208,11 +203,9 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Tag As Object
         Public Property SortMode As ColumnSortMode = ColumnSortMode.Default
         Public Property SortOrder As ColumnSortOrder = ColumnSortOrder.None
-        Public Property GroupIndex As Integer = -1
         Public ReadOnly Property OptionsColumn As New OptionsColumn
         Public ReadOnly Property DisplayFormat As New FormatInfo
         Public ReadOnly Property AppearanceCell As New AppearanceObject
-        Public ReadOnly Property AppearanceHeader As New AppearanceObject
         Public ReadOnly Property SummaryItem As New GridColumnSummaryItem
 
         Public Sub New()
@@ -283,12 +276,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Public ReadOnly Property AbsoluteIndex As Integer
-            Get
-                Return If(View Is Nothing, -1, View.Columns.IndexOf(Me))
-            End Get
-        End Property
-
         Friend Shared Function EditKind(ByVal ri As RepositoryItem) As Integer
             If TypeOf ri Is RepositoryItemCheckEdit Then Return 1
             If TypeOf ri Is RepositoryItemLookUpEdit Then Return 2
@@ -348,12 +335,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Sub AddRange(ByVal columns As GridColumn())
             For Each c In columns : Add(c) : Next
         End Sub
-
-        Public Function AddField(ByVal fieldName As String) As GridColumn
-            Dim c As New GridColumn With {.FieldName = fieldName, .Name = "col" & fieldName, .Caption = fieldName}
-            Add(c)
-            Return c
-        End Function
 
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GridColumn)
             MyBase.InsertItem(index, item)

@@ -18,7 +18,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Enum ShowFilterPanelMode
         [Default] = 0
-        ShowAlways = 1
         Never = 2
     End Enum
 
@@ -114,8 +113,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Enum GroupDrawMode
         [Default] = 0
         Standard = 1
-        Office2003 = 2
-        Office = 3
     End Enum
 
     Public Class InitNewRowEventArgs
@@ -155,7 +152,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private fFooter As Boolean, fIndicator As Boolean = True, fAutoWidth As Boolean = True
         Public Property ShowGroupPanel As Boolean = True
         Public Property ShowGroupedColumns As Boolean
-        Public Property ShowAutoFilterRow As Boolean
         Public Property GroupDrawMode As GroupDrawMode = GroupDrawMode.Default
         Public Property ShowFilterPanelMode As ShowFilterPanelMode = ShowFilterPanelMode.Default
 
@@ -241,10 +237,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property FooterPanel As New AppearanceObject
         Public ReadOnly Property GroupFooter As New AppearanceObject
         Public ReadOnly Property GroupPanel As New AppearanceObject
-        Public ReadOnly Property GroupRow As New AppearanceObject
-        Public ReadOnly Property FocusedRow As New AppearanceObject
-        Public ReadOnly Property EvenRow As New AppearanceObject
-        Public ReadOnly Property OddRow As New AppearanceObject
     End Class
 
     ''' <summary>The view's DataGridView; Leaving is set while the focus goes out of it (the editor is then closed by that).</summary>
@@ -337,7 +329,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property GroupCount As Integer
         Public Property GroupFooterShowMode As GroupFooterShowMode = GroupFooterShowMode.VisibleIfExpanded
         Public Property CustomizationFormBounds As Rectangle
-        Public Property ViewCaption As String = ""
 
         Public Event CellValueChanged As CellValueChangedEventHandler
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
