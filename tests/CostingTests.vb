@@ -144,6 +144,23 @@ Public Class CostingTests
         F.Dispose()
     End Sub
 
+    ''' <summary>CSP53 "ANOTHER TYPE PROCESS": an amount the box shows as "1,000.00" is saved and the run goes on.</summary>
+    <Fact>
+    Public Sub CSP53_AnotherTypeProcess_TakesAnAmountWithThousandsSeparator()
+        UseFirstServer()
+        Exec("INSERT INTO ZENRATOR013 ([YEAR], [MONTH], STOCK, METHOD, CONSIGN, MAT_TYPE, O_AMT, I_AMT, U_AMT) VALUES (2032, 1, '2', 'I', '1', 'CR', 500, 0, 0)")
+        Dim F As New JALTETRA.CSP53()
+        F.Show()
+        F.TbxFGDateFrom.Text = "01/01/2032" : F.TbxFGDateTo.Text = "31/01/2032"
+        F.Tbx5CR.EditValue = 1000D
+        Assert.Equal("1,000.00", F.Tbx5CR.Text)
+        Front(F.BtnAnotherTypeProcess)
+        AnswerMessages(Sub() F.BtnAnotherTypeProcess.PerformClick())
+        Assert.StartsWith(Done, Messages(0))
+        Assert.Equal(1000D, Value("SELECT SCRAP_CR FROM CS_INDIVIDUAL_ANOTHER_COST WHERE [YEAR] = 2032 AND [MONTH] = 1 AND BRANCH = '0'"))
+        F.Dispose()
+    End Sub
+
     ''' <summary>ZENRATOR014: individual R/M cost of a month checked by hand; the average run carries its closing forward.</summary>
     <Fact>
     Public Sub ZENRATOR014_IndividualAndAverageRuns_FollowFromTheCoilsOfThePeriod()

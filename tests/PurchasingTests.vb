@@ -251,6 +251,30 @@ Public Class PurchasingTests
         Assert.Contains("ไม่มีผลลัพธ์", Messages(0))
     End Sub
 
+    ''' <summary>CSP44 takes in the invoice's inland/import amounts (CSP42) and its freight (CSP43), shared over its lines by weight.</summary>
+    <Fact>
+    Public Sub CSP44_AverageTakesInTheInvoicesInlandImportAndFreight()
+        UseFirstServer()
+        Dim Inv As String = "IC" & Key
+        Query("INSERT INTO CS_PURCHASE_RM_DETAIL (INVOICE_NO, RCV_DATE, INLAND_AMT, INLAND2_AMT, IMPORT_AMT, IMPORT2_AMT) VALUES (@p0, '2033-03-10', 300, 100, 200, 0)", Inv)
+        Query("INSERT INTO CS_PURCHASE_RM_DETAIL_ITEM (INVOICE_NO, ITEM, RCV_DATE, MAT_ABV, QTY, WT, AMOUNT, INLAND_AMT, TAX_AMT) VALUES (@p0, 1, '2033-03-10', 'CR', 1, 1000, 30000, 0, 0)", Inv)
+        Query("INSERT INTO CS_PURCHASE_RM_DETAIL_ITEM (INVOICE_NO, ITEM, RCV_DATE, MAT_ABV, QTY, WT, AMOUNT, INLAND_AMT, TAX_AMT) VALUES (@p0, 2, '2033-03-10', 'HR', 1, 3000, 60000, 0, 0)", Inv)
+        Query("INSERT INTO CS_IMPORT_INLAND_AMOUNT (TRANS_TYPE, TRANS_NO, TRANS_DATE, ITEM, INVOICE_NO, QTY, WT, AMT) VALUES ('1', @p0, '2033-03-12', 1, @p1, 2, 4000, 400)", "FC" & Key, Inv)
+        Dim F As New JALTETRA.CSP44()
+        F.Show()
+        F.TbxYEAR.Text = "2033"
+        F.TbxMONTH.Text = "3"
+        AnswerMessages(Sub() Press(F.BtnProcess))
+        Dim Dt As DataTable = F.GridControl1.DataSource
+        ' Inland 300 + 100 + freight 400 and import 200, a quarter to the 1000 kg line and three quarters to the 3000 kg one.
+        Assert.Equal(200D, CDec(Dt.Rows(0)("INLAND_AMT")))
+        Assert.Equal(50D, CDec(Dt.Rows(0)("TAX_AMT")))
+        Assert.Equal(30.25D, CDec(Dt.Rows(0)("AVG_PRICE")))
+        Assert.Equal(600D, CDec(Dt.Rows(1)("INLAND_AMT")))
+        Assert.Equal(150D, CDec(Dt.Rows(1)("TAX_AMT")))
+        Assert.Equal(20.25D, CDec(Dt.Rows(1)("AVG_PRICE")))
+    End Sub
+
     <Fact>
     Public Sub CSP49_GetFromBranchesSaveViewDropLineReport()
         UseFirstServer()
