@@ -2,6 +2,10 @@ Imports System.Data.SqlClient
 Partial Public Class CSP53
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private Sub CSP53_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuCSP53.Enabled = True
+    End Sub
+
     Private Sub CSP53_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearControl()
         Try

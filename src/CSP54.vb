@@ -40,6 +40,10 @@ Public Class CSP54
         End Select
     End Function
 
+    Private Sub CSP54_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuCSP54.Enabled = True
+    End Sub
+
     Private Sub CSP54_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearControl()
         Try

@@ -92,6 +92,10 @@ Public Class CSP55
         Return True
     End Function
 
+    Private Sub CSP55_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuCSP55.Enabled = True
+    End Sub
+
     Private Sub CSP55_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         InitControl()

@@ -84,7 +84,7 @@ Public Class CSP56
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
-        Dim Rows() As DataRow = DT.Select("NEW_COST IS NOT NULL")
+        Dim Rows() As DataRow = If(DT.Columns.Contains("NEW_COST"), DT.Select("NEW_COST IS NOT NULL"), New DataRow() {})
         If Rows.Length = 0 Then
             MsgBox("กรุณากรอก New Cost ก่อนสั่งบันทึก")
             Exit Sub

@@ -5,6 +5,10 @@ Public Class CSR074E
     ''' so handlers must not overlap.
     ''' </summary>
     Dim sqlconn As New SqlConnection(GetAccountSqlConnString)
+    Private Sub CSR074E_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuCSR074E.Enabled = True
+    End Sub
+
     Private Sub CSR074E_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
             sqlconn.Open()

@@ -139,6 +139,10 @@ Public Class CSR47_ALL
         ReportViewerMini1.ViewReport()
     End Sub
 
+    Private Sub CSR47_ALL_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuCSR47_ALL.Enabled = True
+    End Sub
+
     Private Sub CSR47_ALL_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TbxYEAR.Text = ""
         ReportViewerMini1.ClearReport()

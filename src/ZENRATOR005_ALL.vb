@@ -104,6 +104,10 @@ Public Class ZENRATOR005_ALL
 
     End Sub
 
+    Private Sub ZENRATOR005_ALL_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuZENRATOR005_ALL.Enabled = True
+    End Sub
+
     Private Sub ZENRATOR005_ALL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TbxFromDate.Text = ""
         TbxToDate.Text = ""

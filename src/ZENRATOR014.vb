@@ -92,7 +92,7 @@ Public Class ZENRATOR014
                                     " FROM CS_RM_FG_WEIGHT_AMOUNT " & _
                                     " WHERE [YEAR] = YEAR(@BDATE) " & _
                                     " AND [MONTH] = MONTH(@BDATE) " & _
-                                    " AND MAT_TYPE = '2' " & _
+                                    " AND MAT_TYPE = '1' " & _
                                     " AND ITEM = '91' "
                 cmd.Parameters.AddWithValue("@BDATE", ThDate2DBDate(Me.TbxEND_DATE.Text.Trim))
                 Dim dr As SqlDataReader = cmd.ExecuteReader()

@@ -23,6 +23,10 @@ Public Class ZENRATOR039_EXCEL
         Return LastDayDate
     End Function
 
+    Private Sub ZENRATOR039_EXCEL_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        MainMenu.mnuZENRATOR039_EXCEL.Enabled = True
+    End Sub
+
     Private Sub ZENRATOR039_EXCEL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             sqlconn.Open()

@@ -196,6 +196,23 @@ Public Class CostingTests
         F.Dispose()
     End Sub
 
+    ''' <summary>ZENRATOR014 opens with the R/M amounts that ZENRATOR014B saved for the period's month.</summary>
+    <Fact>
+    Public Sub ZENRATOR014_ShowsTheOpeningAmountsTypedInZENRATOR014B()
+        UseFirstServer()
+        Dim B As New JALTETRA.ZENRATOR014B()
+        B.Show()
+        B.TbxYEAR.Text = "2026" : B.TbxMONTH.Text = "12"
+        B.TbxO_HR_WT.EditValue = 1000 : B.TbxS_HR_OPRC.EditValue = 24D : B.TbxHR_AMT.EditValue = 24500D
+        AnswerMessages(Sub() B.BtnProcess.PerformClick())
+        Assert.StartsWith(Done, Messages(0))
+        B.Dispose()
+        Dim F As New JALTETRA.ZENRATOR014()
+        F.Show()
+        Assert.Equal(24500D, CDec(F.TbxHR_AMT.EditValue))
+        F.Dispose()
+    End Sub
+
     ''' <summary>ZENRATOR012: the purchase average as default price, F/G individual cost (no @CONSIGN sent), average run and prices.</summary>
     <Fact>
     Public Sub ZENRATOR012_FGRuns_CostThePacksInAndSold()

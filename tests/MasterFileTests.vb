@@ -140,6 +140,22 @@ Public Class MasterFileTests
     End Sub
 
     <Fact>
+    Public Sub RF003_AddsAMaterialWithASpecFromTheFirstStartList()
+        UseFirstServer()
+        Menu().mnuRF003.Enabled = False
+        Dim F As New JALTETRA.RF003()
+        F.Show()
+        F.TbxMAT_CODE.Text = "T2MAT2"
+        LeaveBox(F.TbxMAT_CODE)
+        F.CboMatSpec.SelectedIndex = F.CboMatSpec.Properties.Items.IndexOf("SPCC")
+        F.TbxThickness.Text = "0.8"
+        AnswerMessages(Sub() Press(F.BtnSave))
+        Assert.Contains("Save Data Completed.", Messages(0))
+        Assert.Equal("SPCC", Query("SELECT MAT_SPEC FROM CS_MATERIAL WHERE MAT_CODE = @p0", "T2MAT2").Rows(0)(0))
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub RF016_CreditTermsSaved_ThenRebuiltBalanceShownAndLineChangedInRF018()
         UseFirstServer()
         AddCustomer("T2CR1")

@@ -19,9 +19,7 @@ Public Class MenuTests
                 End If
                 Dim Child As Form = M.MdiChildren.Last()
                 AnswerMessages(Sub() Child.Close())
-                ' Screens that hand their menu item back on closing (a FormClosed handler) must do it for their own item.
-                Dim HandsBack As Boolean = Child.GetType().GetMethods(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Any(Function(mi) mi.Name.EndsWith("_FormClosed"))
-                If HandsBack AndAlso Not Item.Enabled Then Faults.Add(Item.Name & ": still disabled after " & Child.Name & " closed")
+                If Not Item.Enabled Then Faults.Add(Item.Name & ": still disabled after " & Child.Name & " closed")
             Catch ex As Exception
                 Faults.Add(Item.Name & ": " & ex.GetType().Name & " " & ex.Message)
             End Try

@@ -256,4 +256,13 @@ Public Class NewScreenTests
         Assert.Equal(98765.43D, CDec(DT.Select("KEY_NO = 'T15MC9'")(0)("MATERIAL_COST")))
         CloseAll(F, M, M.mnuCSP56)
     End Sub
+
+    <Fact>
+    Public Sub CSP56_SaveBeforeList_AsksForANewCost()
+        Dim M As JALTETRA.MainMenu = Nothing
+        Dim F = Open(Of JALTETRA.CSP56)(Function(x) x.mnuCSP56, M)
+        Click(F.BtnSave)
+        Assert.Contains("กรุณากรอก New Cost ก่อนสั่งบันทึก", Messages(0))
+        CloseAll(F, M, M.mnuCSP56)
+    End Sub
 End Class
