@@ -280,4 +280,24 @@ Public Class InvoicingTests
         F.Close()
         Assert.True(MasterFileTests.Menu().mnuCSP18S.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub CSP10S_DOOfCustomerWithoutPO_LoadedAndSaved()
+        ' Without a P/O the load query's PRC_TYPE is the number 2, which it compares with '2'.
+        AddDO("T2SN", "T2SN1", 2)
+        Query("DELETE FROM CS_CUSTOMER_PO WHERE CUST_CODE = 'T2SN'")
+        Dim F As New JALTETRA.CSP10S()
+        AnswerAll(Sub() F.Show())
+        F.LueCUST_CODE.EditValue = "T2SN"
+        F.RdoPRC_TYPE.EditValue = "2"
+        AnswerAll(Sub() MasterFileTests.LeaveBox(F.LueCUST_CODE))
+        F.CboDONO.Text = "T2SN1"
+        AnswerAll(Sub() F.BtnAdd.PerformClick())
+        Assert.Empty(Messages)
+        Assert.Equal(2, F.DataTable1.Rows.Count)
+        AnswerAll(Sub() F.BtnSave.PerformClick())
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages(0))
+        Assert.Equal("*", Query("SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE = '1' AND TRANS_NO = 'T2SN1'").Rows(0)(0))
+        F.Close()
+    End Sub
 End Class

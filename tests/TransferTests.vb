@@ -197,4 +197,47 @@ Public Class TransferTests
             UseZone(False)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub WholeAmounts_OldMonthMatches_ImportedOnlineAndOffline()
+        ' The old-month check compares the text of the two sides' SUM(CAMT): 300.00 each.
+        UseFirstServer()
+        AddMonth("ALVINOR_AME", "8", 2036, 1, "T14E1", 300D)
+        AddMonth("ALVINOR_SRI", "8", 2036, 1, "T14E1", 300D)
+        AddMonth("ALVINOR_AME", "8", 2036, 2, "T14E2", 300D)
+        AddMonth("ALVINOR_AME", "8", 2036, 3, "T14E3", 300D)
+        Dim F As New JALTETRA.CSP32()
+        F.Show()
+        F.TbxYEAR.Text = "2036" : F.TbxMONTH.Text = "2" : F.LueBRANCH_CODE.EditValue = "8"
+        AnswerMessages(Sub() F.BtnCheck.PerformClick())
+        Assert.Contains("Check Old Month ...OK", F.TbxLog.Text)
+        AnswerMessages(Sub() F.BtnImport.PerformClick())
+        Assert.Equal("3.00|1500.57|2.00|1000.53|1.00|300.00", HeadOffice("8", 2036, 2))
+
+        ' Month 3 through the files; its old month is the one just imported.
+        Dim Dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "t14-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Dir)
+        UseZone(True)
+        Try
+            JALTETRA.Configuration.CFAccountDatabase = "ALVINOR_AME"
+            Dim B As New JALTETRA.CSP32_OFFLINE()
+            UseFirstServer()
+            B.Show()
+            B.XtraTabControl1.SelectedTabPage = B.XtraTabPage2
+            B.LueBRANCH_CODE_EXPORT.EditValue = "8" : B.TbxYEAR_EXPORT.Text = "2036" : B.TbxMONTH_EXPORT.Text = "3"
+            B.BTbxTargetDIR.Text = Dir
+            AnswerMessages(Sub() B.BtnExport.PerformClick())
+            Dim O As New JALTETRA.CSP32_OFFLINE()
+            O.Show()
+            O.LueBRANCH_CODE.EditValue = "8" : O.TbxYEAR.Text = "2036" : O.TbxMONTH.Text = "3"
+            O.BTbxBrowseDIR.Text = Dir
+            AnswerMessages(Sub() O.BtnCheck.PerformClick())
+            Assert.Contains("Check Old Month ...OK", O.TbxLog.Text)
+            AnswerMessages(Sub() O.BtnImport.PerformClick())
+            Assert.Equal("3.00|1500.57|2.00|1000.53|1.00|300.00", HeadOffice("8", 2036, 3))
+        Finally
+            UseZone(False)
+            UseFirstServer()
+        End Try
+    End Sub
 End Class

@@ -704,7 +704,7 @@ Friend Class SqlSession
             CheckPending()
             If item IsNot Nothing Then
                 For i = 0 To n - 1
-                    ' A type guessed from a name (e.g. a derived table's column) gives way to text values that do not fit it.
+                    ' A type guessed from a name gives way to text values that do not fit it.
                     If types(i) Is Nothing OrElse (inferred(i) AndAlso Not FitsType(rows, i, types(i))) Then types(i) = RuntimeType(rows, i)
                     Dim c = item.Columns(i), t = types(i)
                     c.TypeName = t.ClientName()

@@ -493,6 +493,8 @@ Friend Class Tr
     Public Used As New HashSet(Of String)
     Public Items As List(Of SelItem)
     Public Cats As New HashSet(Of String)
+    ''' <summary>Select-list expressions of the statement's derived tables (FROM (SELECT ...) X), by column name.</summary>
+    Private ReadOnly Derived As New Dictionary(Of String, List(Of Nd))(StringComparer.OrdinalIgnoreCase)
     Private Shared ReadOnly Kw As New HashSet(Of String)({"SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "IN", "IS", "NULL", "LIKE", "BETWEEN",
         "EXISTS", "CASE", "WHEN", "THEN", "ELSE", "END", "AS", "ON", "JOIN", "LEFT", "RIGHT", "INNER", "OUTER", "FULL", "CROSS", "GROUP", "ORDER",
         "BY", "HAVING", "UNION", "ALL", "DISTINCT", "INSERT", "INTO", "VALUES", "UPDATE", "SET", "DELETE", "ASC", "DESC", "ESCAPE", "TABLE",
@@ -507,8 +509,27 @@ Friend Class Tr
         If L.Count > 2 AndAlso L(0).IsW("CREATE") AndAlso L(1).IsW("TABLE") Then Return CreateTable(L)
         If L.Count > 2 AndAlso L(0).IsW("DROP") AndAlso L(1).IsW("TABLE") AndAlso Not L(2).IsW("IF") Then L.InsertRange(2, {W("IF"), W("EXISTS")})
         If L.Count > 3 AndAlso L(0).IsW("UPDATE", "DELETE") Then L = JoinDml(L)
+        FindDerived(L)
         Return Level(L, True)
     End Function
+
+    Private Sub FindDerived(L As List(Of Nd))
+        Dim inFrom = False
+        For Each n In L
+            If n.Kids Is Nothing Then
+                If n.IsW("FROM", "JOIN") Then inFrom = True Else If n.IsW("WHERE", "ON", "GROUP", "ORDER", "HAVING", "UNION") Then inFrom = False
+                Continue For
+            End If
+            If inFrom AndAlso n.Kids.Count > 0 AndAlso n.Kids(0).IsW("SELECT") Then
+                Dim sub1 As New Tr(S, Vars)
+                sub1.DoSelect(New List(Of Nd)(n.Kids), 0, True)
+                For Each it In sub1.Items
+                    If it.Name <> "" AndAlso Not Derived.ContainsKey(it.Name) Then Derived(it.Name) = it.Expr
+                Next
+            End If
+            FindDerived(n.Kids)
+        Next
+    End Sub
 
     ''' <summary>
     ''' SQL Server's UPDATE X SET ... FROM T X JOIN ... / DELETE X FROM T X JOIN ...: the target row is found
@@ -618,7 +639,9 @@ Friend Class Tr
                             If L(j).IsW("CASE") Then d += 1 Else If L(j).IsW("END") Then d -= 1
                             j += 1
                         Loop While d > 0 AndAlso j < L.Count
-                        U.Add(New Un("CASE " & Level(L.GetRange(i + 1, j - i - 2), False) & " END", True))
+                        ' A CASE has the type of its highest-precedence branch; as a number it is compared with text as a number.
+                        Dim ct = Infer(L.GetRange(i, j - i)), cs = "CASE " & Level(L.GetRange(i + 1, j - i - 2), False) & " END"
+                        U.Add(New Un(If(ct IsNot Nothing AndAlso ct.IsNum, "CAST(" & cs & " AS " & ct.Aff() & ")", cs), True))
                         i = j : Continue Do
                     End If
                     Dim isFn = i + 1 < L.Count AndAlso L(i + 1).Kids IsNot Nothing
@@ -849,6 +872,17 @@ Friend Class Tr
     End Function
 
     ' ---- result typing ----
+    ''' <summary>A column's type: from its derived table's select list, else the name's declared type in the catalog.</summary>
+    Private Function ColOf(name As String) As TsType
+        Dim e As List(Of Nd) = Nothing
+        If Not Derived.TryGetValue(name, e) Then Return S.ColType(name)
+        Derived.Remove(name)
+        Try
+            Return If(Infer(e), S.ColType(name))
+        Finally
+            Derived(name) = e
+        End Try
+    End Function
     ''' <summary>The T-SQL type of a select-list expression, as SQL Server would give it; Nothing when unknown.</summary>
     Function Infer(L As List(Of Nd)) As TsType
         If L Is Nothing OrElse L.Count = 0 Then Return Nothing
@@ -869,7 +903,7 @@ Friend Class Tr
                     Dim d = n.T.T.IndexOf("."c)
                     Return If(d < 0, TsType.Make("INT"), TsType.Dec(38, n.T.T.Length - d - 1))
                 Case TK.Var : Return If(Vars Is Nothing, Nothing, Vars.TypeFor(n.T.T))
-                Case TK.Word, TK.QId : Return If(n.T.U = "NULL", Nothing, S.ColType(n.T.T))
+                Case TK.Word, TK.QId : Return If(n.T.U = "NULL", Nothing, ColOf(n.T.T))
             End Select
             Return Nothing
         End If
@@ -889,7 +923,7 @@ Friend Class Tr
             Return best
         End If
         ' dotted column name
-        If L.All(Function(x) x.IsK(TK.Word) OrElse x.IsK(TK.QId) OrElse x.IsK(TK.Dot)) Then Return S.ColType(L.Last().T.T)
+        If L.All(Function(x) x.IsK(TK.Word) OrElse x.IsK(TK.QId) OrElse x.IsK(TK.Dot)) Then Return ColOf(L.Last().T.T)
         ' function call
         If L.Count >= 2 AndAlso L.Last().Kids IsNot Nothing AndAlso L.Take(L.Count - 1).All(Function(x) x.IsK(TK.Word) OrElse x.IsK(TK.Dot) OrElse x.IsK(TK.QId)) Then
             Dim fn = L(L.Count - 2).T.T.ToUpperInvariant()
