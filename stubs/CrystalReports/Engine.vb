@@ -145,13 +145,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return lines
         End Function
 
-        ''' <summary>Prints the report's page on PrintOptions.PrinterName (or the default printer).</summary>
+        ''' <summary>Prints the report's page on PrintOptions.PrinterName (or the default printer); a printer failure is shown in a message box.</summary>
         Public Overridable Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
             Dim doc As System.Drawing.Printing.PrintDocument = ReportPage.MakeDocument(Name, PageLines(Nothing))
             If PrintOptions.PrinterName <> "" Then doc.PrinterSettings.PrinterName = PrintOptions.PrinterName
             doc.PrinterSettings.Copies = CShort(Math.Max(1, nCopies))
             doc.PrinterSettings.Collate = collated
-            doc.Print()
+            ReportPage.Print(doc)
             doc.Dispose()
         End Sub
 
@@ -327,6 +327,14 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 End Sub
             Return doc
         End Function
+        ''' <summary>Prints doc; when the printer fails, says so in a message box and goes on.</summary>
+        Public Shared Sub Print(ByVal doc As System.Drawing.Printing.PrintDocument)
+            Try
+                doc.Print()
+            Catch ex As System.Drawing.Printing.InvalidPrinterException
+                System.Windows.Forms.MessageBox.Show(ex.Message, "Crystal Reports", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            End Try
+        End Sub
     End Class
 
 End Namespace

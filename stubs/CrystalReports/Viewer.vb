@@ -108,7 +108,7 @@ Namespace CrystalDecisions.Windows.Forms
             _page.Text = String.Join(Environment.NewLine, rpt.PageLines(_parameterFieldInfo).ToArray())
         End Sub
 
-        ''' <summary>Asks for a printer and prints the page shown.</summary>
+        ''' <summary>Asks for a printer and prints the page shown; a printer failure is shown in a message box.</summary>
         Public Sub PrintReport()
             Dim rpt As ReportDocument = CurrentReport()
             If rpt Is Nothing Then Return
@@ -117,7 +117,7 @@ Namespace CrystalDecisions.Windows.Forms
                 Using dlg As New PrintDialog
                     dlg.Document = doc
                     dlg.UseEXDialog = True
-                    If dlg.ShowDialog(Me) = DialogResult.OK Then doc.Print()
+                    If dlg.ShowDialog(Me) = DialogResult.OK Then ReportPage.Print(doc)
                 End Using
             End Using
         End Sub
