@@ -99,6 +99,24 @@ Public Class MasterFileTests
     End Sub
 
     <Fact>
+    Public Sub RF002_LookUpListsCustomers_DoubleClickLoadsOne()
+        UseFirstServer()
+        AddCustomer("T2LC1")
+        AddCustomer("T2LC2")
+        Dim F As New JALTETRA.RF002()
+        F.Show()
+        F.TbxCUST_CODE.Text = "T2LC"
+        F.TbxCUST_CODE.popupTextbox.Controls.OfType(Of Button)().First().PerformClick()
+        Dim D = F.TbxCUST_CODE.GridControl1.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First()
+        Assert.Equal(2, D.Rows.Count)
+        D.CurrentCell = D(0, 1)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(D, New Object() {EventArgs.Empty})
+        Assert.Equal("T2LC2", F.TbxCUST_CODE.Text)
+        Assert.Equal("T2LC2 CO LTD", F.TbxCUST_NAME.Text)
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub RF003_MaterialAddFindUpdateCancelReuse()
         UseFirstServer()
         Query("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC) VALUES ('SPCC-T2')")

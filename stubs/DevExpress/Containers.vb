@@ -119,6 +119,12 @@ Namespace DevExpress.XtraEditors
             If Appearance.Options.UseTextOptions Then TextAlign = Appearance.TextOptions.ToContent(ContentAlignment.TopLeft)
         End Sub
 
+        ''' <summary>The text's size and the border: mono leaves the border out unless text rendering is the compatible one.</summary>
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            If UseCompatibleTextRendering Then Return MyBase.GetPreferredSize(proposedSize)
+            Return MyBase.GetPreferredSize(proposedSize) + (Size - ClientSize)
+        End Function
+
         Protected Overrides Sub OnResize(ByVal e As EventArgs)
             MyBase.OnResize(e)
             If fMode = LabelAutoSizeMode.Vertical AndAlso Not AutoSize Then

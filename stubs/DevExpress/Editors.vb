@@ -535,14 +535,21 @@ Namespace DevExpress.XtraEditors
             If pc Is Nothing OrElse IsPopupOpen Then Return
             If fDrop Is Nothing Then
                 If pc.Parent IsNot Nothing Then pc.Parent.Controls.Remove(pc)
+                pc.Location = Point.Empty
                 pc.Visible = True
                 Dim host As New ToolStripControlHost(pc) With {.AutoSize = False, .Margin = Padding.Empty, .Padding = Padding.Empty, .Size = pc.Size}
-                fDrop = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty}
+                ' its own BindingContext, as the popup form has: a grid in the panel binds only with one
+                fDrop = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty, .BindingContext = New BindingContext}
                 fDrop.Items.Add(host)
+                AddHandler fDrop.Closed, Sub() If pc.ContainsFocus Then Focus()
             End If
             pc.Visible = True
             RaiseEvent Popup(Me, EventArgs.Empty)
             fDrop.Show(Me, New Point(0, Height))
+            ' FocusPopupControl (on by default): the panel's first control in tab order takes the focus
+            Dim first = pc.GetNextControl(Nothing, True)
+            Do While first IsNot Nothing AndAlso Not first.CanSelect : first = pc.GetNextControl(first, True) : Loop
+            If first IsNot Nothing Then first.Focus()
         End Sub
 
         Public Sub ClosePopup()
