@@ -299,14 +299,15 @@ Namespace DevExpress.XtraGrid
             Next
         End Sub
 
-        ''' <summary>A navigator button: ButtonClick (both events) first; unless Handled, the action on the focused view.</summary>
+        ''' <summary>A navigator button: the focus goes (back) to the view, as DevExpress's navigator keeps it in the grid; ButtonClick (both events), then unless Handled the action on the view.</summary>
         Private Sub NavigatorClick(ByVal button As NavigatorButton)
+            Dim v = TryCast(FocusedView, GridView)
+            If v Is Nothing OrElse v.Source Is Nothing Then v = TryCast(fMain, GridView)
+            If v IsNot Nothing AndAlso Not v.Grid.ContainsFocus Then v.Grid.Focus()
             Dim e As New NavigatorButtonClickEventArgs(button)
             EmbeddedNavigator.OnButtonClick(e)
             RaiseEvent ButtonClick(Me, e)
             If e.Handled Then Return
-            Dim v = TryCast(FocusedView, GridView)
-            If v Is Nothing OrElse v.Source Is Nothing Then v = TryCast(fMain, GridView)
             If v IsNot Nothing Then v.DoNavigator(button.ButtonType)
         End Sub
 

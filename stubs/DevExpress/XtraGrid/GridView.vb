@@ -248,9 +248,29 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Leaving = True
             Try
                 MyBase.OnLeave(e)
+            Catch ex As DataException
+                InvalidRow(ex)
             Finally
                 Leaving = False
             End Try
+        End Sub
+
+        ''' <summary>A click on a row's indicator focuses that row; a row that its DataTable refuses when the click ends its edit stays focused.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            Try
+                MyBase.OnMouseDown(e)
+                Dim hit = HitTest(e.X, e.Y)
+                If hit.Type = DataGridViewHitTestType.RowHeader AndAlso Not IsCurrentCellInEditMode Then CurrentCell = Me(If(CurrentCell Is Nothing, 0, CurrentCell.ColumnIndex), hit.RowIndex)
+            Catch ex As DataException
+                Dim at = CType(DataSource, BindingSource).Position
+                If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
+                InvalidRow(ex)
+            End Try
+        End Sub
+
+        ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row.</summary>
+        Friend Shared Sub InvalidRow(ByVal ex As DataException)
+            MessageBox.Show(ex.Message, "Invalid Row", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Sub
     End Class
 
@@ -369,6 +389,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler dgv.CellPainting, AddressOf dgv_CellPainting
             AddHandler dgv.CellMouseClick, Sub(s, e) If e.Button = MouseButtons.Left Then ToggleCheck(e.RowIndex, e.ColumnIndex)
             AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Space AndAlso dgv.CurrentCell IsNot Nothing Then ToggleCheck(dgv.CurrentCell.RowIndex, dgv.CurrentCell.ColumnIndex)
+            AddHandler dgv.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape AndAlso bs IsNot Nothing AndAlso IsNewRow(bs.Current) Then DoNavigator(NavigatorButtonType.CancelEdit)
             AddHandler dgv.RowValidated, Sub() PostRow()
             AddHandler dgv.Leave, Sub() CloseEditorAndPost()
             AddHandler dgv.DataError, AddressOf dgv_DataError
@@ -503,6 +524,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each dc As DataGridViewColumn In dgv.Columns
                 dc.SortMode = If(OptionsCustomization.AllowSort, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             Next
+            ' Rows as high as a line of Thai text (higher than a Latin one): a cell lower than its text's line shows no text.
+            dgv.RowTemplate.Height = Math.Max(22, TextRenderer.MeasureText("ก", If(dgv.DefaultCellStyle.Font, dgv.Font)).Height + 4)
             footer.Font = If(Appearance.FooterPanel.Font, dgv.Font)
             footer.Height = footer.Font.Height + 8
             footer.Visible = OptionsView.ShowFooter
@@ -526,6 +549,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Private Sub bs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            ' A new row's commit is an ItemAdded too, and the DataGridView adds a second (empty) line for it.
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso dgv.Rows.Count > bs.Count Then dgv.Rows.RemoveAt(dgv.Rows.Count - 1)
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.PropertyDescriptorAdded _
                OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted OrElse e.ListChangedType = ListChangedType.PropertyDescriptorChanged Then
                 props = Nothing
@@ -556,9 +581,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>The focus leaving the grid: the editor's value goes to its row, the row's edit is ended (a new row added) and RowUpdated raised.</summary>
         Friend Sub CloseEditorAndPost()
-            If dgv.IsCurrentCellInEditMode AndAlso Not dgv.EndEdit() Then Return
-            If bs Is Nothing OrElse Not rowDirty Then Return
-            bs.EndEdit()
+            Try
+                If dgv.IsCurrentCellInEditMode AndAlso Not dgv.EndEdit() Then Return
+                If bs Is Nothing OrElse Not rowDirty Then Return
+                bs.EndEdit()
+            Catch ex As DataException
+                GridGrid.InvalidRow(ex)
+                Return
+            End Try
             PostRow()
         End Sub
 
@@ -1068,14 +1098,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Invalidate()
         End Sub
 
-        ''' <summary>Adds a row (not yet posted: NewItemRowHandle) and raises InitNewRow for it.</summary>
+        ''' <summary>Adds a row (not yet posted: NewItemRowHandle), focuses its cell of the focused (or first focusable) column and raises InitNewRow for it.</summary>
         Public Sub AddNewRow()
             EnsureBound()
             If bs Is Nothing OrElse Not bs.AllowNew Then Return
-            dgv.EndEdit()
-            Dim added = bs.AddNew()
+            Dim added As Object
+            Try
+                dgv.EndEdit()
+                added = bs.AddNew()
+            Catch ex As DataException
+                GridGrid.InvalidRow(ex)
+                Return
+            End Try
             Dim at = bs.IndexOf(added)
             If at >= 0 AndAlso bs.Position <> at Then bs.Position = at
+            Dim c = If(dgv.CurrentCell Is Nothing, Nothing, ColOf(dgv.CurrentCell.ColumnIndex))
+            If c Is Nothing OrElse Not c.OptionsColumn.AllowFocus Then c = VisibleColumns().FirstOrDefault(Function(x) x.OptionsColumn.AllowFocus)
+            If c IsNot Nothing AndAlso at >= 0 AndAlso at < dgv.Rows.Count Then dgv.CurrentCell = dgv(DgvColumn(c).Index, at)
             rowDirty = True
             dirtyRow = added
             RaiseEvent InitNewRow(Me, New InitNewRowEventArgs(GridControl.NewItemRowHandle))
@@ -1103,9 +1142,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Case NavigatorButtonType.Edit
                     If dgv.CurrentCell IsNot Nothing Then dgv.BeginEdit(True)
                 Case NavigatorButtonType.EndEdit
-                    dgv.EndEdit()
-                    bs.EndEdit()
-                    PostRow()
+                    Try
+                        dgv.EndEdit()
+                        bs.EndEdit()
+                        PostRow()
+                    Catch ex As DataException
+                        GridGrid.InvalidRow(ex)
+                    End Try
                 Case NavigatorButtonType.CancelEdit
                     dgv.CancelEdit()
                     bs.CancelEdit()
