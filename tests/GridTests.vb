@@ -22,9 +22,15 @@ Public Class GridTests
     ''' <summary>Keys typed into whichever control of F has the focus (the Escape key when Text is Nothing).</summary>
     Private Shared Sub Keys(ByVal F As Form, ByVal Text As String)
         For Each ch In If(Text, ChrW(27))
-            WndProc.Invoke(F.ActiveControl, New Object() {Message.Create(F.ActiveControl.Handle, &H100, New IntPtr(AscW(Char.ToUpper(ch))), IntPtr.Zero)})
-            If Text IsNot Nothing Then WndProc.Invoke(F.ActiveControl, New Object() {Message.Create(F.ActiveControl.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero)})
+            Send(F.ActiveControl, &H100, AscW(Char.ToUpper(ch)))
+            If Text IsNot Nothing Then Send(F.ActiveControl, &H102, AscW(ch))
         Next
+    End Sub
+
+    ''' <summary>A key message as the message loop gives it: lost unless C has the focus, else PreProcessControlMessage first.</summary>
+    Private Shared Sub Send(ByVal C As Control, ByVal Msg As Integer, ByVal Key As Integer)
+        Dim M = Message.Create(C.Handle, Msg, New IntPtr(Key), IntPtr.Zero)
+        If C.Focused AndAlso C.PreProcessControlMessage(M) <> PreProcessControlState.MessageProcessed Then WndProc.Invoke(C, New Object() {M})
     End Sub
 
     Private Shared Function Grid(ByVal G As Control) As DataGridView
@@ -56,6 +62,9 @@ Public Class GridTests
         AnswerMessages(Sub() Click(D, D.GetCellDisplayRectangle(Col(D, "CUST_CODE"), 0, False).Location + New Size(5, 5)))
         Assert.Contains("CUST_CODE", String.Join("|", Messages))
         Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, F.GridView1.FocusedRowHandle)
+        ' A click within the refused line leaves it open without a second message.
+        AnswerMessages(Sub() Click(D, D.GetCellDisplayRectangle(Col(D, "CUST_NAME"), 1, False).Location + New Size(5, 5)))
+        Assert.Empty(Messages)
         Keys(F, Nothing)
         Keys(F, Nothing)
         Assert.Equal(1, F.GridView1.RowCount)

@@ -264,13 +264,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Catch ex As DataException
                 Dim at = CType(DataSource, BindingSource).Position
                 If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
-                InvalidRow(ex)
+                ' Mono's EndEdit ends the row's edit when an editor's value is refused, even for a click within that row.
+                If CurrentCell Is Nothing OrElse HitTest(e.X, e.Y).RowIndex <> CurrentCell.RowIndex Then InvalidRow(ex)
             End Try
         End Sub
 
-        ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row.</summary>
-        Friend Shared Sub InvalidRow(ByVal ex As DataException)
+        ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row. The message takes the focus, which goes back to the grid unless the grid was being left.</summary>
+        Friend Sub InvalidRow(ByVal ex As DataException)
             MessageBox.Show(ex.Message, "Invalid Row", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not Leaving Then Focus()
         End Sub
     End Class
 
@@ -586,7 +588,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If bs Is Nothing OrElse Not rowDirty Then Return
                 bs.EndEdit()
             Catch ex As DataException
-                GridGrid.InvalidRow(ex)
+                dgv.InvalidRow(ex)
                 Return
             End Try
             PostRow()
@@ -1107,7 +1109,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dgv.EndEdit()
                 added = bs.AddNew()
             Catch ex As DataException
-                GridGrid.InvalidRow(ex)
+                dgv.InvalidRow(ex)
                 Return
             End Try
             Dim at = bs.IndexOf(added)
@@ -1147,7 +1149,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         bs.EndEdit()
                         PostRow()
                     Catch ex As DataException
-                        GridGrid.InvalidRow(ex)
+                        dgv.InvalidRow(ex)
                     End Try
                 Case NavigatorButtonType.CancelEdit
                     dgv.CancelEdit()
