@@ -111,7 +111,7 @@ Namespace DevExpress.XtraGrid
             Dim all = EmbeddedNavigator.Buttons.All()
             For i = 0 To all.Length - 1
                 Dim nb = all(i)
-                Dim b As New Button With {.Text = glyphs(i), .Width = If(glyphs(i).Length > 2, 40, 26), .Height = 22, .Margin = New Padding(1), .TabStop = False}
+                Dim b As New NavButton With {.Text = glyphs(i), .Width = If(glyphs(i).Length > 2, 40, 26), .Height = 22, .Margin = New Padding(1), .TabStop = False}
                 AddHandler b.Click, Sub() NavigatorClick(nb)
                 navButtons(nb) = b
                 navBar.Controls.Add(b)
@@ -316,6 +316,14 @@ Namespace DevExpress.XtraGrid
             Dim unbound = LevelTree.Nodes.Any(Function(n) n.LevelTemplate IsNot Nothing AndAlso n.LevelTemplate.Source Is Nothing)
             If fSource IsNot Nothing AndAlso (unbound OrElse fMain Is Nothing OrElse fMain.Source Is Nothing) Then BindNow() Else LayoutViews()
         End Sub
+
+        ''' <summary>A navigator button: not selectable, so that a click leaves the focus in the grid, as DevExpress's navigator does.</summary>
+        Private Class NavButton
+            Inherits Button
+            Public Sub New()
+                SetStyle(ControlStyles.Selectable, False)
+            End Sub
+        End Class
 
         ''' <summary>The grid that holds the focus on the form (if any) posts its editor and current row, as when the focus leaves it.</summary>
         Friend Shared Sub PostFocusedGrid(ByVal f As Form)
