@@ -317,11 +317,13 @@ Namespace DevExpress.XtraGrid
             If fSource IsNot Nothing AndAlso (unbound OrElse fMain Is Nothing OrElse fMain.Source Is Nothing) Then BindNow() Else LayoutViews()
         End Sub
 
-        ''' <summary>A navigator button: not selectable, so that a click leaves the focus in the grid, as DevExpress's navigator does.</summary>
+        ''' <summary>A navigator button: a mouse press on it leaves the focus in the grid, as DevExpress's navigator does.</summary>
         Private Class NavButton
             Inherits Button
-            Public Sub New()
-                SetStyle(ControlStyles.Selectable, False)
+            Protected Overrides Sub WndProc(ByRef m As Message)
+                If m.Msg = &H201 Then SetStyle(ControlStyles.Selectable, False)
+                MyBase.WndProc(m)
+                SetStyle(ControlStyles.Selectable, True)
             End Sub
         End Class
 
