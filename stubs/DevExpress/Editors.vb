@@ -498,8 +498,19 @@ Namespace DevExpress.XtraEditors
     Public Class PopupContainerEdit
         Inherits ButtonEdit
 
-        Private fDrop As ToolStripDropDown
+        Private fDrop As PopupDropDown
         Public Event Popup As EventHandler
+
+        ''' <summary>The pop-up window. Mono's drop-down holds the keyboard while open and lets it go when Esc or
+        ''' a click elsewhere dismisses it, not on Close: a pick closes it as a clicked item, which lets it go.</summary>
+        Private Class PopupDropDown
+            Inherits ToolStripDropDown
+
+            Public Sub ClosePicked()
+                OnItemClicked(New ToolStripItemClickedEventArgs(Items(0)))
+                Close(ToolStripDropDownCloseReason.ItemClicked)
+            End Sub
+        End Class
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemPopupContainerEdit
@@ -539,7 +550,7 @@ Namespace DevExpress.XtraEditors
                 pc.Visible = True
                 Dim host As New ToolStripControlHost(pc) With {.AutoSize = False, .Margin = Padding.Empty, .Padding = Padding.Empty, .Size = pc.Size}
                 ' its own BindingContext, as the popup form has: a grid in the panel binds only with one
-                fDrop = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty, .BindingContext = New BindingContext}
+                fDrop = New PopupDropDown With {.AutoClose = True, .Padding = Padding.Empty, .BindingContext = New BindingContext}
                 fDrop.Items.Add(host)
                 AddHandler fDrop.Closed, Sub() If pc.ContainsFocus Then Focus()
             End If
@@ -553,7 +564,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Sub ClosePopup()
-            If fDrop IsNot Nothing AndAlso fDrop.Visible Then fDrop.Close()
+            If fDrop IsNot Nothing AndAlso fDrop.Visible Then fDrop.ClosePicked()
         End Sub
     End Class
 
