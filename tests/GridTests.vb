@@ -84,6 +84,27 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub CSP33_EmptyLineThenSave_IsRefusedAndKeepsTheKeys_EscDropsIt()
+        MasterFileTests.AddCustomer("GSC1")
+        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES ('GST', N'GS TYPE', '0', 1, 31)")
+        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES ('GST', 1, 'GSC1')")
+        Dim F As New JALTETRA.CSP33()
+        AnswerMessages(Sub() F.Show())
+        F.LueBILL_TYPE.EditValue = "GST"
+        ' + on an empty line, then a click on SAVE: only the refused line's message, and the grid keeps the focus.
+        Click(Nav(F.GridControl1, "+"), New Point(5, 5))
+        AnswerMessages(Sub() Click(F.BtnSave, New Point(5, 5)))
+        Assert.Contains("CUST_CODE", String.Join("|", Messages))
+        Assert.Equal(1, Messages.Count)
+        Application.DoEvents()
+        Assert.Equal(2, F.GridView1.RowCount)
+        Keys(F, Nothing)
+        Keys(F, Nothing)
+        Assert.Equal(1, F.GridView1.RowCount)
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub CheckScreens_RowPickedByItsIndicator_ViewReportOpensItsReport()
         Query("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_DATE, IN_QTY, IN_WT, MATERIAL_COST) VALUES ('GTA', 'GTM', '2037-06-06', 1, 500, 0), ('GTB', 'GTM', '2037-06-07', 1, 500, 0) " &
               "INSERT INTO CS_PURCHASE_RM_DETAIL (INVOICE_NO, REPORT_NO) VALUES ('GTI', 'GTR') " &

@@ -239,13 +239,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property GroupPanel As New AppearanceObject
     End Class
 
-    ''' <summary>The view's DataGridView; Leaving is set while the focus goes out of it (the editor is then closed by that).</summary>
+    ''' <summary>The view's DataGridView; Leaving is set while the focus goes out of it (the editor is then closed by that), Refused when that refused the row.</summary>
     Friend Class GridGrid
         Inherits DataGridView
-        Friend Leaving As Boolean
+        Friend Leaving, Refused As Boolean
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-            Leaving = True
+            Leaving = True : Refused = False
             Try
                 MyBase.OnLeave(e)
             Catch ex As DataException
@@ -269,10 +269,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
         End Sub
 
-        ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row. The message takes the focus, which goes back to the grid unless the grid was being left.</summary>
+        ''' <summary>As DevExpress: the focus cannot leave a refused row: its validation is cancelled, so the control clicked takes neither the focus nor the click, and the grid takes the focus back (from the message) once that focus change is over.</summary>
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+            If Refused Then
+                e.Cancel = True
+                BeginInvoke(New MethodInvoker(Sub() Focus()))
+            End If
+            Refused = False
+            MyBase.OnValidating(e)
+        End Sub
+
+        ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row. The message takes the focus, which goes back to the grid (when the grid was being left, through its validation).</summary>
         Friend Sub InvalidRow(ByVal ex As DataException)
             MessageBox.Show(ex.Message, "Invalid Row", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            If Not Leaving Then Focus()
+            If Leaving Then Refused = True Else Focus()
         End Sub
     End Class
 
