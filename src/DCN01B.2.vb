@@ -129,6 +129,7 @@ Partial Public Class DCN01B
             MsgBox("กรุณากรอก D/C No. ก่อน")
             Exit Sub
         End If
+        ReportViewerMini1.ClearReport()
         ReportViewerMini1.Refresh()
         ReportViewerMini1.InitReport(New DCN01B_FORM())
         ReportViewerMini1.AddParameterWithValue("DcNo", TbxDC_NO.Text.Trim)
@@ -143,6 +144,7 @@ Partial Public Class DCN01B
     ''' ViewReport is called before PrintReport.
     ''' </summary>
     Private Sub PrintReport()
+        ReportViewerMini1.ClearReport()
         ReportViewerMini1.Refresh()
         ReportViewerMini1.InitReport(New DCN01B_FORM())
         ReportViewerMini1.AddParameterWithValue("DcNo", TbxDC_NO.Text.Trim)

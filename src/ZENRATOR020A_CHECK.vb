@@ -93,6 +93,7 @@ Public Class ZENRATOR020A_CHECK
             ' Report types other than N or O show nothing.
             If REPORT_TYPE = "N" Then
                 Try
+                    ReportViewerMini2.ClearReport()
                     ReportViewerMini2.InitReport(New CSR56rpt_1)
 
                     ReportViewerMini2.AddParameterWithValue("REPORT_NO", REPORT_NO)
@@ -106,6 +107,7 @@ Public Class ZENRATOR020A_CHECK
 
             ElseIf REPORT_TYPE = "O" Then
                 Try
+                    ReportViewerMini2.ClearReport()
                     ReportViewerMini2.InitReport(New CSP42_FORM_1)
 
                     ReportViewerMini2.AddParameterWithValue("REPORT_NO", REPORT_NO)

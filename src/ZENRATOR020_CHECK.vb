@@ -78,6 +78,7 @@ Public Class ZENRATOR020_CHECK
             ' Only types "N" and "O" open a report; any other type does nothing.
             If REPORT_TYPE = "N" Then
                 Try
+                    Me.ReportViewerMini2.ClearReport()
                     Me.ReportViewerMini2.InitReport(New CSR56rpt_1())
                     Me.ReportViewerMini2.AddParameterWithValue("REPORT_NO", REPORT_NO)
                     Me.ReportViewerMini2.ViewReport()
@@ -87,6 +88,7 @@ Public Class ZENRATOR020_CHECK
                 End Try
             ElseIf REPORT_TYPE = "O" Then
                 Try
+                    Me.ReportViewerMini2.ClearReport()
                     Me.ReportViewerMini2.InitReport(New CSP42_FORM_1())
                     Me.ReportViewerMini2.AddParameterWithValue("REPORT_NO", REPORT_NO)
                     Me.ReportViewerMini2.ViewReport()

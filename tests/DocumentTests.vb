@@ -319,4 +319,24 @@ Public Class DocumentTests
         Assert.Equal(1, Query("SELECT DC_NO FROM CS_DN_CN WHERE CUST_CODE = 'T8D'").Rows.Count)
         G.Close()
     End Sub
+
+    ''' <summary>Issue 25: notes CRD1 and CRD2 loaded and viewed in turn (the second with "Show Old Amount" ticked): each view shows its own note.</summary>
+    <Fact>
+    Public Sub DCN01B_SecondNoteViewed_ShowsItsOwnNumber()
+        AddCustomer("CRD")
+        Query("INSERT INTO CS_DN_CN (DC_NO, DC_DATE, FLAG, VAT_PCT, CUST_CODE) VALUES ('CRD1', '2026-12-05', '1', 7, 'CRD'), ('CRD2', '2026-12-06', '1', 7, 'CRD')")
+        Dim F As New JALTETRA.DCN01B()
+        AnswerAll(Sub() F.Show())
+        For Each DcNo In {"CRD1", "CRD2"}
+            F.TbxDC_NO.Text = DcNo
+            AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxDC_NO))
+            F.XtraTabControl1.SelectedTabPage = F.XtraTabPage2
+            F.ChkNotShowOldAmt.Checked = (DcNo = "CRD2")
+            F.BtnViewReport.PerformClick()
+            Assert.Contains(DcNo, ViewerPage(F.ReportViewerMini1))
+        Next
+        Assert.DoesNotContain("CRD1", ViewerPage(F.ReportViewerMini1))
+        Assert.Matches("NotShowOldPrice += N", ViewerPage(F.ReportViewerMini1))
+        F.Close()
+    End Sub
 End Class

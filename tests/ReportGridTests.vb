@@ -245,6 +245,45 @@ Public Class ReportGridTests
         Assert.Equal(81200D, CDec(A.GridView1.GetRowCellValue(Packs.IndexOf("P1Z2C"), "CAL_TOTAL_COST")))
     End Sub
 
+    ''' <summary>
+    ''' Issue 25: month 2038-M holds the coils (and packs) of purchase reports RPICR[M]A and RPICR[M]B (Seed). On the Data tab
+    ''' the row of B, then of A, is picked with the grid focused (the grid opens on A's row), and VIEW REPORT each time shows
+    ''' that report's number; the second view shows A's and not B's.
+    ''' </summary>
+    Private Shared Sub ViewTwoReports(ByVal M As Integer, ByVal F As Form, ByVal Year As Control, ByVal Month As Control, ByVal BtnView As Button, ByVal G As DevExpress.XtraGrid.GridControl, ByVal ViewReport As Button, ByVal V As JALTETRA.ReportViewerMini)
+        Seed("", "CR" & M & "A", 2038, M)
+        Seed("", "CR" & M & "B", 2038, M)
+        F.Show()
+        Year.Text = "2038" : Month.Text = M.ToString()
+        View(BtnView)
+        Dim Data = CType(G.Parent, DevExpress.XtraTab.XtraTabPage)
+        Dim GV = CType(G.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim Reports = Col(GV, "REPORT_NO")
+        For Each R In {"RPICR" & M & "B", "RPICR" & M & "A"}
+            Data.TabControl.SelectedTabPage = Data
+            F.Activate() : G.Focus() : Application.DoEvents()
+            GV.FocusedRowHandle = Reports.IndexOf(R)
+            ViewReport.PerformClick()
+            Assert.Contains(R, Page(V))
+        Next
+        Assert.DoesNotContain("RPICR" & M & "B", Page(V))
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ZENRATOR020_CHECK_SecondReportViewed_ShowsItsOwnNumber()
+        UseFirstServer()
+        Dim F As New JALTETRA.ZENRATOR020_CHECK()
+        ViewTwoReports(1, F, F.TbxYEAR, F.TbxMONTH, F.BtnView, F.GridControl1, F.btnViewReport2, F.ReportViewerMini2)
+    End Sub
+
+    <Fact>
+    Public Sub ZENRATOR020A_CHECK_SecondReportViewed_ShowsItsOwnNumber()
+        UseFirstServer()
+        Dim F As New JALTETRA.ZENRATOR020A_CHECK()
+        ViewTwoReports(2, F, F.TbxYEAR, F.TbxMONTH, F.BtnView, F.GridControl1, F.btnViewReport2, F.ReportViewerMini2)
+    End Sub
+
     <Fact>
     Public Sub ZENRATOR021_SalesWithRawProfit_LinesExportAndBranchSummary()
         UseFirstServer()
