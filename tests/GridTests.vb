@@ -84,6 +84,28 @@ Public Class GridTests
     End Sub
 
     <Fact>
+    Public Sub RefusedRow_TabOrEnter_IsReportedAndKeptOpen_EscDropsIt()
+        MasterFileTests.AddCustomer("GKC1")
+        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES ('GKT', N'GK TYPE', '0', 1, 31)")
+        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES ('GKT', 1, 'GKC1')")
+        Dim F As New JALTETRA.CSP33()
+        AnswerMessages(Sub() F.Show())
+        F.LueBILL_TYPE.EditValue = "GKT"
+        ' The first line's customer typed on a new line, then Tab (then Enter): reported, the line kept open.
+        For Each Key In {9, 13}
+            Click(Nav(F.GridControl1, "+"), New Point(5, 5))
+            Keys(F, "GKC1")
+            AnswerMessages(Sub() Send(F.ActiveControl, &H100, Key))
+            Assert.Contains("CUST_CODE", String.Join("|", Messages))
+            Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, F.GridView1.FocusedRowHandle)
+            Keys(F, Nothing)
+            Keys(F, Nothing)
+            Assert.Equal(1, F.GridView1.RowCount)
+        Next
+        F.Close()
+    End Sub
+
+    <Fact>
     Public Sub CheckScreens_RowPickedByItsIndicator_ViewReportOpensItsReport()
         Query("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, IN_DATE, IN_QTY, IN_WT, MATERIAL_COST) VALUES ('GTA', 'GTM', '2037-06-06', 1, 500, 0), ('GTB', 'GTM', '2037-06-07', 1, 500, 0) " &
               "INSERT INTO CS_PURCHASE_RM_DETAIL (INVOICE_NO, REPORT_NO) VALUES ('GTI', 'GTR') " &

@@ -269,6 +269,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
         End Sub
 
+        ''' <summary>Every key that moves or commits the current cell (Tab, Enter, arrows, Page keys, Home/End), with or without an open editor: a row that its DataTable refuses stays focused, as for a click.</summary>
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            Try
+                Return MyBase.ProcessDataGridViewKey(e)
+            Catch ex As DataException
+                Dim at = CType(DataSource, BindingSource).Position
+                If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
+                InvalidRow(ex)
+                Return True
+            End Try
+        End Function
+
         ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row. The message takes the focus, which goes back to the grid unless the grid was being left.</summary>
         Friend Sub InvalidRow(ByVal ex As DataException)
             MessageBox.Show(ex.Message, "Invalid Row", MessageBoxButtons.OK, MessageBoxIcon.Error)
