@@ -3,7 +3,7 @@ Imports Xunit
 ''' <summary>
 ''' The grid stand-in as a user meets it: rows that the DataTable refuses (CSP33, CSP43), a row picked by its
 ''' indicator for VIEW REPORT (ZENRATOR020_CHECK, ZENRATOR020A_CHECK), and a line added with the navigator's +
-''' (CSP18T). Mouse and keys reach the controls as window messages. Keys start with GT.
+''' (CSP18T). Mouse and keys reach the controls as window messages. Keys start with G.
 ''' </summary>
 Public Class GridTests
     Private Shared ReadOnly WndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -45,14 +45,20 @@ Public Class GridTests
         Return D.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = Field).Index
     End Function
 
-    <Fact>
-    Public Sub RefusedRow_IsReportedAndKeptOpen_EscDropsIt()
-        MasterFileTests.AddCustomer("GTC1")
-        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES ('GTT', N'GT TYPE', '0', 1, 31)")
-        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES ('GTT', 1, 'GTC1')")
+    ''' <summary>CSP33 on bill type {Key}T, whose line 1 is customer {Key}C1.</summary>
+    Private Shared Function OpenBillType(ByVal Key As String) As JALTETRA.CSP33
+        MasterFileTests.AddCustomer(Key & "C1")
+        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES (@p0, @p1, '0', 1, 31)", Key & "T", Key & " TYPE")
+        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES (@p0, 1, @p1)", Key & "T", Key & "C1")
         Dim F As New JALTETRA.CSP33()
         AnswerMessages(Sub() F.Show())
-        F.LueBILL_TYPE.EditValue = "GTT"
+        F.LueBILL_TYPE.EditValue = Key & "T"
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub RefusedRow_IsReportedAndKeptOpen_EscDropsIt()
+        Dim F = OpenBillType("GT")
         ' A second line given the customer of the first (refused by the cell), then a click on the first line.
         Dim D = Grid(F.GridControl1)
         DocumentTests.Nav(F.GridControl1, "+")
@@ -85,12 +91,7 @@ Public Class GridTests
 
     <Fact>
     Public Sub CSP33_EmptyLineThenSave_IsRefusedAndKeepsTheKeys_EscDropsIt()
-        MasterFileTests.AddCustomer("GSC1")
-        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES ('GST', N'GS TYPE', '0', 1, 31)")
-        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES ('GST', 1, 'GSC1')")
-        Dim F As New JALTETRA.CSP33()
-        AnswerMessages(Sub() F.Show())
-        F.LueBILL_TYPE.EditValue = "GST"
+        Dim F = OpenBillType("GS")
         ' + on an empty line, then a click on SAVE: only the refused line's message, and the grid keeps the focus.
         Click(Nav(F.GridControl1, "+"), New Point(5, 5))
         AnswerMessages(Sub() Click(F.BtnSave, New Point(5, 5)))
@@ -101,6 +102,23 @@ Public Class GridTests
         Keys(F, Nothing)
         Keys(F, Nothing)
         Assert.Equal(1, F.GridView1.RowCount)
+        F.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RefusedRow_TabOrEnter_IsReportedAndKeptOpen_EscDropsIt()
+        Dim F = OpenBillType("GK")
+        ' The first line's customer typed on a new line, then Tab (then Enter): reported, the line kept open.
+        For Each Key In {9, 13}
+            Click(Nav(F.GridControl1, "+"), New Point(5, 5))
+            Keys(F, "GKC1")
+            AnswerMessages(Sub() Send(F.ActiveControl, &H100, Key))
+            Assert.Contains("CUST_CODE", String.Join("|", Messages))
+            Assert.Equal(DevExpress.XtraGrid.GridControl.NewItemRowHandle, F.GridView1.FocusedRowHandle)
+            Keys(F, Nothing)
+            Keys(F, Nothing)
+            Assert.Equal(1, F.GridView1.RowCount)
+        Next
         F.Close()
     End Sub
 
