@@ -99,7 +99,7 @@ Public Class MasterFileTests
     End Sub
 
     <Fact>
-    Public Sub RF002_LookUpListsCustomers_DoubleClickLoadsOne()
+    Public Sub RF002_LookUpListsCustomers_DoubleClickLoadsOneAndGivesTheKeyboardBack()
         UseFirstServer()
         AddCustomer("T2LC1")
         AddCustomer("T2LC2")
@@ -113,6 +113,9 @@ Public Class MasterFileTests
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(D, New Object() {EventArgs.Empty})
         Assert.Equal("T2LC2", F.TbxCUST_CODE.Text)
         Assert.Equal("T2LC2 CO LTD", F.TbxCUST_NAME.Text)
+        ' The keyboard is back on the box, as after Esc: while Application.KeyboardCapture is set (the drop-down), Mono's message loop gives it the keys.
+        Assert.Null(GetType(Application).GetProperty("KeyboardCapture", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
+        Assert.True(F.TbxCUST_CODE.popupTextbox.Focused)
         F.Close()
     End Sub
 
@@ -368,25 +371,5 @@ Public Class MasterFileTests
         Assert.True(JALTETRA.DateFunction.IS_YEARMONTH_LOCKED("15/03/2025"))
         Assert.False(JALTETRA.DateFunction.IS_YEARMONTH_LOCKED("15/04/2025"))
         Assert.False(JALTETRA.DateFunction.IS_YEARMONTH_LOCKED("15/03/2024"))
-    End Sub
-
-    ''' <summary>A pick from RF002's look-up list gives the keyboard back to the box, as Esc does: while
-    ''' Application.KeyboardCapture is set (the drop-down), mono's message loop gives it the keys.</summary>
-    <Fact>
-    Public Sub RF002_LookUpPick_GivesTheKeyboardBack()
-        UseFirstServer()
-        AddCustomer("LUC1")
-        AddCustomer("LUC2")
-        Dim F As New JALTETRA.RF002()
-        F.Show()
-        F.TbxCUST_CODE.Text = "LUC"
-        F.TbxCUST_CODE.popupTextbox.Controls.OfType(Of Button)().First().PerformClick()
-        Dim D = F.TbxCUST_CODE.GridControl1.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).First()
-        D.CurrentCell = D(0, 1)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(D, New Object() {EventArgs.Empty})
-        Assert.Equal("LUC2 CO LTD", F.TbxCUST_NAME.Text)
-        Assert.Null(GetType(Application).GetProperty("KeyboardCapture", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing))
-        Assert.True(F.TbxCUST_CODE.popupTextbox.Focused)
-        F.Close()
     End Sub
 End Class
