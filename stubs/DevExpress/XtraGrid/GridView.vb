@@ -262,8 +262,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim hit = HitTest(e.X, e.Y)
                 If hit.Type = DataGridViewHitTestType.RowHeader AndAlso Not IsCurrentCellInEditMode Then CurrentCell = Me(If(CurrentCell Is Nothing, 0, CurrentCell.ColumnIndex), hit.RowIndex)
             Catch ex As DataException
-                Dim at = CType(DataSource, BindingSource).Position
-                If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
+                BackToEditedRow()
                 ' Mono's EndEdit ends the row's edit when an editor's value is refused, even for a click within that row.
                 If CurrentCell Is Nothing OrElse HitTest(e.X, e.Y).RowIndex <> CurrentCell.RowIndex Then InvalidRow(ex)
             End Try
@@ -284,12 +283,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Try
                 Return MyBase.ProcessDataGridViewKey(e)
             Catch ex As DataException
-                Dim at = CType(DataSource, BindingSource).Position
-                If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
+                BackToEditedRow()
                 InvalidRow(ex)
                 Return True
             End Try
         End Function
+
+        ''' <summary>Puts the current cell back on the row being edited (the BindingSource's position), after its DataTable refused it.</summary>
+        Private Sub BackToEditedRow()
+            Dim at = CType(DataSource, BindingSource).Position
+            If CurrentCell IsNot Nothing AndAlso at >= 0 AndAlso CurrentCell.RowIndex <> at Then CurrentCell = Me(CurrentCell.ColumnIndex, at)
+        End Sub
 
         ''' <summary>As DevExpress: a row that its DataTable refuses (a null key, a duplicate) is reported and kept open for correction; Esc drops a new row. The message takes the focus, which goes back to the grid (when the grid was being left, through its validation).</summary>
         Friend Sub InvalidRow(ByVal ex As DataException)
