@@ -330,7 +330,7 @@ Partial Public Class CSP10D
                 " WHERE I.INV_NO = @INV_NO  "
             sqlCommand.Parameters.AddWithValue("@INV_NO", TbxINV_NO.Text.Trim)
             sqlDataReader = sqlCommand.ExecuteReader()
-            If sqlDataReader.Read Then
+            If sqlDataReader.Read AndAlso Not IsDBNull(sqlDataReader("SALE_TYPE")) Then
                 getSaleType = sqlDataReader("SALE_TYPE").ToString
             End If
         Catch ex As Exception
