@@ -232,7 +232,7 @@ Partial Public Class CSP10D
         If Not e.NewValue Is Nothing And LueCUST_CODE.Tag <> "LOADING" Then
             Dim drv As DataRowView = LueCUST_CODE.Properties.GetDataSourceRowByKeyValue(e.NewValue)
             If drv IsNot Nothing Then
-                If drv.Row("CPO_FLAG").ToString = "Y" And Not IS_FREEZONE Then
+                If drv.Row("CPO_FLAG").ToString = "Y" And Not IS_FREEZONE And TbxORDER_NO.Text.Trim <> "" Then
                     Try
                         sqlconn.Open()
                         Dim cmd As SqlCommand = sqlconn.CreateCommand
