@@ -135,7 +135,7 @@ Partial Public Class CSP10G_MST
                                  " " & vbTab & ", I.CONSIGN_FLAG, I.SERVICE_FLAG, I.CANCEL_FLAG " & _
                                  " " & vbTab & ", I.USER_ID, I.UPDATE_DATE " & _
                                  " " & vbTab & ", (SELECT IW.BILL_NO FROM CS_INVOICE_NEW IW WHERE IW.TRANS_TYPE='1' AND IW.TRANS_NO=I.INV_NO) BILL_NO " & _
-                                 " " & vbTab & ", (SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = @INV_NO) LOCK_FLAG " & _
+                                 " " & vbTab & ", (SELECT IW.LOCK_FLAG FROM CS_INVOICE_NEW IW WHERE IW.TRANS_TYPE='1' AND IW.TRANS_NO=I.INV_NO) LOCK_FLAG " & _
                                  " FROM CS_INVOICE I " & _
                                  " WHERE I.INV_NO = @INV_NO "
             sqlcmd.Parameters.AddWithValue("@INV_NO", InvNo)
@@ -178,6 +178,7 @@ Partial Public Class CSP10G_MST
                     Else
                         If IS_YEARMONTH_LOCKED(sdr.Item("INV_DATE").ToString) Then
                             MsgBox("LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้")
+                            BtnSave.Enabled = False
                         Else
                             BtnSave.Enabled = True
                         End If
