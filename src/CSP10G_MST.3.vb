@@ -370,7 +370,7 @@ Partial Public Class CSP10G_MST
             ' Line amount = price × quantity when PRC_TYPE is "1", otherwise price × weight. For
             ' example, price 12.50 with quantity 4 gives 50.00, and with weight 120 it gives
             ' 1500.00.
-            dmAmt = dr("PRICE") * IIf(RdoPRC_TYPE.EditValue = "1", dr("INV_QTY"), dr("INV_WT"))
+            dmAmt = If(IsDBNull(dr("PRICE")), 0D, dr("PRICE")) * IIf(RdoPRC_TYPE.EditValue = "1", If(IsDBNull(dr("INV_QTY")), 0D, dr("INV_QTY")), If(IsDBNull(dr("INV_WT")), 0D, dr("INV_WT")))
             dr("INV_AMT") = dmAmt
         End If
 

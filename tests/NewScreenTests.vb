@@ -112,6 +112,10 @@ Public Class NewScreenTests
         Leave(F.TbxINV_NO, InvNo)
         Assert.Contains("Invoice Lock", Messages(0))
         Assert.Equal(2, F.DataTable1.Rows.Count)
+        ' A price typed on a new line before its pack number gives that line no amount, and no error.
+        F.GridView1.AddNewRow()
+        DocumentTests.TypeCell(F.GridControl1, 2, "PRICE", "1.5")
+        Assert.Equal(0D, CDec(F.GridView1.GetDataRow(F.GridView1.FocusedRowHandle)("INV_AMT")))
         CloseAll(F, M, M.mnuCSP10G)
     End Sub
 
