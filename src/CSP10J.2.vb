@@ -307,6 +307,7 @@ Partial Public Class CSP10J
                             & "                       AND CPO.MAT_CODE = DI.MAT_CODE " _
                             & "                       AND CPO.SIZE = DI.SIZE " _
                             & " WHERE CPO.CANCEL_FLAG IS NULL " _
+                            & "   AND DI.CANCEL_FLAG IS NULL " _
                             & "   AND D.DO_NO = @DO_NO " _
                             & " ORDER BY DI.ITEM "
                     dscadp.SelectCommand.Parameters.AddWithValue("@DO_NO", DONo)
@@ -353,6 +354,7 @@ Partial Public Class CSP10J
                         & "                       AND CPO.MAT_CODE = DI.MAT_CODE " _
                         & "                       AND CPO.SIZE = DI.SIZE " _
                         & " WHERE CPO.CANCEL_FLAG IS NULL " _
+                        & "   AND DI.CANCEL_FLAG IS NULL " _
                         & "   AND D.DO_NO = @DO_NO " _
                         & " ORDER BY DI.ITEM "
                 dscadp.SelectCommand.Parameters.AddWithValue("@DO_NO", doNo)

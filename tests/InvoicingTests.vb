@@ -259,6 +259,20 @@ Public Class InvoicingTests
         Assert.False(G.BtnSave.Enabled)
         Assert.Equal(1500D, CDec(G.GridView1.Columns("INV_AMT").SummaryItem.SummaryValue))
         G.Close()
+
+        ' For a customer priced by its P/O, a cancelled D/O line is neither listed nor priced, on load or reload.
+        AddDO("T2IJP", "T2DJP", 2, DoType:="4")
+        Query("UPDATE CS_CUSTOMER SET CPO_FLAG = 'Y' WHERE CUST_CODE = 'T2IJP'")
+        Query("UPDATE CS_DO_ITEM SET CANCEL_FLAG = '*' WHERE DO_NO = 'T2DJP' AND ITEM = 2")
+        Dim H As New JALTETRA.CSP10J()
+        H.Show()
+        H.TbxINV_NO.Text = "T2DJP"
+        AnswerAll(Sub() MasterFileTests.LeaveBox(H.TbxINV_NO))
+        Assert.Equal(1, H.DataTable1.Rows.Count)
+        Assert.Equal(1000D, CDec(H.GridView1.Columns("INV_AMT").SummaryItem.SummaryValue))
+        H.btnReLoad.PerformClick()
+        Assert.Equal(1, H.DataTable1.Rows.Count)
+        H.Close()
     End Sub
 
     <Fact>
