@@ -288,7 +288,7 @@ Partial Public Class CSP10J
             Dim dr As DataRowView
             dr = LueCUST_CODE.Properties.GetDataSourceRowByKeyValue(e.NewValue)
             If Not dr Is Nothing Then
-                If dr.Row("CPO_FLAG").ToString() = "Y" Then
+                If dr.Row("CPO_FLAG").ToString() = "Y" And Not TbxORDER_NO.Text.Trim() = "" Then
                     Try
                         sqlconn.Open()
                         Dim Cmd As SqlCommand = sqlconn.CreateCommand
