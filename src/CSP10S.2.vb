@@ -71,7 +71,7 @@ Partial Public Class CSP10S
             sqlconn.Open()
             Dim sqlcmd As SqlCommand = sqlconn.CreateCommand
             ' The balance subquery is inner-joined, so a customer with no CS_CREDIT_BALANCE rows
-            ' returns nothing and the three boxes keep their old values.
+            ' returns nothing and the three boxes are cleared.
             sqlcmd.CommandText = " select C.CUST_CODE, C.CUST_NAME, C.ADDRESS1, C.ADDRESS2, C.CPO_FLAG, C.CREDIT " & _
                                  " 	, CASE C.SPC_TWOLINE WHEN 'Y' THEN 6 ELSE 12 END NUMRECORD " & _
                                  " 	, CB.CREDIT_LINE, CB.TOTAL_AMT, CB.VALIDITY_DATE " & _
@@ -88,6 +88,10 @@ Partial Public Class CSP10S
                 TbxCreditLine.Text = rd("CREDIT_LINE").ToString
                 TbxCreditBalance.Text = rd("TOTAL_AMT").ToString
                 TbxValidityDate.Text = rd("VALIDITY_DATE").ToString
+            Else
+                TbxCreditLine.Text = ""
+                TbxCreditBalance.Text = ""
+                TbxValidityDate.Text = ""
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -110,8 +114,8 @@ Partial Public Class CSP10S
                                  "ELSE ISNULL(P3.PRC_TYPE, ISNULL(P.PRC_TYPE, P2.PRC_TYPE)) " & _
                                  "END PRC_TYPE " & _
                                  " FROM CS_DO D LEFT JOIN CS_DO_ITEM I ON D.DO_NO = I.DO_NO " & _
-                                 "              LEFT JOIN CS_CUSTOMER_PO P ON P.CUST_CODE = D.CUST_CODE AND P.CPO_NO = D.ORDER_NO AND P.MAT_CODE = I.MAT_CODE AND P.SIZE = I.SIZE " & _
-                                 "              LEFT JOIN CS_CUSTOMER_PO P2 ON P2.CUST_CODE = D.CUST_CODE AND P2.CPO_NO = D.CONTRACT_NO AND P2.MAT_CODE = I.MAT_CODE AND P2.SIZE = I.SIZE " & _
+                                 "              LEFT JOIN CS_CUSTOMER_PO P ON P.CUST_CODE = D.CUST_CODE AND P.CPO_NO = D.ORDER_NO AND P.MAT_CODE = I.MAT_CODE AND P.SIZE = I.SIZE AND P.CANCEL_FLAG IS NULL " & _
+                                 "              LEFT JOIN CS_CUSTOMER_PO P2 ON P2.CUST_CODE = D.CUST_CODE AND P2.CPO_NO = D.CONTRACT_NO AND P2.MAT_CODE = I.MAT_CODE AND P2.SIZE = I.SIZE AND P2.CANCEL_FLAG IS NULL " & _
                                  "              LEFT JOIN CS_CUSTOMER_PO P3 ON P3.CUST_CODE = D.CUST_CODE AND P3.CPO_NO = D.PRICE_REF_NO AND P3.MAT_CODE = I.MAT_CODE AND P3.SIZE = I.SIZE " & _
                                  " WHERE  P.CANCEL_FLAG IS NULL " & _
                                  " AND P2.CANCEL_FLAG IS NULL " & _

@@ -182,8 +182,14 @@ Public Class DocumentTests
             AddDO("T8S", D, "2026-12-0" & D.Last())
         Next
         AddDO("T8S", "T8S11", "2026-11-20")
+        Query("INSERT INTO CS_CUSTOMER (CUST_CODE, CUST_ABV, CUST_NAME, OFFICE, ADDRESS1, CREDIT, SPC_TWOLINE, CPO_FLAG) VALUES ('T8SX', 'T8SX', 'T8SX CO LTD', 'OFFICE', 'ADDR', 30, 'N', 'N')")
         Dim F As New JALTETRA.CSP10S()
         AnswerAll(Sub() F.Show())
+        ' A customer without credit-balance rows shows no credit line, not the last customer's.
+        F.LueCUST_CODE.EditValue = "T8S"
+        Assert.NotEqual("", F.TbxCreditLine.Text)
+        F.LueCUST_CODE.EditValue = "T8SX"
+        Assert.Equal("", F.TbxCreditLine.Text)
         F.LueCUST_CODE.EditValue = "T8S"
         F.RdoPRC_TYPE.EditValue = "2"
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.LueCUST_CODE))
