@@ -16,6 +16,7 @@ Partial Public Class CSP10S
     ''' </summary>
     Private Function TryLoadInvoice(ByVal InvNo As String) As Boolean
         Dim isloaded As Boolean = False
+        Dim isbilled As Boolean = False
         Try
             sqlconn.Open()
             Dim sqlcmd = sqlconn.CreateCommand
@@ -78,6 +79,7 @@ Partial Public Class CSP10S
                 If Not drBILLNO("BILL_NO").ToString = "" Then
                     MsgBox("Invoice มีเลขที่ใบวางบิลแล้ว  ไม่สามารถ Print หรือ Save ได้")
                     BtnSave.Enabled = False
+                    isbilled = True
                 End If
             End If
             drBILLNO.Close()
@@ -142,7 +144,7 @@ Partial Public Class CSP10S
                     Return isloaded
                 End If
 
-                BtnSave.Enabled = True
+                BtnSave.Enabled = Not isbilled
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

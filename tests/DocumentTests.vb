@@ -240,6 +240,11 @@ Public Class DocumentTests
         AnswerAll(Sub() G.XtraTabControl1.SelectedTabPage = G.XtraTabPage2)
         AnswerAll(Sub() G.BtnViewReport.PerformClick())
         Assert.Contains(InvsNo, ViewerPage(G.ReportViewerMini1))
+        ' Billed but not locked: Save stays off.
+        Query("UPDATE CS_INVOICE_NEW SET LOCK_FLAG = NULL, BILL_NO = 'T8SB1' WHERE TRANS_TYPE = '1' AND TRANS_NO IN ('T8S1', 'T8S3')")
+        AnswerAll(Sub() MasterFileTests.LeaveBox(G.TbxINV_NO))
+        Assert.Contains("ใบวางบิลแล้ว", Messages(0))
+        Assert.False(G.BtnSave.Enabled)
         G.Close()
     End Sub
 
