@@ -62,7 +62,7 @@ Partial Public Class CSP10S
             RdoPRC_TYPE.Focus()
             Return False
         End If
-        If DataTable1.Rows.Count = 0 Then
+        If DataTable1.Select("", "", DataViewRowState.CurrentRows).Length = 0 Then
             MsgBox("หากไม่มีข้อมูล D/O จะไม่สามารถบันทึกได้")
             Return False
         End If
@@ -168,6 +168,7 @@ Partial Public Class CSP10S
             cmd.Parameters.AddWithValue("@P_USER_ID", LoginUser)
             Dim TMP_INV As String = ""
             For Each ROW As DataRow In DataTable1.Rows
+                If ROW.RowState = DataRowState.Deleted Then Continue For
                 ' Sends one CSP10S_INV call per run of consecutive rows with the same DO_NO. Rows
                 ' must be grouped by DO_NO, or a D/O that appears again after another one is sent
                 ' twice.
@@ -220,6 +221,7 @@ Partial Public Class CSP10S
             command_DT.Parameters.AddWithValue("@P_USER_ID", LoginUser)
             ' One detail row per grid row, unlike the grouped invoice loop above.
             For Each ROW As DataRow In DataTable1.Rows
+                If ROW.RowState = DataRowState.Deleted Then Continue For
                 command_DT.Parameters("@P_ITEM").Value = ROW("ITEM")
                 command_DT.Parameters("@P_INV_NO").Value = IIf(ROW("DO_NO").ToString = "", DBNull.Value, ROW("DO_NO"))
                 command_DT.Parameters("@P_PACK_NO").Value = IIf(ROW("PACK_NO").ToString = "", DBNull.Value, ROW("PACK_NO"))
@@ -241,6 +243,7 @@ Partial Public Class CSP10S
             command_LOCK.Parameters.AddWithValue("@P_USER_ID", LoginUser)
             ' Locks each row's D/O as type "1". A D/O with several rows is locked once per row.
             For Each ROW As DataRow In DataTable1.Rows
+                If ROW.RowState = DataRowState.Deleted Then Continue For
                 command_LOCK.Parameters("@P_INV_NO").Value = ROW("DO_NO")
                 command_LOCK.ExecuteNonQuery()
             Next
