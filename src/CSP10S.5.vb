@@ -278,7 +278,7 @@ Partial Public Class CSP10S
                                         " FROM CS_DO D, CS_CUSTOMER_PO PO " & vbCrLf & _
                                         " WHERE D.PRICE_REF_NO = PO.CPO_NO" & _
                                         " AND D.DO_NO = @INV_NO "
-                    cmd.Parameters.AddWithValue("@INV_NO", TbxINV_NO.Text.Trim)
+                    cmd.Parameters.AddWithValue("@INV_NO", CboDONO.Text.Trim)
                     Dim dr As SqlDataReader = cmd.ExecuteReader
 
                     If dr.Read Then
