@@ -10,6 +10,9 @@ Public Class CSP32_OFFLINE
     ''' </summary>
     Dim sqlconn As SqlConnection = New SqlConnection(GetAccountSqlConnString())
     Dim DT_InvoiceNew As DataTable = New DataTable
+    Private CheckedBranch As String = ""
+    Private CheckedYear As String = ""
+    Private CheckedMonth As String = ""
 
 #Region "Custom Function"
     ''' <summary>
@@ -63,7 +66,7 @@ Public Class CSP32_OFFLINE
     End Sub
     Private Sub WriteLog(ByVal msg As String)
         ' Appends a time-stamped line to the read-only log box.
-        Me.TbxLog.Text = Me.TbxLog.Text & Date.Now.ToString("dd/MM/yyyy hh:mm:ss") & " - " & msg & vbNewLine
+        Me.TbxLog.Text = Me.TbxLog.Text & Date.Now.ToString("dd/MM/yyyy HH:mm:ss") & " - " & msg & vbNewLine
         ' Moving the caret to the end and scrolling keeps the newest line in view.
         Me.TbxLog.Select(TbxLog.Text.Length, 1)
         Me.TbxLog.ScrollToCaret()
@@ -1197,6 +1200,9 @@ Public Class CSP32_OFFLINE
                 If (CheckNewMonth(Branch, NewYear, NewMonth, DG)) Then
                     DG.Dispose()
                     MsgBox("ทำการตรวจสอบเรียบร้อยแล้ว กรุณาดำเนินการขั้นต่อไป")
+                    CheckedBranch = Branch
+                    CheckedYear = NewYear
+                    CheckedMonth = NewMonth
                     BtnImport.Enabled = True
                 Else
                     DG.Dispose()
@@ -1215,13 +1221,13 @@ Public Class CSP32_OFFLINE
 
     Private Sub BtnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImport.Click
 
-        ' Branch, year and month are read from the controls again at click time. They are not
-        ' carried over from the Check that enabled this button.
+        ' Branch, year and month are carried over from the Check that enabled this button, so the
+        ' merge runs for the same period and branch that were checked.
         Dim schema As String = Me.LueBRANCH_CODE.GetColumnValue("DB_TABLE").ToString
-        Dim Branch As String = Me.LueBRANCH_CODE.GetColumnValue("BRANCH_CODE").ToString
+        Dim Branch As String = CheckedBranch
 
-        Dim NewYear As String = Me.TbxYEAR.Text.Trim
-        Dim NewMonth As String = Me.TbxMONTH.Text.Trim
+        Dim NewYear As String = CheckedYear
+        Dim NewMonth As String = CheckedMonth
 
         Dim DG As CSP32_DIALOG = New CSP32_DIALOG
         DG.Show()

@@ -155,9 +155,14 @@ Public Class TransferTests
             Assert.Contains("ทำการตรวจสอบเรียบร้อยแล้ว", Messages.Last())
             Assert.Contains("Check Old Month ...OK", F.TbxLog.Text)
             Assert.Equal(New Date(2034, 6, 5), Query("SELECT TRANS_DATE FROM TEMP_CS_INVOICE_NEW WHERE TRANS_NO = 'T14D6I'").Rows(0)(0))
+            ' IMPORT merges the month that was checked, though the month box was changed since:
+            ' month 7, never checked, keeps its head-office document.
+            Query("INSERT INTO CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, BRANCH_CODE, TRANS_AMT, [YEAR], [MONTH]) VALUES ('1', 'T14D7X', '8', 5, 2034, 7)")
+            F.TbxMONTH.Text = "7"
             AnswerMessages(Sub() F.BtnImport.PerformClick())
             Assert.Equal("โอนข้อมูลเรียบร้อยแล้ว", Messages.Single().Trim())
             Assert.Equal("3.00|1500.57|2.00|1000.53|1.00|300.03", HeadOffice("8", 2034, 6))
+            Assert.Equal(1, Query("SELECT COUNT(*) FROM CS_INVOICE_NEW WHERE TRANS_NO = 'T14D7X'").Rows(0)(0))
         Finally
             UseZone(False)
             UseFirstServer()
