@@ -134,7 +134,9 @@ Public Class CSP33
             ' CUST_NAME cannot be edited, so the name is copied from the customer list for the
             ' chosen code.
             Dim drh As DataRowView = ResCUSTOMER.GetDataSourceRowByKeyValue(e.Value)
-            GridView1.SetFocusedRowCellValue(GridView1.Columns.Item("CUST_NAME"), drh.Row("CUST_NAME"))
+            If drh IsNot Nothing Then
+                GridView1.SetFocusedRowCellValue(GridView1.Columns.Item("CUST_NAME"), drh.Row("CUST_NAME"))
+            End If
         End If
     End Sub
 
@@ -227,6 +229,7 @@ Public Class CSP33
             sqldat.InsertCommand = sqlcmd_insDetail
             sqldat.UpdateCommand = sqlcmd_updDetail
             sqldat.DeleteCommand = sqlcmd_delDetail
+            sqldat.AcceptChangesDuringUpdate = False
 
             ' The adapter runs the insert, update or delete command according to each row's state,
             ' all inside sqltrans. An exception before Commit skips it, and closing the connection
@@ -234,6 +237,7 @@ Public Class CSP33
             sqldat.Update(DataTable1)
 
             sqltrans.Commit()
+            DataTable1.AcceptChanges()
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
             pass = True

@@ -75,6 +75,10 @@ Public Class ReceivablesTests
         Assert.Equal("1", T("OPTION1"))
         Assert.Equal("ADMIN", T("USER_ID"))
         Assert.Equal("ADMIN", F.TbxUserID.Text)
+        ' A code missing from the customer list finds no name to copy.
+        F.GridView1.FocusedRowHandle = 0
+        F.GridView1.SetRowCellValue(0, "CUST_CODE", "R10C33X")
+        Assert.Equal("R10C33X", F.GridView1.GetRowCellValue(0, "CUST_CODE"))
         F.Close()
     End Sub
 
