@@ -234,7 +234,7 @@ Public Class CSP34
     End Sub
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
         If LueCUST_CODE.EditValue <> "" Then
-            TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
+            TbxCUST_NAME.Text = Convert.ToString(LueCUST_CODE.GetColumnValue("CUST_NAME"))
         Else
             TbxCUST_NAME.Text = ""
         End If

@@ -192,6 +192,16 @@ Public Class ReceivablesTests
         Assert.Contains("ได้รับชำระแล้ว ยกเลิกไม่ได้", Messages.Single())
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM CS_BILL WHERE BILL_NO = 'R10B34'")))
         F.Close()
+        ' A bill of a customer cancelled since loads, with no name to show.
+        AddCust("R10C34X")
+        AddDoc("1", "R10I344", "R10C34X", "9", "2026-11-10", 100, "R10B34X")
+        Query("UPDATE CS_CUSTOMER SET CANCEL_FLAG = '*' WHERE CUST_CODE = 'R10C34X'")
+        Dim G As New JALTETRA.CSP34()
+        OpenBill(G, G.TbxBILL_NO, "R10B34X")
+        Assert.Empty(Messages)
+        Assert.Equal(1, G.DataTable1.Rows.Count)
+        Assert.Equal("", G.TbxCUST_NAME.Text)
+        G.Close()
     End Sub
 
     Private Shared Function OpenReceipt(ByVal No As String) As JALTETRA.CSP36
