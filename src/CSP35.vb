@@ -98,7 +98,7 @@ Public Class CSP35
                                   & "/" & tmpDateFrom.Month.ToString("00") _
                                   & "/" & tmpDateFrom.Year.ToString("0000")
             Else
-                TbxEND_DATE.Text = Val(LueBILL_TYPE.GetColumnValue("DAY_TO")).ToString("00") _
+                TbxEND_DATE.Text = Math.Min(Val(LueBILL_TYPE.GetColumnValue("DAY_TO")), Date.DaysInMonth(tmpDateFrom.Year, tmpDateFrom.Month)).ToString("00") _
                                  & "/" & tmpDateFrom.Month.ToString("00") _
                                  & "/" & tmpDateFrom.Year.ToString("0000")
             End If
@@ -185,6 +185,7 @@ Public Class CSP35
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         Finally
             sqlconn.Close()
         End Try

@@ -141,6 +141,17 @@ Public Class ReceivablesTests
         Assert.Contains("LOCK ประมวลผลข้อมูลแล้ว แก้ไขไม่ได้", Messages.Single())
         Assert.IsType(Of DBNull)(Scalar("SELECT BILL_NO FROM CS_INVOICE_NEW WHERE TRANS_NO = 'R10I355'"))
         G.Close()
+
+        ' A type billed to day 30 ends a February on its last day.
+        Query("INSERT INTO CS_BILL_TYPE (BILL_TYPE, BILL_REM, OPTION1, DAY_FROM, DAY_TO) VALUES ('R10D', N'R10 DAY 30', '0', 1, 30)")
+        Query("INSERT INTO CS_BILL_CUSTOMER (BILL_TYPE, ITEM, CUST_CODE) VALUES ('R10D', 1, 'R10C35A')")
+        AddDoc("1", "R10I356", "R10C35A", "9", "2027-02-10", 700)
+        Dim H = OpenCSP35("05/03/2027", "R10D")
+        Assert.Equal("28/02/2027", H.TbxEND_DATE.Text)
+        DocumentTests.AnswerAll(Sub() H.BtnProcess.PerformClick())
+        Assert.Contains("ดำเนินการเรียบร้อยแล้ว", Messages.Single())
+        Assert.NotNull(Scalar("SELECT BILL_NO FROM CS_INVOICE_NEW WHERE TRANS_NO = 'R10I356'"))
+        H.Close()
     End Sub
 
     Private Shared Function OpenBill(Of T As Form)(ByVal F As T, ByVal Box As JALTETRA.textboxSearchPFRF, ByVal No As String) As T
