@@ -200,6 +200,7 @@ Partial Public Class CSP42
                                             " AND  A.IN_DATE <= CONVERT(DATETIME,@EDATE,20) " & vbCrLf &
                                             " AND  A.CONSIGN_FLAG IS NULL " & vbCrLf &
                                             " AND  C.MAT_NO = A.MAT_NO  " & vbCrLf &
+                                            " AND  C.MIN_ITEM = A.ITEM " & vbCrLf &
                                             " AND  MC.CONTRACT_NO = @INVOICE_NO " & vbCrLf &
                                             " GROUP BY MC.CONTRACT_NO, A.MAT_NO, A.SIZE,A.MAT_CODE,B.MAT_ABV,A.MAT_SPEC,A.MAKER_CODE, A.MAT_ABV, MC.IN_DATE " & vbCrLf &
                                             " ORDER BY A.MAT_NO "

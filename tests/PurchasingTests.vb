@@ -141,9 +141,17 @@ Public Class PurchasingTests
         N.TbxEX_RATE.EditValue = 35D
         N.LueLOCAL_COUNTRY.EditValue = "1"
         N.ChkDN_CN_FLAG.Checked = True
+        ' A coil of the contract with two item rows in the period's stock counts once in its balance.
+        Query("INSERT INTO CS_MOTHER_COIL (MAT_NO, MAT_CODE, CONTRACT_NO) VALUES (@p0, @p1, @p2)", "B42" & Key, "M42" & Key, Inv)
+        For ItemNo As Integer = 1 To 2
+            Query("INSERT INTO TEMP03 (MAT_NO, ITEM, IN_DATE, BF_WT, MAT_CODE) VALUES (@p0, @p1, '2026-12-10', 1000, @p2)", "B42" & Key, ItemNo, "M42" & Key)
+        Next
         N.TbxINVNO3.Text = Inv
         AnswerMessages(Sub() Press(N.BtnSearch3))
         Assert.Equal(2, N.DataTable3.Rows.Count)
+        Assert.Equal(1, N.DataTable5.Rows.Count)
+        Assert.Equal(1, CInt(N.DataTable5.Rows(0)("BAL_QTY")))
+        Assert.Equal(1000D, CDec(N.DataTable5.Rows(0)("BAL_WT")))
         N.GridView3.FocusedRowHandle = 0
         Press(N.BtnAddDN3)
         N.GridView3.FocusedRowHandle = 1
