@@ -249,7 +249,7 @@ Partial Public Class CSP42
         If LueACC_PAYABLE_NO.EditValue IsNot Nothing Then
             ' The English name is read from the lookup's data-source row for the chosen payable
             ' number.
-            TbxACC_NAME_ENG.Text = LueACC_PAYABLE_NO.GetColumnValue("ACC_NAME_ENG").ToString()
+            TbxACC_NAME_ENG.Text = Convert.ToString(LueACC_PAYABLE_NO.GetColumnValue("ACC_NAME_ENG"))
         Else
             TbxACC_NAME_ENG.Text = ""
         End If
@@ -282,8 +282,8 @@ Partial Public Class CSP42
 
         Dim drow As DataRow
 
-        ' -999999 is the grid's invalid row handle, meaning no row has focus and nothing is added.
-        If GridView2.FocusedRowHandle <> -999999 Then
+        ' The grid's invalid row handle means no row has focus and nothing is added.
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Dim selectedRows() As Integer = GridView2.GetSelectedRows()
             ' One new line is added per selected stock row. Running this again with the same
             ' selection adds those rows a second time, because nothing checks for rows already

@@ -97,6 +97,10 @@ Public Class PurchasingTests
         Assert.Equal("1", F.LueIMPORT_LOCAL.EditValue)
         F.LueACC_PAYABLE_NO.EditValue = "213042"
         Assert.Equal("A/P FOREIGN", F.TbxACC_NAME_ENG.Text)
+        ' A payable number the year's list does not hold (an older invoice's) leaves the name empty.
+        F.LueACC_PAYABLE_NO.EditValue = "213999"
+        Assert.Equal("", F.TbxACC_NAME_ENG.Text)
+        F.LueACC_PAYABLE_NO.EditValue = "213042"
 
         ' Find the L/C's coils (two sizes) and add them.
         F.TbxLC_NO.Text = Lc
