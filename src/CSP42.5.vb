@@ -16,6 +16,7 @@ Partial Public Class CSP42
 
         If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             For Each r As Integer In GridView2.GetSelectedRows()
+                NewRow = DataTable1.NewRow
                 ' LC_NO holds "CN" instead of a real L/C number. GridView1_FocusedRowChanged uses
                 ' that marker to unlock the detail columns.
                 NewRow("LC_NO") = "CN"
@@ -234,8 +235,11 @@ Partial Public Class CSP42
 
     Private Sub TbxRCV_DATE_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxRCV_DATE.Leave
         If TbxRCV_DATE.Text.Trim() <> "" Then
-            ' Expects at least 10 characters in dd/mm/yyyy form. Characters 6 to 9 are the year.
-            GenLueAccPayable(TbxRCV_DATE.Text.Substring(6, 4))
+            ' Expects d/m/yyyy form. The part after the second slash is the year.
+            Dim DateParts() As String = TbxRCV_DATE.Text.Trim().Split("/"c)
+            If DateParts.Length = 3 Then
+                GenLueAccPayable(DateParts(2))
+            End If
         End If
     End Sub
 
@@ -306,6 +310,7 @@ Partial Public Class CSP42
 
         If GridView3.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             For Each r As Integer In GridView3.GetSelectedRows()
+                NewRow = DataTable4.NewRow
                 NewRow("LC_NO") = "DN"
                 NewRow("CONTRACT_NO") = GridView3.GetRowCellValue(r, "CONTRACT_NO")
                 NewRow("WL_DATE") = GridView3.GetRowCellValue(r, "WL_DATE")
@@ -344,6 +349,7 @@ Partial Public Class CSP42
 
         If GridView3.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             For Each r As Integer In GridView3.GetSelectedRows()
+                NewRow = DataTable4.NewRow
                 NewRow("LC_NO") = "CN"
                 NewRow("CONTRACT_NO") = GridView3.GetRowCellValue(r, "CONTRACT_NO")
                 NewRow("WL_DATE") = GridView3.GetRowCellValue(r, "WL_DATE")
