@@ -3,11 +3,11 @@ Partial Public Class CSP42
 
     Private Sub GridView4_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView4.FocusedRowChanged
 
-        ' For handle -999999, the columns stay as the previous row left them.
-        If GridView4.FocusedRowHandle = -999999 Then Exit Sub
+        ' For the invalid row handle, the columns stay as the previous row left them.
+        If GridView4.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
         ' The match is exact and case-sensitive, so only "DN" or "CN" unlocks the columns. Or
         ' evaluates both sides, so the cell is read twice.
-        If GridView4.GetFocusedRowCellValue("LC_NO").ToString = "DN" Or GridView4.GetFocusedRowCellValue("LC_NO").ToString = "CN" Then
+        If Convert.ToString(GridView4.GetFocusedRowCellValue("LC_NO")) = "DN" Or Convert.ToString(GridView4.GetFocusedRowCellValue("LC_NO")) = "CN" Then
 
             GridView4.Columns("RCV_DATE").OptionsColumn.AllowEdit = True
             GridView4.Columns("MAT_TYPE").OptionsColumn.AllowEdit = True
