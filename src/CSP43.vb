@@ -283,9 +283,9 @@ Public Class CSP43
 
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick
         If e.Button Is Me.GridControl1.EmbeddedNavigator.Buttons.Append Then
-            ' Append is refused when the highest ITEM plus one reaches MAX_ROW. Example: highest
-            ' ITEM 8 allows one more row; 9 refuses.
-            If FindMaxItem(DataTable1, "ITEM") + 1 >= MAX_ROW Then
+            ' Append is refused when the highest ITEM plus one exceeds MAX_ROW. Example: highest
+            ' ITEM 9 allows one more row; 10 refuses.
+            If FindMaxItem(DataTable1, "ITEM") + 1 > MAX_ROW Then
                 MsgBox("จำกัดข้อมูลในตาราง " & MAX_ROW.ToString & " แถว")
                 e.Handled = True
             End If
