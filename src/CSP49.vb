@@ -406,7 +406,7 @@ Public Class CSP49
 
         End If
 
-        If e.Column Is GridView1.Columns("EXRATE_CUSTOM") Then
+        If e.Column Is GridView1.Columns("EXRATE_CUSTOM") AndAlso Convert.ToString(e.Value) <> "" Then
 
             Dim exRateCustoms As Decimal = e.Value
             Dim priceUnit As String = GridView1.GetFocusedRowCellValue("PRICE_UNIT")
@@ -420,7 +420,7 @@ Public Class CSP49
 
         End If
 
-        If e.Column Is GridView1.Columns("EXRATE_TODAY") Then
+        If e.Column Is GridView1.Columns("EXRATE_TODAY") AndAlso Convert.ToString(e.Value) <> "" Then
 
             Dim exRateToday As Decimal = e.Value
             Dim priceUnit As String = GridView1.GetFocusedRowCellValue("PRICE_UNIT")
@@ -441,7 +441,7 @@ Public Class CSP49
 
     Private Sub GridView1_InitNewRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles GridView1.InitNewRow
         ' Each new row starts with the next ITEM number and USD as its price unit.
-        GridView1.SetRowCellValue(e.RowHandle, "ITEM", DataTable1.Rows.Count + 1)
+        GridView1.SetRowCellValue(e.RowHandle, "ITEM", DataTable1.Select().Length + 1)
         GridView1.SetRowCellValue(e.RowHandle, "PRICE_UNIT", "USD")
     End Sub
 
@@ -580,11 +580,12 @@ Public Class CSP49
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
 
-        ' This runs even if generating the temp data failed above.
+        ' This runs only if generating the temp data succeeded above.
         Try
 
             'add parameter

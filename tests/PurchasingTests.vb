@@ -307,6 +307,9 @@ Public Class PurchasingTests
         AnswerMessages(Sub() Press(F.BtnSave))
         Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", String.Join("|", Messages))
         Assert.Equal(2, Query("SELECT INV_NO FROM CS_BOOK_RATE WHERE BOOK_DATE = @p0", D).Rows.Count)
+        ' Clearing a rate cell leaves the other rows' rates as they are.
+        F.GridView1.SetRowCellValue(0, "EXRATE_CUSTOM", DBNull.Value)
+        Assert.Equal(35D, CDec(F.DataTable1.Rows(1)("EXRATE_CUSTOM")))
 
         Dim G As New JALTETRA.CSP49()
         G.Show()
