@@ -10,9 +10,9 @@ Partial Public Class CSP50
         ' Clearing first means an empty focus, or a value missing from the new row, never leaves
         ' the previous customer's figures on screen.
         ClearCustomerDetail()
-        ' -999999 is GridControl.InvalidRowHandle, the handle reported when no row is focused. In
+        ' GridControl.InvalidRowHandle is the handle reported when no row is focused. In
         ' that case the detail fields stay as cleared above.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> GridControl.InvalidRowHandle Then
             TbxCUST_CODE.Text = GridView1.GetFocusedRowCellValue("CUST_CODE").ToString
             TbxCUST_NAME.Text = GridView1.GetFocusedRowCellValue("CUST_NAME").ToString
             TbxCREDIT.Text = GridView1.GetFocusedRowCellValue("CREDIT").ToString
