@@ -202,6 +202,7 @@ Partial Public Class CSP53
             Exit Sub
         End If
         If IsDateCorrect(TbxFGDateFrom.Text, TbxFGDateTo.Text) = True Then
+            Dim runFailed As Boolean = False
 
             Try
                 sqlconn.Open()
@@ -235,6 +236,7 @@ Partial Public Class CSP53
                 cm.Parameters.AddWithValue("@USER_ID", Configuration.LoginUser)
                 cm.ExecuteNonQuery()
             Catch ex As Exception
+                runFailed = True
                 MsgBox(ex.Message)
             Finally
                 sqlconn.Close()
@@ -268,11 +270,14 @@ Partial Public Class CSP53
                 cm.Parameters.AddWithValue("@USER_ID", Configuration.LoginUser)
                 cm.ExecuteNonQuery()
             Catch ex As Exception
+                runFailed = True
                 MsgBox(ex.Message)
             Finally
                 sqlconn.Close()
             End Try
-            MsgBox("ประมวลผลเรียบร้อยแล้ว")
+            If Not runFailed Then
+                MsgBox("ประมวลผลเรียบร้อยแล้ว")
+            End If
 
         Else
             MessageBox.Show("ไม่สามารถประมวลผลได้ เนื่องจากวันที่ที่ต้องการประมวลผลไม่ตรงกับข้อมูล factory")
