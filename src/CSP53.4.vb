@@ -155,8 +155,8 @@ Partial Public Class CSP53
             sqlCmd.Parameters.AddWithValue("@BRANCH", GlobalFunction.GetBranchCode())
 
             Dim myReader As SqlClient.SqlDataReader = sqlCmd.ExecuteReader
-            ' Only the first matching row is used. When there is no row, the boxes keep whatever
-            ' they held before, including figures from a different month.
+            ' Only the first matching row is used. When there is no row, the boxes go back to 0,
+            ' as ClearFG leaves them, so that no figures from a different month remain.
             If myReader.Read = True Then
                 ' A NULL column becomes "" through ToString and Val returns 0. A figure saved
                 ' blank therefore reloads as 0 and is sent back as "0" on the next save, not as
@@ -202,6 +202,14 @@ Partial Public Class CSP53
                 Tbx9GI.EditValue = Val(myReader("C1C9_GI").ToString)
                 Tbx9HR.EditValue = Val(myReader("C1C9_HR").ToString)
                 Tbx9OT.EditValue = Val(myReader("C1C9_OT").ToString)
+            Else
+                For Each tb As DevExpress.XtraEditors.BaseEdit In New DevExpress.XtraEditors.BaseEdit() { _
+                        Tbx3CR, Tbx3EG, Tbx3GI, Tbx3HR, Tbx3OT, Tbx4CR, Tbx4EG, Tbx4GI, Tbx4HR, Tbx4OT, _
+                        Tbx5CR, Tbx5EG, Tbx5GI, Tbx5HR, Tbx5OT, Tbx6CR, Tbx6EG, Tbx6GI, Tbx6HR, Tbx6OT, _
+                        Tbx7CR, Tbx7EG, Tbx7GI, Tbx7HR, Tbx7OT, Tbx8CR, Tbx8EG, Tbx8GI, Tbx8HR, Tbx8OT, _
+                        Tbx9CR, Tbx9EG, Tbx9GI, Tbx9HR, Tbx9OT}
+                    tb.EditValue = 0.0
+                Next
             End If
 
         Catch ex As Exception

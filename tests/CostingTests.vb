@@ -158,6 +158,10 @@ Public Class CostingTests
         AnswerMessages(Sub() F.BtnAnotherTypeProcess.PerformClick())
         Assert.StartsWith(Done, Messages(0))
         Assert.Equal(1000D, Value("SELECT SCRAP_CR FROM CS_INDIVIDUAL_ANOTHER_COST WHERE [YEAR] = 2032 AND [MONTH] = 1 AND BRANCH = '0'"))
+        ' Moving Date From to a month with nothing stored shows 0, not the figures of the month before.
+        F.TbxFGDateFrom.Text = "01/02/2032"
+        AnswerMessages(Sub() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.TbxFGDateFrom, New Object() {EventArgs.Empty}))
+        Assert.Equal(0D, CDec(F.Tbx5CR.EditValue))
         F.Dispose()
     End Sub
 
