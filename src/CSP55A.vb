@@ -101,7 +101,7 @@ Public Class CSP55A
                 ' IN_DATE is returned as style-103 text. SaveData passes it through
                 ' DateFunction.ThDate2DBDate before writing it back.
                 sqlDa.SelectCommand.CommandText = " SELECT [INVOICE_NO], [MAT_NO], [MAT_ABV], CONVERT(VARCHAR(10), IN_DATE, 103) IN_DATE, [MAT_CODE], [MAT_SPEC], [SIZE] " & vbCrLf _
-                                                & " " & vbTab & ", ISNULL(QTY,0) QTY, ISNULL(WT,0) WT, ISNULL(AMOUNT,0) AMOUNT, ISNULL(TAX,0) TAX " & vbCrLf _
+                                                & " " & vbTab & ", ISNULL(QTY,0) QTY, ISNULL(WT,0) WT, ISNULL(AMOUNT,0) AMOUNT, ISNULL(TAX,0) TAX, ISNULL(FREIGHT,0) FREIGHT " & vbCrLf _
                                                 & " " & vbTab & ", ISNULL(TOTAL_AMT,0) TOTAL_AMT, ISNULL(MATERIAL_COST,0) MATERIAL_COST " & vbCrLf _
                                                 & " " & vbTab & ", [USER_ID], CONVERT(VARCHAR(10), UPDATE_TIME, 103)  UPDATE_TIME  " & vbCrLf _
                                                 & " FROM [CS_PURCHASE_FG_ITEM] " & vbCrLf _
@@ -212,6 +212,7 @@ Public Class CSP55A
             ' Items are numbered from 1 in the table's current row order. @P_ITEM therefore
             ' follows the grid's data-source order, not any key.
             For i As Integer = 1 To DataTable1.Rows.Count
+                If DataTable1.Rows(i - 1).RowState = DataRowState.Deleted Then Continue For
                 sqlcommI.Parameters("@P_ITEM").Value = i
                 sqlcommI.Parameters("@P_MAT_NO").Value = DataTable1.Rows(i - 1)("MAT_NO")
                 sqlcommI.Parameters("@P_MAT_ABV").Value = DataTable1.Rows(i - 1)("MAT_ABV")
@@ -289,8 +290,10 @@ Public Class CSP55A
 
             ' The average is computed from the rounded TOTAL_AMT divided by WT, then rounded to 3
             ' places. For example, 11000.00 / 2500 gives 4.400.
-            Dim AvgCost As Decimal = Val(dr("TOTAL_AMT").ToString) / Val(dr("WT").ToString)
-            dr("MATERIAL_COST") = Math.Round(AvgCost, 3).ToString
+            If Val(dr("WT").ToString) <> 0 Then
+                Dim AvgCost As Decimal = Val(dr("TOTAL_AMT").ToString) / Val(dr("WT").ToString)
+                dr("MATERIAL_COST") = Math.Round(AvgCost, 3).ToString
+            End If
 
         End If
     End Sub

@@ -401,11 +401,22 @@ Public Class PurchasingTests
         Assert.Equal("MAKER A", G.TbxMAKER.Text)
         Assert.Equal(2, G.DataTable1.Rows.Count)
         Assert.Equal(11000D, CDec(G.DataTable1.Rows(0)("TOTAL_AMT")))
+        Assert.Equal(300D, CDec(G.DataTable1.Rows(0)("FREIGHT")))
         G.TbxYEAR.Text = "2026" : G.TbxMONTH.Text = "12"
         AnswerMessages(Sub() Press(G.BtnViewReport))
         Assert.IsType(Of JALTETRA.CSR55A)(Shown(G.ReportViewerMini1))
         AnswerMessages(Sub() Press(G.BtnView2))
         Assert.IsType(Of JALTETRA.CSR55B)(Shown(G.ReportViewerMini2))
+        ' A line with no weight takes an amount, and a dropped line is left out of the save; the freight stays.
+        G.GridView1.SetRowCellValue(1, "WT", 0D)
+        G.GridView1.SetRowCellValue(1, "AMOUNT", 5000D)
+        Assert.Equal(5000D, CDec(G.DataTable1.Rows(1)("TOTAL_AMT")))
+        G.DataTable1.Rows(1).Delete()
+        AnswerMessages(Sub() Press(G.BtnSave))
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", String.Join("|", Messages))
+        I = Query("SELECT ITEM, FREIGHT FROM CS_PURCHASE_FG_ITEM WHERE INVOICE_NO = @p0", Inv)
+        Assert.Equal(1, I.Rows.Count)
+        Assert.Equal(300D, CDec(I.Rows(0)("FREIGHT")))
 
         G.TbxINVOICE_NO.Text = ""
         AnswerMessages(Sub() Press(G.BtnSave))
