@@ -205,15 +205,15 @@ Public Class CSR41C_EXCEL
             comm.Transaction = sqltrans
             ' The delete and every CSR41C_SAVE call share sqltrans. If anything throws, Commit is
             ' never reached, and closing the connection in Finally discards the open transaction.
-            ' CUST_CODE is not part of the delete key, so every row for the period, branch, stock
-            ' type and date goes.
-            comm.CommandText = "delete CS_AGING WHERE MONTH = @p_MONTH AND YEAR = @p_YEAR AND BRANCH_CODE = @p_BRANCH_CODE AND OPT1 = @p_OPT1 AND BDATE = @p_BDATE "
+            ' CUST_CODE is part of the delete key, so only the rows of the customers written back
+            ' below are replaced.
+            comm.CommandText = "delete CS_AGING WHERE MONTH = @p_MONTH AND YEAR = @p_YEAR AND BRANCH_CODE = @p_BRANCH_CODE AND OPT1 = @p_OPT1 AND BDATE = @p_BDATE AND CUST_CODE = @p_CUST_CODE "
             comm.Parameters.AddWithValue("@p_MONTH", TbxMONTH.Text.Trim)
             comm.Parameters.AddWithValue("@p_YEAR", TbxYEAR.Text.Trim)
             comm.Parameters.AddWithValue("@p_BRANCH_CODE", ParamValue(LueBRANCH_CODE.EditValue))
             comm.Parameters.AddWithValue("@p_OPT1", RdoOPT1.EditValue)
             comm.Parameters.AddWithValue("@p_BDATE", ThDate2DBDate(TbxBDATE.Text.Trim))
-            comm.ExecuteNonQuery()
+            comm.Parameters.Add("@p_CUST_CODE", SqlDbType.VarChar, 20)
 
             Dim scmd As SqlClient.SqlCommand
 
@@ -237,6 +237,8 @@ Public Class CSR41C_EXCEL
                 ' Fill leaves rows Unchanged, so only rows whose remark was edited after loading
                 ' are sent.
                 If dr.RowState = DataRowState.Modified Then
+                    comm.Parameters("@p_CUST_CODE").Value = dr.Item("CUST_CODE")
+                    comm.ExecuteNonQuery()
                     scmd.Parameters("@p_CUST_CODE").Value = dr.Item("CUST_CODE")
                     scmd.Parameters("@p_REMARK").Value = ParamText(dr.Item("REMARK").ToString)
                     scmd.ExecuteNonQuery()

@@ -373,10 +373,13 @@ Public Class ReceivablesTests
         Assert.Equal(1498D, CDec(Row("TOTAL_AMT")))
         Assert.Equal(535D, CDec(Row("OVER_AMT")))
         Assert.Equal("31-60 DAYS [OCTOBER]", F.GridView1.Columns("MONTH2_AMT").Caption)
+        ' Another customer's remark of the same period stays when this one is saved.
+        Query("INSERT INTO CS_AGING ([MONTH], [YEAR], BRANCH_CODE, OPT1, BDATE, CUST_CODE, REMARK) VALUES (12, 2026, 'B', @p0, '2026-12-31', 'R10C41Z', 'KEEP')", F.RdoOPT1.EditValue)
         DocumentTests.TypeCell(F.GridControl1, 0, "REMARK", "CALL BEFORE 15TH")
         LeaveGrid(F.GridControl1)
         DocumentTests.AnswerAll(Sub() F.BtnSave.PerformClick())
         Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages.Single())
+        Assert.Equal("KEEP", Scalar("SELECT REMARK FROM CS_AGING WHERE CUST_CODE = 'R10C41Z' AND [MONTH] = 12 AND [YEAR] = 2026 AND BRANCH_CODE = 'B'"))
         Assert.Equal("CALL BEFORE 15TH", Scalar("SELECT REMARK FROM CS_AGING WHERE CUST_CODE = 'R10C41' AND [MONTH] = 12 AND [YEAR] = 2026 AND BRANCH_CODE = 'B'"))
         Assert.Equal("CALL BEFORE 15TH", F.DataTable1.Rows(0)("REMARK"))
         ' Export: the Save dialog is closed (nothing written); the grid writes the file it is given.
