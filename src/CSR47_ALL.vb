@@ -68,8 +68,8 @@ Public Class CSR47_ALL
             ' A procedure failure on one branch is recorded and the loop moves on to the next
             ' branch. Finally closes each connection whatever happens.
             For Each sqlcon As SqlConnection In sqlconnList
-                sqlcon.Open()
                 Try
+                    sqlcon.Open()
                     Dim sqlComm As SqlCommand = sqlcon.CreateCommand
                     sqlComm.CommandType = CommandType.StoredProcedure
                     sqlComm.CommandText = "CSR47_ALL"
@@ -123,6 +123,7 @@ Public Class CSR47_ALL
             sqlcom.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
