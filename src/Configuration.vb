@@ -36,7 +36,6 @@ Module Configuration
         For Each subip As System.Net.IPAddress In ip
             If subip.AddressFamily = AddressFamily.InterNetwork Then
                 LocalIPList.Add(subip.ToString())
-                Exit For
             End If
         Next
 
@@ -65,7 +64,7 @@ Module Configuration
             For i = 0 To DBIPL.Count - 1
                 For Each IPAdress As String In LocalIPList
                     Dim IPSub As String = IPAdress.Substring(0, IPAdress.LastIndexOf("."))
-                    If String.Compare(DBIPL(i).ToString, IPSub) = 0 Then
+                    If String.Compare(DBIPL(i).ToString, IPSub) = 0 AndAlso Not retArr.Contains(i + 1) Then
                         retArr.Add(i + 1)
                     End If
                 Next
