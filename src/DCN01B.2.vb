@@ -340,7 +340,7 @@ Partial Public Class DCN01B
             ' added.
             Dim cnt As Integer = GlobalFunction.FindMaxItem(DataTable1, "ITEM") + 1
 
-            If cnt >= MAX_ROW Then
+            If cnt > MAX_ROW Then
                 MsgBox("จำกัดข้อมูลในตาราง " & MAX_ROW.ToString & " แถว")
                 e.Handled = True
             End If
