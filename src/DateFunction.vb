@@ -98,10 +98,10 @@ Module DateFunction
       ' Parsing the yyyy-mm-dd form keeps day and month order independent of the machine culture.
       ' Any parse failure gives False.
       Dim D1 As Date = Date.Parse(ThDate2DBDate(THdate), New System.Globalization.CultureInfo("en-US"))
-      ' Both bounds include the current time of day and are inclusive. On 15 May, 15 March and 15
+      ' Both bounds are taken at midnight of today's date and are inclusive. On 15 May, 15 March and 15
       ' July pass.
-      Dim D2 As Date = Date.Now.AddMonths(-2)
-      Dim D3 As Date = Date.Now.AddMonths(2)
+      Dim D2 As Date = Date.Today.AddMonths(-2)
+      Dim D3 As Date = Date.Today.AddMonths(2)
       If D1 < D2 Or D1 > D3 Then
         Result = False
       Else
