@@ -129,7 +129,7 @@ Module GlobalFunction
 
         For Each col As DataColumn In table.Columns
           ' Each value is wrapped in double quotes, but header names are not.
-          builder.Append(sep).Append("""" & row(col.ColumnName) & """")
+          builder.Append(sep).Append("""" & CStr(row(col.ColumnName) & "").Replace("""", """""") & """")
           sep = sepChar
         Next
         writer.WriteLine(builder.ToString())
