@@ -52,7 +52,7 @@ Partial Public Class MainMenu
             If readerPrice.Read() Then
                 LoginUser = readerPrice("ID").ToString
                 LoginName = readerPrice("NAME").ToString
-                LoginLevel = readerPrice("GL_LEVEL").ToString
+                LoginLevel = readerPrice("LEVEL").ToString
                 LoginManagerFlag = readerPrice("MANAGER_FLAG").ToString
                 LoginAccountFlag = readerPrice("ACCOUNT_FLAG").ToString
                 LoginUserGroup = readerPrice("GROUP_ID").ToString
