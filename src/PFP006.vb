@@ -140,11 +140,17 @@ Public Class PFP006
     Private Sub TbxDO_NO_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxDO_NO.Leave
         ' Clearing first means a failed or empty lookup never leaves the previous order on screen.
         ClearControl()
-        If TbxDO_NO.Text.Trim <> "" Then LoadData(TbxDO_NO.Text.Trim, "")
+        If TbxDO_NO.Text.Trim <> "" Then
+            TbxVAT_NO.Text = ""
+            LoadData(TbxDO_NO.Text.Trim, "")
+        End If
     End Sub
     Private Sub TbxDO_NO_KeyChange(ByVal key As String) Handles TbxDO_NO.KeyChange
         ClearControl()
-        If TbxDO_NO.Text.Trim <> "" Then LoadData(TbxDO_NO.Text.Trim, "")
+        If TbxDO_NO.Text.Trim <> "" Then
+            TbxVAT_NO.Text = ""
+            LoadData(TbxDO_NO.Text.Trim, "")
+        End If
     End Sub
     Private Sub TbxVAT_NO_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxVAT_NO.Leave
         ClearControl()
