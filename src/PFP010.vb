@@ -226,9 +226,9 @@ Public Class PFP010
             ' DateTime, so they go through ThDate2DBDate before being written.
             sqlComm.Parameters.AddWithValue("@INV_DATE", ParamText(ThDate2DBDate(Me.TbxINV_DATE.Text.Trim)))
             sqlComm.Parameters.AddWithValue("@INV_TYPE", ParamText(Me.TbxINV_TYPE.Text.Trim))
-            sqlComm.Parameters.AddWithValue("@DO_TYPE", Me.RdoDO_TYPE.EditValue)
-            sqlComm.Parameters.AddWithValue("@PRC_TYPE", Me.RdoPRC_TYPE.EditValue)
-            sqlComm.Parameters.AddWithValue("@CUST_CODE", Me.LueCUST_CODE.EditValue)
+            sqlComm.Parameters.AddWithValue("@DO_TYPE", IIf(Me.RdoDO_TYPE.EditValue Is Nothing, DBNull.Value, Me.RdoDO_TYPE.EditValue))
+            sqlComm.Parameters.AddWithValue("@PRC_TYPE", IIf(Me.RdoPRC_TYPE.EditValue Is Nothing, DBNull.Value, Me.RdoPRC_TYPE.EditValue))
+            sqlComm.Parameters.AddWithValue("@CUST_CODE", IIf(Me.LueCUST_CODE.EditValue Is Nothing, DBNull.Value, Me.LueCUST_CODE.EditValue))
             sqlComm.Parameters.AddWithValue("@CONTRACT_NO", ParamText(Me.TbxCONTRACT_NO.Text.Trim))
             sqlComm.Parameters.AddWithValue("@ORDER_NO", ParamText(Me.TbxORDER_NO.Text.Trim))
             sqlComm.Parameters.AddWithValue("@CREDIT", Me.TbxCREDIT.EditValue)
