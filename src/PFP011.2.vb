@@ -192,7 +192,7 @@ Partial Public Class PFP011
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
         ' Nothing means no customer is chosen, and the name box is emptied to match.
         If LueCUST_CODE.EditValue IsNot Nothing Then
-            TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
+            TbxCUST_NAME.Text = Convert.ToString(LueCUST_CODE.GetColumnValue("CUST_NAME"))
         Else
             TbxCUST_NAME.Text = ""
         End If

@@ -302,6 +302,9 @@ Public Class MasterFileTests
         AddCustomer("T2PF")
         Query("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, INV_TYPE, DO_TYPE, PRC_TYPE, CUST_CODE, CUST_NAME, INV_AMT, VAT, CREDIT) VALUES ('T2INV10', '2026-12-05', '1', '1', '2', 'T2PF', 'T2PF CO LTD', 1000, 70, 30)")
         Query("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, INV_DATE, DO_TYPE, PRC_TYPE, CUST_CODE, PACK_NO, INV_QTY, INV_WT, PRICE, INV_AMT) VALUES ('T2INV10', 1, '2026-12-05', '1', '2', 'T2PF', 'T2PK1', 1, 100, 10, 1000)")
+        AddCustomer("T2PFX")
+        Query("UPDATE CS_CUSTOMER SET CANCEL_FLAG = '*' WHERE CUST_CODE = 'T2PFX'")
+        Query("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, CUST_CODE, PACK_NO, INV_AMT) VALUES ('T2INV10', 2, 'T2PFX', 'T2PK2', 500)")
         Query("INSERT INTO CSH_INVOICE (INV_NO, INV_DATE, CUST_CODE, CUST_NAME, INV_AMT) VALUES ('T2HINV', '2020-01-05', 'T2PF', 'OLD NAME', 555)")
         Query("INSERT INTO CSH_INVOICE_ITEM (INV_NO, ITEM, CUST_CODE, PACK_NO, INV_AMT) VALUES ('T2HINV', 1, 'T2PF', 'T2HPK', 555)")
 
@@ -339,6 +342,10 @@ Public Class MasterFileTests
         Row = Query("SELECT PRICE, INV_AMT FROM CS_INVOICE_ITEM WHERE INV_NO = @p0 AND ITEM = 1", "T2INV10").Rows(0)
         Assert.Equal(12D, CDec(Row("PRICE")))
         Assert.Equal(1200D, CDec(Row("INV_AMT")))
+        AnswerMessages(Sub() L.CboITEM.SelectedIndex = 1)
+        Assert.Empty(Messages)
+        Assert.Equal("T2PK2", L.TbxPACK_NO.Text)
+        Assert.True(L.BtnSave.Enabled)
         L.Close()
         Assert.True(Menu().mnuPFP011.Enabled)
 
