@@ -99,7 +99,7 @@ Public Class ReportViewerMini
             myTableLogonInfo.ConnectionInfo = myConnectionInfo
             myTable.ApplyLogOnInfo(myTableLogonInfo)
             ' set the report's database connection.
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             myTable.LogOnInfo.ConnectionInfo.ServerName = myConnectionInfo.ServerName
             myTable.LogOnInfo.ConnectionInfo.DatabaseName = myConnectionInfo.DatabaseName
         Next
@@ -127,6 +127,12 @@ Public Class ReportViewerMini
         CrystalReportViewer1.ParameterFieldInfo = pfs
         CrystalReportViewer1.ReportSource = ActiveReport
         Cursor = Cursors.Default
+    End Sub
+    Private Sub ReportViewerMini_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If Not ActiveReport Is Nothing Then
+            ActiveReport.Dispose()
+            ActiveReport = Nothing
+        End If
     End Sub
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         pfs = New CrystalDecisions.Shared.ParameterFields
