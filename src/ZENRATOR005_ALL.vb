@@ -86,10 +86,11 @@ Public Class ZENRATOR005_ALL
         Catch ex As Exception
 
             MsgBox(ex.Message)
+            Return
         Finally
             sqlconn.Close()
         End Try
-        ' Called even when the delete failed, since that error is only shown.
+        ' Called only when the delete succeeded.
         GetMCDataAllBranch()
 
         ' Call Report
