@@ -270,6 +270,12 @@ Public Class CostingTests
         B.TbxCR_OPRC.EditValue = 7D : B.TbxCR_WT.EditValue = 70
         AnswerMessages(Sub() B.BtnProcess.PerformClick())
         Assert.Equal(70D, Value("SELECT CR_WT FROM CS_RM_FG_WEIGHT_AMOUNT WHERE [YEAR] = 2031 AND [MONTH] = 7 AND MAT_TYPE = '2' AND ITEM = '90'"))
+        ' A one-digit month typed into the box is kept, and the weights go to that month.
+        Dim Box As TextBox = B.TbxMONTH.Controls.OfType(Of TextBox)().Single()
+        Box.Text = "8" : MasterFileTests.LeaveBox(Box) : MasterFileTests.LeaveBox(B.TbxMONTH)
+        B.TbxCR_WT.EditValue = 80
+        AnswerMessages(Sub() B.BtnProcess.PerformClick())
+        Assert.Equal(80D, Value("SELECT CR_WT FROM CS_RM_FG_WEIGHT_AMOUNT WHERE [YEAR] = 2031 AND [MONTH] = 8 AND MAT_TYPE = '2' AND ITEM = '90'"))
         B.Dispose()
         F.Dispose()
     End Sub
