@@ -968,7 +968,7 @@ Partial Class ZENRATOR014B
         Me.TbxMONTH.Name = "TbxMONTH"
         Me.TbxMONTH.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TbxMONTH.Properties.Appearance.Options.UseFont = True
-        Me.TbxMONTH.Properties.Mask.EditMask = "\d{4}"
+        Me.TbxMONTH.Properties.Mask.EditMask = "(0?[1-9]|1[0-2])"
         Me.TbxMONTH.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxMONTH.Properties.Mask.ShowPlaceHolders = False
         Me.TbxMONTH.Size = New System.Drawing.Size(72, 22)

@@ -214,6 +214,12 @@ Public Class CostingTests
         Assert.StartsWith(Done, Messages(0))
         Assert.Equal(900D, Value("SELECT HR_WT FROM CS_RM_FG_WEIGHT_AMOUNT WHERE [YEAR] = 2031 AND [MONTH] = 5 AND MAT_TYPE = '1' AND ITEM = '90'"))
         Assert.Equal(18900D, Value("SELECT HR_AMT FROM CS_RM_FG_WEIGHT_AMOUNT WHERE [YEAR] = 2031 AND [MONTH] = 5 AND MAT_TYPE = '1' AND ITEM = '91'"))
+        ' A one-digit month typed into the box is kept, and the balances go to that month.
+        Dim Box As TextBox = F.TbxMONTH.Controls.OfType(Of TextBox)().Single()
+        Box.Text = "6" : MasterFileTests.LeaveBox(Box) : MasterFileTests.LeaveBox(F.TbxMONTH)
+        F.TbxO_HR_WT.EditValue = 600
+        AnswerMessages(Sub() F.BtnProcess.PerformClick())
+        Assert.Equal(600D, Value("SELECT HR_WT FROM CS_RM_FG_WEIGHT_AMOUNT WHERE [YEAR] = 2031 AND [MONTH] = 6 AND MAT_TYPE = '1' AND ITEM = '90'"))
         F.Dispose()
     End Sub
 
