@@ -74,7 +74,7 @@ Partial Class ZENRATOR020A_SUM
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'PanelControl3
