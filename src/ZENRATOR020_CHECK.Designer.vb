@@ -337,6 +337,7 @@ Partial Class ZENRATOR020_CHECK
         'DataColumn16
         '
         Me.DataColumn16.ColumnName = "TOTAL_COST"
+        Me.DataColumn16.DataType = GetType(Decimal)
         '
         'DataColumn17
         '
