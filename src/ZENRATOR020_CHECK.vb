@@ -21,6 +21,8 @@ Public Class ZENRATOR020_CHECK
                 ' Without clearing, Fill appends to the existing rows, because the table has no
                 ' primary key to merge on.
                 DataTable1.Clear()
+                REPORT_NO = ""
+                REPORT_TYPE = ""
                 da.Fill(DataTable1)
                 GridView1.ExpandAllGroups()
                 GridView1.BestFitColumns()
@@ -50,9 +52,9 @@ Public Class ZENRATOR020_CHECK
     End Sub
 
     Private Sub GridView1_Click(sender As Object, e As EventArgs) Handles GridView1.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
-            ' Only focus changes made while the grid has focus update the selection, so REPORT_NO
-            ' keeps its last value across reloads until the user picks a row again.
+        If GridView1.FocusedRowHandle <> -999999 AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
+            ' Only focus changes made while the grid has focus update the selection; a reload
+            ' clears REPORT_NO until the user picks a row again.
             If GridControl1.IsFocused = True Then
                 If Me.DataTable1.Rows.Count > 0 Then
                     REPORT_NO = GridView1.GetFocusedRowCellValue("REPORT_NO").ToString
@@ -64,7 +66,7 @@ Public Class ZENRATOR020_CHECK
         End If
     End Sub
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> -999999 AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
             If GridControl1.IsFocused = True Then
                 If Me.DataTable1.Rows.Count > 0 Then
                     REPORT_NO = GridView1.GetFocusedRowCellValue("REPORT_NO").ToString

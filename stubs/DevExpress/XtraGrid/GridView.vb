@@ -1037,6 +1037,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return groups
         End Function
 
+        ''' <summary>Whether rowHandle is a group handle (-1 first group, -2 second...) of an existing group.</summary>
+        Public Function IsGroupRow(ByVal rowHandle As Integer) As Boolean
+            Return GroupCount > 0 AndAlso rowHandle < 0 AndAlso -rowHandle <= GroupRows().Count
+        End Function
+
         ''' <summary>A group summary: rowHandle is a group handle (-1 first group, -2 second...) or a row within the group.</summary>
         Public Function GetGroupSummaryValue(ByVal rowHandle As Integer, ByVal item As GridSummaryItem) As Object
             If item Is Nothing Then Return Nothing
