@@ -48,6 +48,7 @@ Public Class ZENRATOR036_SQL
             SqlTran.Commit()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ' Closing before Commit rolls back the open transaction, discarding the procedure's
             ' uncommitted work.
@@ -55,8 +56,8 @@ Public Class ZENRATOR036_SQL
         End Try
 
 
-        ' This block runs even when the procedure above failed, so its error message is followed
-        ' by the report anyway.
+        ' This block runs only when the procedure above succeeded, so a failed preparation
+        ' shows its error message and no report.
         Try
             Me.Cursor = Cursors.WaitCursor
             ' Consign goes only to the procedure, not to the report.
