@@ -123,6 +123,7 @@ Public Class textboxSearchPFRF
         Finally
             ' Each method opens and closes the connection itself. A connection passed in already
             ' open makes Open throw, and this Finally then closes it.
+            DataUpdating = False
             SearchSqlconn.Close()
         End Try
     End Sub
@@ -333,8 +334,8 @@ Public Class textboxSearchPFRF
         SearchSqlconn = SqlConn
         DBField = DB_Field
         SearchQuery = "SELECT DISTINCT TOP 50 " & Qry_Select & " FROM " & Qry_From & " WHERE " & Qry_Where & " and " & Qry_PKey & " LIKE '_@KEY' + '%' ORDER BY " & Qry_PKey
-        CountItem = "SELECT DISTINCT COUNT(*) ITEM_COUNT FROM " & Qry_From & " WHERE " & Qry_Where & " and " & Qry_PKey & " LIKE '_@KEY' + '%'"
-        GetTopQry = "SELECT DISTINCT TOP 1 " & Qry_Select & " FROM " & Qry_From & " ORDER BY " & Qry_PKey & " ASC"
+        CountItem = "SELECT COUNT(DISTINCT " & Qry_PKey & ") ITEM_COUNT FROM " & Qry_From & " WHERE " & Qry_Where & " and " & Qry_PKey & " LIKE '_@KEY' + '%'"
+        GetTopQry = "SELECT DISTINCT TOP 1 " & Qry_Select & " FROM " & Qry_From & " WHERE " & Qry_Where & " ORDER BY " & Qry_PKey & " ASC"
         GetLastQry = "SELECT DISTINCT TOP 1 " & Qry_Select & " FROM " & Qry_From & " WHERE " & Qry_Where & " ORDER BY " & Qry_PKey & " DESC"
         GetUpQry = "SELECT DISTINCT TOP 1 " & Qry_Select & " FROM " & Qry_From & " WHERE " & Qry_Where & " and " & Qry_PKey & " > '_@KEY' ORDER BY " & Qry_PKey & " ASC"
         GetDownQry = "SELECT DISTINCT TOP 1 " & Qry_Select & " FROM " & Qry_From & " WHERE " & Qry_Where & " and " & Qry_PKey & " < '_@KEY' ORDER BY " & Qry_PKey & " DESC"

@@ -293,6 +293,15 @@ Public Class MasterFileTests
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box.popupTextbox, New Object() {New KeyEventArgs(Keys.PageDown)})
         Assert.Equal("T2LK2", Box.Text)
         Assert.Equal("T2LK2", Seen.Last())
+        Query("INSERT INTO CS_DO (DO_NO, DO_TYPE) VALUES ('T2LJ9', '1')")
+        Box.InitControlCustomSimple(New System.Data.SqlClient.SqlConnection(JALTETRA.Configuration.GetAccountSqlConnString()), "DO_NO", "DO_NO", "DO_NO", "CS_DO", "DO_NO LIKE 'T2LK%'")
+        Box.Text = "T2LK"
+        AnswerMessages(Sub() Box.popupTextbox.ShowPopup())
+        Assert.Empty(Messages)
+        Assert.Equal("List Top 2 Items of 2 Items Found", Box.LblCount.Text)
+        Box.Text = "T2LK2"
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box.popupTextbox, New Object() {New KeyEventArgs(Keys.PageDown)})
+        Assert.Equal("T2LK1", Box.Text)
         F.Close()
     End Sub
 
