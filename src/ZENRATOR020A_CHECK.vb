@@ -25,6 +25,8 @@ Public Class ZENRATOR020A_CHECK
                 ' Fill appends to a table with no primary key, so clearing first keeps rows from
                 ' an earlier load from piling up.
                 DataTable1.Clear()
+                REPORT_NO = ""
+                REPORT_TYPE = ""
                 da.Fill(DataTable1)
 
                 GridView1.ExpandAllGroups()
@@ -61,7 +63,7 @@ Public Class ZENRATOR020A_CHECK
     End Sub
 
     Private Sub GridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView1.Click
-        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
             If GridControl1.IsFocused = True Then
                 If DataTable1.Rows.Count > 0 Then
                     REPORT_NO = GridView1.GetFocusedRowCellValue("REPORT_NO").ToString
@@ -74,10 +76,10 @@ Public Class ZENRATOR020A_CHECK
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
 
-            ' Only focus changes made while the grid has focus update the selection, so REPORT_NO
-            ' keeps its last value after a reload until a row is picked again.
+            ' Only focus changes made while the grid has focus update the selection; a reload
+            ' clears REPORT_NO until a row is picked again.
             If GridControl1.IsFocused = True Then
                 If DataTable1.Rows.Count > 0 Then
                     REPORT_NO = GridView1.GetFocusedRowCellValue("REPORT_NO").ToString
