@@ -31,7 +31,7 @@ Public Class ZENRATOR036_SUM_SQL
         ReportViewerMini1.Refresh()
 
         Try
-            ' If the procedure fails, its error is shown and the report step below still runs.
+            ' If the procedure fails, its error is shown and no report follows.
             sqlconn.Open()
             Dim sqlTran As SqlTransaction = sqlconn.BeginTransaction
             Dim sqlCmd As SqlCommand = sqlconn.CreateCommand
@@ -50,6 +50,7 @@ Public Class ZENRATOR036_SUM_SQL
             sqlTran.Commit()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ' Closed here so the next click can call Open again.
             sqlconn.Close()
