@@ -16,10 +16,9 @@ Partial Public Class CSP10D
                 " WHERE I.INV_NO = @INV_NO  "
             cmd.Parameters.AddWithValue("@INV_NO", TbxINV_NO.Text.Trim)
             Dim rd As SqlDataReader = cmd.ExecuteReader
-            If rd.Read Then
-                ' A missing row leaves SaleType at 0. A NULL SALE_TYPE gives "" here, and CInt("")
-                ' throws. The message is shown, SaleType stays 0, and printing still goes on
-                ' through the non-3 branches.
+            ' A missing row or a NULL SALE_TYPE (no delivery order matched) leaves SaleType at 0,
+            ' so printing goes on through the non-3 branches.
+            If rd.Read AndAlso Not IsDBNull(rd("SALE_TYPE")) Then
                 SaleType = CInt(rd("SALE_TYPE").ToString)
             End If
         Catch ex As Exception
