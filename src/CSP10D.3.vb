@@ -229,6 +229,7 @@ Partial Public Class CSP10D
                                                             "  WHERE CPO.CANCEL_FLAG IS NULL " & _
                                                             "	  AND CPO2.CANCEL_FLAG IS NULL  " & _
                                                             "	  AND CPO3.CANCEL_FLAG IS NULL  " & _
+                                                            "	  AND DI.CANCEL_FLAG IS NULL  " & _
                                                             "     AND D.DO_NO = @DO_NO   " & _
                                                             "  ORDER BY DI.ITEM "
                         adapter.SelectCommand.Parameters.AddWithValue("@DO_NO", DONo)
@@ -319,6 +320,7 @@ Partial Public Class CSP10D
                                                     "					LEFT JOIN CS_TRANSFER_ITEM TR ON DI.PACK_NO = TR.PACK_NO   " & _
                                                     "  WHERE CPO.CANCEL_FLAG IS NULL " & _
                                                     "	  AND CPO2.CANCEL_FLAG IS NULL  " & _
+                                                    "	  AND DI.CANCEL_FLAG IS NULL  " & _
                                                     "     AND D.DO_NO = @DO_NO   " & _
                                                     "  ORDER BY DI.ITEM "
                 adapter.SelectCommand.Parameters.AddWithValue("@DO_NO", doNo)

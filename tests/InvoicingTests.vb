@@ -191,6 +191,17 @@ Public Class InvoicingTests
         AnswerAll(Sub() MasterFileTests.LeaveBox(F.TbxORDER_NO))
         Assert.Contains("CUSTOMER P/O", Messages(0))
         F.Close()
+
+        ' For a customer priced by its P/O, a cancelled D/O line is neither listed nor priced, on load or reload.
+        AddDO("T2ICC", "T2DCC", 2)
+        Query("UPDATE CS_CUSTOMER SET CPO_FLAG = 'Y' WHERE CUST_CODE = 'T2ICC'")
+        Query("UPDATE CS_DO_ITEM SET CANCEL_FLAG = '*' WHERE DO_NO = 'T2DCC' AND ITEM = 2")
+        F = OpenCSP10D("T2DCC")
+        Assert.Equal(1, F.DataTable1.Rows.Count)
+        Assert.Equal(1000D, CDec(F.GridView1.Columns("INV_AMT").SummaryItem.SummaryValue))
+        F.btnReLoad.PerformClick()
+        Assert.Equal(1, F.DataTable1.Rows.Count)
+        F.Close()
     End Sub
 
     <Fact>
