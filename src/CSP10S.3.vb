@@ -180,6 +180,7 @@ Partial Public Class CSP10S
      & "                             WHERE CPO.CANCEL_FLAG IS NULL   " & vbNewLine _
      & "                                 AND CPO2.CANCEL_FLAG IS NULL    " & vbNewLine _
      & "                                 AND CPO3.CANCEL_FLAG IS NULL    " & vbNewLine _
+     & "                                 AND DI.CANCEL_FLAG IS NULL    " & vbNewLine _
      & " 								AND D.CANCEL_FLAG IS NULL  " & vbNewLine _
      & " 								AND D.INV_FLAG IS NULL  " & vbNewLine _
      & "                                 AND D.DO_DATE = CONVERT(VARCHAR(10), @INV_DATE, 20)  " & vbNewLine _
@@ -272,6 +273,7 @@ Partial Public Class CSP10S
      & "                              WHERE CPO.CANCEL_FLAG IS NULL    " & vbNewLine _
      & "                                  AND CPO2.CANCEL_FLAG IS NULL     " & vbNewLine _
      & "                                  AND CPO3.CANCEL_FLAG IS NULL     " & vbNewLine _
+     & "                                  AND DI.CANCEL_FLAG IS NULL     " & vbNewLine _
      & "  								AND D.CANCEL_FLAG IS NULL   " & vbNewLine _
      & "  								AND D.INV_FLAG IS NULL   " & vbNewLine _
      & "  								AND D.DO_NO = @INV_NO " & vbNewLine _
@@ -363,6 +365,7 @@ RearrangeItems:
             & "					LEFT JOIN CS_CUSTOMER_PO CPO2 ON D.CUST_CODE = CPO2.CUST_CODE AND CPO2.CPO_NO = D.CONTRACT_NO AND CPO2.MAT_CODE = DI.MAT_CODE AND CPO2.SIZE = DI.SIZE  " _
             & "   WHERE CPO.CANCEL_FLAG IS NULL " _
             & "	  AND CPO2.CANCEL_FLAG IS NULL   " _
+            & "	  AND DI.CANCEL_FLAG IS NULL   " _
             & "    AND D.DO_NO = @DO_NO    " _
             & " ORDER BY DI.ITEM "
                 sqldaDO.SelectCommand.Parameters.AddWithValue("@DO_NO", doNo)
