@@ -11,6 +11,9 @@ Public Class CSP32
     ''' Holds the head-office rows listed by CheckNewMonth and serves as the grid's data source.
     ''' </summary>
     Dim DT_InvoiceNew As New DataTable
+    Dim CheckedBranch As String = ""
+    Dim CheckedYear As String = ""
+    Dim CheckedMonth As String = ""
 
     ''' <summary>
     ''' The branch list is fixed here. DB_TABLE is the server and database prefix put in front of
@@ -50,8 +53,8 @@ Public Class CSP32
         BtnImport.Enabled = False
     End Sub
     Private Sub WriteLog(ByVal msg As String)
-        ' Appends one line per call. hh is the 12-hour clock with no AM/PM marker.
-        TbxLog.Text &= Date.Now.ToString("dd/MM/yyyy hh:mm:ss") & " - " & msg & vbCrLf
+        ' Appends one line per call. HH is the 24-hour clock.
+        TbxLog.Text &= Date.Now.ToString("dd/MM/yyyy HH:mm:ss") & " - " & msg & vbCrLf
         ' Moving the caret to the end and scrolling keeps the newest line in view. Refresh
         ' repaints at once, because the long work runs on the UI thread and the form would not
         ' repaint until it ends.
@@ -1279,6 +1282,9 @@ Public Class CSP32
                     If CheckNewMonth(branch, newyear, newmonth, DG) Then
                         DG.Dispose()
                         MsgBox("ทำการตรวจสอบเรียบร้อยแล้ว กรุณาดำเนินการขั้นต่อไป")
+                        CheckedBranch = branch
+                        CheckedYear = newyear
+                        CheckedMonth = newmonth
                         BtnImport.Enabled = True
                     Else
                         DG.Dispose()
@@ -1295,6 +1301,9 @@ Public Class CSP32
                     If CheckNewMonth(branch, newyear, newmonth, DG) Then
                         DG.Dispose()
                         MsgBox("ทำการตรวจสอบเรียบร้อยแล้ว กรุณาดำเนินการขั้นต่อไป")
+                        CheckedBranch = branch
+                        CheckedYear = newyear
+                        CheckedMonth = newmonth
                         BtnImport.Enabled = True
                     Else
                         DG.Dispose()
@@ -1309,15 +1318,15 @@ Public Class CSP32
 
     End Sub
     ''' <summary>
-    ''' Branch, year and month are read from the controls again, so they are expected to still hold
-    ''' the values that passed CHECK.
+    ''' Branch, year and month are carried over from the CHECK that enabled this button, so the
+    ''' merge runs for the same period and branch that were checked.
     ''' </summary>
     Private Sub BtnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImport.Click
 
         Dim table_src As String = LueBRANCH_CODE.GetColumnValue("DB_TABLE").ToString
-        Dim branch As String = LueBRANCH_CODE.GetColumnValue("BRANCH_CODE").ToString
-        Dim newyear As String = TbxYEAR.Text.Trim
-        Dim newmonth As String = TbxMONTH.Text.Trim
+        Dim branch As String = CheckedBranch
+        Dim newyear As String = CheckedYear
+        Dim newmonth As String = CheckedMonth
 
         Dim DG As New CSP32_DIALOG
         DG.Show()

@@ -81,6 +81,8 @@ Public Class TransferTests
         Assert.Equal(6, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_NEW WHERE BRANCH_CODE = '8'").Rows(0)(0))
         Assert.Equal(4, Query("SELECT COUNT(*) FROM TEMP_CS_INVOICE_ITEM").Rows(0)(0))
 
+        ' IMPORT merges the month that was checked, though the month box was changed since.
+        F.TbxMONTH.Text = "2"
         AnswerMessages(Sub() F.BtnImport.PerformClick())
         Assert.Equal("โอนข้อมูลเรียบร้อยแล้ว", Messages.Single().Trim())
         Assert.Contains("Import Data ...Completed.", F.TbxLog.Text)
