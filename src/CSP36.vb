@@ -396,7 +396,7 @@ Public Class CSP36
         If LueCUST_CODE.EditValue <> "" Then
             ' The name comes from the CUST_NAME column of the selected lookup row, because the
             ' lookup itself displays only the code.
-            TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
+            TbxCUST_NAME.Text = Convert.ToString(LueCUST_CODE.GetColumnValue("CUST_NAME"))
         Else
             TbxCUST_NAME.Text = ""
         End If
