@@ -130,8 +130,8 @@ Partial Public Class CSP10D
                                  " ELSE ISNULL(P3.PRC_TYPE, ISNULL(P.PRC_TYPE, P2.PRC_TYPE))" & _
                                  " END PRC_TYPE " & _
                            " FROM CS_DO D LEFT JOIN CS_DO_ITEM I ON D.DO_NO = I.DO_NO" & _
-                           "               LEFT JOIN CS_CUSTOMER_PO P ON P.CUST_CODE = D.CUST_CODE AND P.CPO_NO = D.ORDER_NO AND P.MAT_CODE = I.MAT_CODE AND P.SIZE = I.SIZE" & _
-                           "               LEFT JOIN CS_CUSTOMER_PO P2 ON P2.CUST_CODE = D.CUST_CODE AND P2.CPO_NO = D.CONTRACT_NO AND P2.MAT_CODE = I.MAT_CODE AND P2.SIZE = I.SIZE" & _
+                           "               LEFT JOIN CS_CUSTOMER_PO P ON P.CUST_CODE = D.CUST_CODE AND P.CPO_NO = D.ORDER_NO AND P.MAT_CODE = I.MAT_CODE AND P.SIZE = I.SIZE AND P.CANCEL_FLAG IS NULL" & _
+                           "               LEFT JOIN CS_CUSTOMER_PO P2 ON P2.CUST_CODE = D.CUST_CODE AND P2.CPO_NO = D.CONTRACT_NO AND P2.MAT_CODE = I.MAT_CODE AND P2.SIZE = I.SIZE AND P2.CANCEL_FLAG IS NULL" & _
                            "               LEFT JOIN CS_CUSTOMER_PO P3 ON P3.CUST_CODE = D.CUST_CODE AND P3.CPO_NO = D.PRICE_REF_NO AND P3.MAT_CODE = I.MAT_CODE AND P3.SIZE = I.SIZE" & _
                            "  WHERE  P.CANCEL_FLAG IS NULL " & _
                            " AND P2.CANCEL_FLAG IS NULL " & _
