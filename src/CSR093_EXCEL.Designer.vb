@@ -285,7 +285,7 @@ Partial Class CSR093_EXCEL
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'LabelControl1

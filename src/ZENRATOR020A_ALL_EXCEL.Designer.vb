@@ -690,7 +690,7 @@ Partial Class ZENRATOR020A_ALL_EXCEL
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'ZENRATOR020A_ALL_EXCEL

@@ -670,7 +670,7 @@ Partial Class ZENRATOR020B
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'ZENRATOR020B

@@ -287,7 +287,7 @@ Partial Class ZENRATOR021_BRIVAVIO_EXCEL
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'DataSet1

@@ -148,7 +148,7 @@ Partial Class ZENRATOR039_EXCEL
         '
         'SaveFileDialog1
         '
-        Me.SaveFileDialog1.DefaultExt = "*.xls"
+        Me.SaveFileDialog1.DefaultExt = "xls"
         Me.SaveFileDialog1.Filter = "Excel File|*.xls"
         '
         'DataSet1
@@ -755,7 +755,7 @@ Partial Class ZENRATOR039_EXCEL
         '
         'SaveFileDialog2
         '
-        Me.SaveFileDialog2.DefaultExt = "*.xls"
+        Me.SaveFileDialog2.DefaultExt = "xls"
         Me.SaveFileDialog2.Filter = "Excel File|*.xls"
         '
         'ZENRATOR039_EXCEL
