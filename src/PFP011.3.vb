@@ -41,7 +41,7 @@ Partial Public Class PFP011
             sqlcmd2.Parameters.AddWithValue("@PRC_TYPE", RdoPRC_TYPE.EditValue)
             sqlcmd2.Parameters.AddWithValue("@INV_DATE", ParamText(ThDate2DBDate(TbxINV_DATE.Text.Trim)))
             sqlcmd2.Parameters.AddWithValue("@DUE_DATE", ParamText(ThDate2DBDate(TbxDUE_DATE.Text.Trim)))
-            sqlcmd2.Parameters.AddWithValue("@CUST_CODE", LueCUST_CODE.EditValue)
+            sqlcmd2.Parameters.AddWithValue("@CUST_CODE", IIf(LueCUST_CODE.EditValue Is Nothing, System.DBNull.Value, LueCUST_CODE.EditValue))
             sqlcmd2.Parameters.AddWithValue("@CREDIT", TbxCREDIT.EditValue)
             ' These texts are not trimmed, unlike INV_TYPE and the dates, so any surrounding
             ' spaces reach ParamText as typed.
