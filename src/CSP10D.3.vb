@@ -189,7 +189,7 @@ Partial Public Class CSP10D
 
                 ' Customers with CPO_FLAG "Y" are priced from customer POs in SQL here; all others
                 ' use the stored procedure.
-                If LueCUST_CODE.GetColumnValue("CPO_FLAG").ToString = "Y" Then
+                If Convert.ToString(LueCUST_CODE.GetColumnValue("CPO_FLAG")) = "Y" Then
                     'BUG_20100427
                     If IS_FREEZONE Then
                         ' Free-zone lines use the item's own PRICE, with a missing price counted
