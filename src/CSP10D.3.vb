@@ -87,6 +87,7 @@ Partial Public Class CSP10D
                 ' after so later user changes are not marked.
                 LueCUST_CODE.Tag = "LOADING"
                 LueCUST_CODE.EditValue = DR("CUST_CODE").ToString
+                If LueCUST_CODE.GetColumnValue("CUST_NAME") Is Nothing Then TbxCUST_NAME.Text = DR("CUST_NAME").ToString
                 LueCUST_CODE.Tag = Nothing
                 ' Price type is forced to "2", which prices by weight in the item queries.
                 RdoPRC_TYPE.EditValue = "2"

@@ -262,7 +262,7 @@ Partial Public Class CSP10D
     End Sub
 
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
-        If LueCUST_CODE.EditValue IsNot Nothing Then
+        If LueCUST_CODE.EditValue IsNot Nothing AndAlso LueCUST_CODE.GetColumnValue("CUST_NAME") IsNot Nothing Then
             TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
             ChkCPO_FLAG.Checked = IIf(LueCUST_CODE.GetColumnValue("CPO_FLAG").ToString = "Y", True, False)
             If LueCUST_CODE.GetColumnValue("CPO_FLAG").ToString = "Y" Then

@@ -165,6 +165,19 @@ Public Class InvoicingTests
         F = OpenCSP10D("T2NODO")
         Assert.Contains("ไม่มี D/O อ้างอิง", Messages(0))
         F.Close()
+
+        ' A saved invoice of a customer cancelled since still opens, with its lines and the customer's name.
+        AddDO("T2IX", "T2DIX", 1)
+        Query("INSERT INTO CS_INVOICE (INV_NO, INV_DATE, PRC_TYPE, CUST_CODE, BOI) VALUES ('T2DIX', '2026-12-10', '2', 'T2IX', 'T2BIX')")
+        Query("INSERT INTO CS_INVOICE_ITEM (INV_NO, ITEM, PACK_NO, PRICE, INV_AMT) VALUES ('T2DIX', 1, 'T2DIX-P1', 10, 1000)")
+        Query("INSERT INTO CS_INVOICE_NEW (TRANS_TYPE, TRANS_NO, LOCK_FLAG) VALUES ('1', 'T2DIX', '*')")
+        Query("UPDATE CS_CUSTOMER SET CANCEL_FLAG = '*' WHERE CUST_CODE = 'T2IX'")
+        F = OpenCSP10D("T2DIX")
+        Assert.Contains("Invoice Lock", Messages.Single())
+        Assert.Equal("T2BIX", F.TbxRUNNING.Text)
+        Assert.Equal(1, F.DataTable1.Rows.Count)
+        Assert.Equal("T2IX CO LTD", F.TbxCUST_NAME.Text)
+        F.Close()
     End Sub
 
     <Fact>
