@@ -158,6 +158,7 @@ Partial Public Class CSP10G_MST
                     ' cleared, so code that reads Tag can tell a load from a user change.
                     LueCUST_CODE.Tag = "LOADING"
                     LueCUST_CODE.EditValue = sdr.Item("CUST_CODE")
+                    If LueCUST_CODE.GetColumnValue("CUST_NAME") Is Nothing Then TbxCUST_NAME.Text = sdr.Item("CUST_NAME").ToString
                     LueCUST_CODE.Tag = Nothing
                     RdoPRC_TYPE.EditValue = sdr.Item("PRC_TYPE")
                     TbxRUNNING.Text = sdr.Item("BOI").ToString

@@ -184,7 +184,7 @@ Partial Public Class CSP10G_MST
     End Sub
 
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
-        If LueCUST_CODE.EditValue IsNot Nothing Then
+        If LueCUST_CODE.EditValue IsNot Nothing AndAlso LueCUST_CODE.GetColumnValue("CUST_NAME") IsNot Nothing Then
             ' Filling TbxCREDIT from the chosen customer raises its EditValueChanged, and that
             ' recomputes the due date.
             TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
