@@ -45,6 +45,7 @@ Partial Public Class CSP10S
                 ' saved invoice, and it is cleared right after.
                 LueCUST_CODE.Tag = "LOADINGINVOICE"
                 LueCUST_CODE.EditValue = dr("CUST_CODE")
+                If LueCUST_CODE.GetColumnValue("CUST_NAME") Is Nothing Then TbxCUST_NAME.Text = dr("CUST_NAME").ToString
                 CboLine.Text = dr("MC_LINE").ToString
                 LueCUST_CODE.Tag = Nothing
                 RdoPRC_TYPE.EditValue = dr("PRC_TYPE")

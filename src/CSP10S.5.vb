@@ -98,7 +98,7 @@ Partial Public Class CSP10S
     End Sub
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
 
-        If LueCUST_CODE.EditValue IsNot Nothing Then
+        If LueCUST_CODE.EditValue IsNot Nothing AndAlso LueCUST_CODE.GetColumnValue("CUST_NAME") IsNot Nothing Then
             ' While Tag holds "LOADINGINVOICE", LoadCreditLine is skipped so that loading an
             ' invoice does not trigger it. The name, CPO flag and credit are still refreshed.
             If LueCUST_CODE.Tag <> "LOADINGINVOICE" Then
