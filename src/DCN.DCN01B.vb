@@ -153,6 +153,12 @@ Partial Public Class DCN01B
         TbxDC_DATE.Text = MyReader("DC_DATE").ToString
         TbxVAT_NO.Text = MyReader("VAT_NO").ToString
         LueCUST_CODE.EditValue = MyReader("CUST_CODE")
+        If LueCUST_CODE.GetColumnValue("CUST_NAME") Is Nothing Then
+          TbxCUST_NAME.Text = MyReader("CUST_NAME").ToString
+          TbxOFFICE.Text = MyReader("TNAME").ToString
+          TbxADDRESS1.Text = MyReader("ADDRESS1").ToString
+          TbxADDRESS2.Text = MyReader("ADDRESS2").ToString
+        End If
         TbxDESCRPT1.Text = MyReader("DESCRPT1").ToString
         TbxDESCRPT2.Text = MyReader("DESCRPT2").ToString
         TbxREM1.Text = MyReader("REM1").ToString

@@ -187,7 +187,7 @@ Partial Public Class DCN01B
     End Sub
 
     Private Sub LueCUST_CODE_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LueCUST_CODE.EditValueChanged
-        If LueCUST_CODE.EditValue IsNot Nothing Then
+        If LueCUST_CODE.EditValue IsNot Nothing AndAlso LueCUST_CODE.GetColumnValue("CUST_NAME") IsNot Nothing Then
             TbxCUST_NAME.Text = LueCUST_CODE.GetColumnValue("CUST_NAME").ToString
             TbxOFFICE.Text = LueCUST_CODE.GetColumnValue("OFFICE").ToString
             TbxADDRESS1.Text = LueCUST_CODE.GetColumnValue("ADDRESS1").ToString

@@ -329,6 +329,21 @@ Public Class DocumentTests
         Assert.Contains("LOCK แล้วแก้ไขไม่ได้", Messages(0))
         Assert.Equal(1, Query("SELECT DC_NO FROM CS_DN_CN WHERE CUST_CODE = 'T8D'").Rows.Count)
         G.Close()
+
+        ' Unlocked and saved again after its customer is cancelled, the note keeps its own name and address.
+        Query("UPDATE CS_INVOICE_NEW SET LOCK_FLAG = NULL WHERE TRANS_NO = @p0", DcNo)
+        Query("UPDATE CS_CUSTOMER SET CANCEL_FLAG = '*' WHERE CUST_CODE = 'T8D'")
+        Dim H As New JALTETRA.DCN01B()
+        AnswerAll(Sub() H.Show())
+        H.TbxDC_NO.Text = DcNo
+        AnswerAll(Sub() MasterFileTests.LeaveBox(H.TbxDC_NO))
+        AnswerAll(Sub() H.BtnSave.PerformClick())
+        Assert.Contains("บันทึกข้อมูลเรียบร้อยแล้ว", Messages(0))
+        Dim D = Query("SELECT CUST_NAME, TNAME, ADDRESS1 FROM CS_DN_CN WHERE DC_NO = @p0", DcNo).Rows(0)
+        Assert.Equal("T8D CO LTD", D("CUST_NAME").ToString)
+        Assert.Equal("OFFICE", D("TNAME").ToString)
+        Assert.Equal("ADDR", D("ADDRESS1").ToString)
+        H.Close()
     End Sub
 
     ''' <summary>Issue 25: notes CRD1 and CRD2 loaded and viewed in turn (the second with "Show Old Amount" ticked): each view shows its own note.</summary>
