@@ -1,4 +1,0 @@
-Partial Class CSP50
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
