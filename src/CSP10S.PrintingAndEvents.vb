@@ -320,9 +320,8 @@ Partial Public Class CSP10S
     End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
-        ' -999999 is the grid's invalid row handle. The check for handles above -1 also excludes
-        ' group rows, which have negative handles.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        ' The check for handles above -1 also excludes group rows, which have negative handles.
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             If GridView1.FocusedRowHandle > -1 Then
                 Dim RemoveAry As New ArrayList
                 Dim RowIndex() As Integer = GridView1.GetSelectedRows

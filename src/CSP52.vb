@@ -234,9 +234,9 @@ Public Class CSP52
         ' Clearing first means that when focus moves to no row, the inputs are left blank instead
         ' of showing the previous row.
         ClearMC()
-        ' -999999 is the grid's invalid row handle, reported when no row has focus (for example
+        ' The grid reports the invalid row handle when no row has focus (for example
         ' after the data is cleared). There is no row to read then.
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             TbxMC_LCNo.Text = GridView1.GetFocusedRowCellValue("LC_NO").ToString
             TbxMC_MatSpec.Text = GridView1.GetFocusedRowCellValue("MAT_SPEC").ToString
             TbxMC_ContractNo.Text = GridView1.GetFocusedRowCellValue("CONTRACT_NO").ToString
@@ -249,7 +249,7 @@ Public Class CSP52
     End Sub
     Private Sub GridView2_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView2.FocusedRowChanged
         ClearFG()
-        If GridView2.FocusedRowHandle <> -999999 Then
+        If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             TbxFG_LCNo.Text = GridView2.GetFocusedRowCellValue("LC_NO").ToString
             TbxFG_MatSpec.Text = GridView2.GetFocusedRowCellValue("MAT_SPEC").ToString
             TbxFG_ContractNo.Text = GridView2.GetFocusedRowCellValue("CONTRACT_NO").ToString

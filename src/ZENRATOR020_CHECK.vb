@@ -52,7 +52,7 @@ Public Class ZENRATOR020_CHECK
     End Sub
 
     Private Sub GridView1_Click(sender As Object, e As EventArgs) Handles GridView1.Click
-        If GridView1.FocusedRowHandle <> -999999 AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
             ' Only focus changes made while the grid has focus update the selection; a reload
             ' clears REPORT_NO until the user picks a row again.
             If GridControl1.IsFocused = True Then
@@ -66,7 +66,7 @@ Public Class ZENRATOR020_CHECK
         End If
     End Sub
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        If GridView1.FocusedRowHandle <> -999999 AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle AndAlso Not GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
             If GridControl1.IsFocused = True Then
                 If Me.DataTable1.Rows.Count > 0 Then
                     REPORT_NO = GridView1.GetFocusedRowCellValue("REPORT_NO").ToString

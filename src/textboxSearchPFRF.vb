@@ -443,8 +443,8 @@ Public Class textboxSearchPFRF
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
         If GridControl1.IsFocused And DataUpdating = False Then
-            ' -999999 is DevExpress's invalid row handle, meaning no row is focused.
-            If e.FocusedRowHandle <> -999999 Then
+            ' The invalid row handle means no row is focused.
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Dim IsExist As Boolean = False
                 If (GridView1.Columns.Contains(GridView1.Columns.ColumnByName(DBField))) Then
                     IsExist = True
