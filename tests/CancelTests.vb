@@ -2,7 +2,7 @@ Imports Xunit
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' Issue 9: cancelling a document - DELINV (tax invoice from a D/O), DELINV3 (debit/credit note),
+''' Cancelling a document - DELINV (tax invoice from a D/O), DELINV3 (debit/credit note),
 ''' DELINV4 (general invoice), DELINV5 (invoice from a D/O for PDS) - and UNLOCK1 for the five types.
 ''' </summary>
 Public Class CancelTests

@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' Costing (issue 12): CSP52, CSP53, CSP54, ZENRATOR012/012B/014/014B, ZENRATOR034 and ZENRATOR039 through their
+''' Costing: CSP52, CSP53, CSP54, ZENRATOR012/012B/014/014B, ZENRATOR034 and ZENRATOR039 through their
 ''' screens. Sums over a month are checked in months of their own (2031), so other tests' rows do not count.
 ''' </summary>
 Public Class CostingTests

@@ -2,7 +2,7 @@ Imports Xunit
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' Issue 8: CSP10G_MST (cutting-charge invoice from finished-goods packs), CSP10S (summary invoice over
+''' CSP10G_MST (cutting-charge invoice from finished-goods packs), CSP10S (summary invoice over
 ''' several D/Os of one month) and DCN01B (debit/credit note against tax invoices).
 ''' </summary>
 Public Class DocumentTests
@@ -346,7 +346,7 @@ Public Class DocumentTests
         H.Close()
     End Sub
 
-    ''' <summary>Issue 25: notes CRD1 and CRD2 loaded and viewed in turn (the second with "Show Old Amount" ticked): each view shows its own note.</summary>
+    ''' <summary>Notes CRD1 and CRD2 loaded and viewed in turn (the second with "Show Old Amount" ticked): each view shows its own note.</summary>
     <Fact>
     Public Sub DCN01B_SecondNoteViewed_ShowsItsOwnNumber()
         AddCustomer("CRD")

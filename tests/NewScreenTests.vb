@@ -2,7 +2,7 @@ Imports Xunit
 Imports DevExpress.XtraEditors
 
 ''' <summary>
-''' Issue 15: the screens written new - PF001, PF005, CSP10G, CSP10ND, CSP18, CSP18T, CSP51, CSP51A, CSP56 -
+''' The screens PF001, PF005, CSP10G, CSP10ND, CSP18, CSP18T, CSP51, CSP51A, CSP56 -
 ''' each opened from its menu item in the main window, as a user does.
 ''' </summary>
 Public Class NewScreenTests

@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' Issue 10, receivables: bill types and their customers (CSP33), bill runs (CSP35), bill lines (CSP34),
+''' Receivables: bill types and their customers (CSP33), bill runs (CSP35), bill lines (CSP34),
 ''' payment receipts (CSP36), bill cancel (CSP40B), A/R plan schedule (CSP50) and the aging grid (CSR41C_EXCEL).
 ''' Keys start with R10; bills of the tests are in branch 9.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Report grids and exports (issue 13): the ZENRATOR020/021 cost and sales grids, their branch summaries, the
+''' Report grids and exports: the ZENRATOR020/021 cost and sales grids, their branch summaries, the
 ''' ZENRATOR005_ALL / 036 / 038 and CSR45 / CSR074E runs and CSR093_EXCEL. Each test seeds its own month in the
 ''' SRI catalog (the login's) and, where the screen reads every branch, in ALVINOR_WELLGROW too.
 ''' </summary>
@@ -246,7 +246,7 @@ Public Class ReportGridTests
     End Sub
 
     ''' <summary>
-    ''' Issue 25: month 2038-M holds the coils (and packs) of purchase reports RPICR[M]A and RPICR[M]B (Seed). On the Data tab
+    ''' Month 2038-M holds the coils (and packs) of purchase reports RPICR[M]A and RPICR[M]B (Seed). On the Data tab
     ''' the row of B, then of A, is picked with the grid focused (the grid opens on A's row), and VIEW REPORT each time shows
     ''' that report's number; the second view shows A's and not B's.
     ''' </summary>

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' Data transfer of a branch month (issue 14): CSP32 copies from the branch catalog by name,
+''' Data transfer of a branch month: CSP32 copies from the branch catalog by name,
 ''' CSP32_OFFLINE through the seven XML files; both CHECK into TEMP_CS_* and IMPORT with CSP32_IMPORT_DATA.
 ''' The head office is the login catalog ALVINOR_SRI; each test uses its own year.
 ''' </summary>

@@ -1,4 +1,4 @@
--- Costing (issue 12): the tables the costing runs write and their screens and reports read.
+-- Costing: the tables the costing runs write and their screens and reports read.
 -- Scrap prices of a month saved by CSP52 (S = S-SCRAP, M = M-MST), baht per kg by material group.
 CREATE TABLE CS_SCRAP_PRICE (
   [YEAR] INT NOT NULL, [MONTH] INT NOT NULL, SCRAP_TYPE VARCHAR(1) NOT NULL,

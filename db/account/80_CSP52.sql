@@ -1,4 +1,4 @@
--- Costing (issue 12), CSP52: the month's individual cost steps. MATERIAL_COST is the cost per kg of a mother coil
+-- Costing, CSP52: the month's individual cost steps. MATERIAL_COST is the cost per kg of a mother coil
 -- (CS_MOTHER_COIL) or finished pack (CS_FINISH_GOODS); PROCESS_COST is the cutting cost amount of a pack.
 -- Only own stock (CONSIGN_FLAG NULL) of the month, and only rows still without a cost, are priced by the runs.
 -- "Process price": a coil costs what its purchase cost per kg (CS_PURCHASE_RM_DETAIL_ITEM AMOUNT / WT by MAT_NO,

@@ -1,4 +1,4 @@
--- Costing (issue 12), CSP53 / ZENRATOR012 / ZENRATOR014: the individual inventory cost runs (see CS_COST_RUN)
+-- Costing, CSP53 / ZENRATOR012 / ZENRATOR014: the individual inventory cost runs (see CS_COST_RUN)
 -- and the month's other F/G costs.
 CREATE PROCEDURE CS_INDIVIDUAL_COST_MC_EXEC
   @BDATE VARCHAR(10) = NULL, @EDATE VARCHAR(10) = NULL,

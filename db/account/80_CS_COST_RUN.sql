@@ -1,4 +1,4 @@
--- Costing (issue 12): one month's inventory cost by material group, shared by the average runs (ZENRATOR014_EXEC,
+-- Costing: one month's inventory cost by material group, shared by the average runs (ZENRATOR014_EXEC,
 -- ZENRATOR012C_EXEC) and the individual runs (CS_INDIVIDUAL_COST_MC_EXEC / _FG_EXEC). Writes ZENRATOR013.
 -- @STOCK '1' M/C: received = mother coils in, used = F/G cut from them and coils invoiced whole.
 -- @STOCK '2' F/G: received = finished goods in (material cost per kg * weight + process cost), used = F/G invoiced.

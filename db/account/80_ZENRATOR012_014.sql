@@ -1,4 +1,4 @@
--- Costing (issue 12), ZENRATOR012/012B (F/G) and ZENRATOR014/014B (R/M). CS_RM_FG_WEIGHT_AMOUNT holds a month's
+-- Costing, ZENRATOR012/012B (F/G) and ZENRATOR014/014B (R/M). CS_RM_FG_WEIGHT_AMOUNT holds a month's
 -- opening balances by material group: MAT_TYPE '1' R/M, '2' F/G; ITEM '1' price per kg, '90' weight, '91' amount.
 -- MAT_TYPE '3'..'9' ITEM '1' are ZENRATOR012's F/G by-product prices (second grade, top end, scrap cutting,
 -- claim part, claim full, scrap, C1).

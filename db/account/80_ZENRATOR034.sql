@@ -1,4 +1,4 @@
--- Costing (issue 12), ZENRATOR034: raw profit of every branch (ALVINOR_BRANCH; catalog ALVINOR_<BRANCH_CODE>) for
+-- Costing, ZENRATOR034: raw profit of every branch (ALVINOR_BRANCH; catalog ALVINOR_<BRANCH_CODE>) for
 -- a month: the month's uncancelled invoice lines against the material cost (weight * the pack's cost per kg) and
 -- the process cost (the pack's cutting cost in proportion to the weight sold) of the packs sold.
 CREATE PROCEDURE CS_RAW_PROFIT_ALL_BRANCH_EXEC

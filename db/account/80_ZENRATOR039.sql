@@ -1,4 +1,4 @@
--- Costing (issue 12), ZENRATOR039: M/C and F/G weight balances of a period by material group, rebuilt in
+-- Costing, ZENRATOR039: M/C and F/G weight balances of a period by material group, rebuilt in
 -- CS_MC_BALANCE / CS_FG_BALANCE for the year and month of @BDATE, four rows: 1 OPENING (before @BDATE),
 -- 2 RECEIVED, 3 ISSUED (in the period), 4 CLOSING = opening + received - issued.
 -- M/C: received = coils in; issued = packs cut from them and coils invoiced whole. F/G: received = packs in;

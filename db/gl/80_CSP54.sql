@@ -1,4 +1,4 @@
--- Costing (issue 12), CSP54: machine process cost on the GL catalog (CS_GL_*).
+-- Costing, CSP54: machine process cost on the GL catalog (CS_GL_*).
 -- A month's expenses booked to each cutting machine of a branch.
 CREATE TABLE GL_MACHINE_EXPENSE (
   [YEAR] INT, [MONTH] INT, BRANCH VARCHAR(1), MC_CODE VARCHAR(20), EXP_AMT DECIMAL(19,2))
