@@ -47,17 +47,17 @@ Partial Public Class MainMenu
             ' The domain name goes in as a parameter, so its text is never part of the SQL.
             selectQuery.Parameters.AddWithValue("@ID", DomainID)
 
-            Dim readerPrice As SqlDataReader
-            readerPrice = selectQuery.ExecuteReader()
-            If readerPrice.Read() Then
-                LoginUser = readerPrice("ID").ToString
-                LoginName = readerPrice("NAME").ToString
-                LoginLevel = readerPrice("LEVEL").ToString
-                LoginManagerFlag = readerPrice("MANAGER_FLAG").ToString
-                LoginAccountFlag = readerPrice("ACCOUNT_FLAG").ToString
-                LoginUserGroup = readerPrice("GROUP_ID").ToString
-                UserDEP = readerPrice("DEP").ToString
-                LoginEditDepreStatus = readerPrice("EDIT_ASSET_STATUS").ToString
+            Dim readerUser As SqlDataReader
+            readerUser = selectQuery.ExecuteReader()
+            If readerUser.Read() Then
+                LoginUser = readerUser("ID").ToString
+                LoginName = readerUser("NAME").ToString
+                LoginLevel = readerUser("LEVEL").ToString
+                LoginManagerFlag = readerUser("MANAGER_FLAG").ToString
+                LoginAccountFlag = readerUser("ACCOUNT_FLAG").ToString
+                LoginUserGroup = readerUser("GROUP_ID").ToString
+                UserDEP = readerUser("DEP").ToString
+                LoginEditDepreStatus = readerUser("EDIT_ASSET_STATUS").ToString
 
                 RS = True
             End If
