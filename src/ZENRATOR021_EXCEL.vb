@@ -27,9 +27,9 @@ Public Class ZENRATOR021_EXCEL
                 adapter.SelectCommand.CommandTimeout = 60000
                 adapter.SelectCommand.CommandType = CommandType.StoredProcedure
                 adapter.SelectCommand.CommandText = "ZENRATOR021_EXCEL_SELECT"
-                adapter.SelectCommand.Parameters.AddWithValue("@YEAR", CStr(TbxYEAR.Text.Trim))
-                adapter.SelectCommand.Parameters.AddWithValue("@MONTH", CStr(TbxMONTH.Text.Trim))
-                adapter.SelectCommand.Parameters.AddWithValue("@P_CONSIGN", CStr(TbxConsign.Text.Trim))
+                adapter.SelectCommand.Parameters.AddWithValue("@YEAR", TbxYEAR.Text.Trim)
+                adapter.SelectCommand.Parameters.AddWithValue("@MONTH", TbxMONTH.Text.Trim)
+                adapter.SelectCommand.Parameters.AddWithValue("@P_CONSIGN", TbxConsign.Text.Trim)
 
                 ' Fill appends to the rows already loaded, so the table is emptied first;
                 ' otherwise a second View would duplicate lines.
