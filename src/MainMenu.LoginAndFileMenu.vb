@@ -74,7 +74,7 @@ Partial Public Class MainMenu
 
     End Sub
 
-    Private Sub MainMenu2_Load(ByVal sender As System.Object, _
+    Private Sub MainMenu_Load(ByVal sender As System.Object, _
                 ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Account2_Icon_Small
         ' The window stays hidden through server choice and login and is shown only after
