@@ -135,7 +135,7 @@ Partial Public Class DCN01B
         " " & vbTab & ", DC.CANCEL_FLAG " & _
         " " & vbTab & ", DC.USER_ID, CONVERT(VARCHAR(20),DC.UPDATE_DATE,13) UPDATE_DATE " & _
         "   , (SELECT IW.BILL_NO FROM CS_INVOICE_NEW IW WHERE IW.TRANS_TYPE IN ('3','4') AND IW.TRANS_NO=DC.DC_NO) BILL_NO " & _
-        "   , (SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_NO = @DC_NO) LOCK_FLAG " & _
+        "   , (SELECT LOCK_FLAG FROM CS_INVOICE_NEW WHERE TRANS_TYPE IN ('3','4') AND TRANS_NO = @DC_NO) LOCK_FLAG " & _
         " FROM CS_DN_CN DC " & _
         " WHERE DC.DC_NO = @DC_NO"
       sqlcmd.Parameters.AddWithValue("@DC_NO", DCNo)
