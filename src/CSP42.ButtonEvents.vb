@@ -12,7 +12,6 @@ Partial Public Class CSP42
         End If
 
         Dim NewRow As DataRow
-        NewRow = DataTable1.NewRow
 
         If GridView2.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             For Each r As Integer In GridView2.GetSelectedRows()
@@ -301,7 +300,6 @@ Partial Public Class CSP42
     Private Sub BtnAddDN3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddDN3.Click
         'เพิ่มรายการใน Debit Note
         Dim NewRow As DataRow
-        NewRow = DataTable4.NewRow
 
         Dim G As DevExpress.XtraGrid.Views.Grid.GridView
         ' This may be a detail view under GridView3. MAT_NO is read from its focused row, so every
@@ -342,7 +340,6 @@ Partial Public Class CSP42
     Private Sub BtnAddCN3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddCN3.Click
         'เพิ่มรายการใน Credit Note
         Dim NewRow As DataRow
-        NewRow = DataTable4.NewRow
 
         Dim G As DevExpress.XtraGrid.Views.Grid.GridView
         G = GridControl3.FocusedView

@@ -160,7 +160,7 @@ Public Class CostingTests
         Assert.Equal(1000D, Value("SELECT SCRAP_CR FROM CS_INDIVIDUAL_ANOTHER_COST WHERE [YEAR] = 2032 AND [MONTH] = 1 AND BRANCH = '0'"))
         ' Moving Date From to a month with nothing stored shows 0, not the figures of the month before.
         F.TbxFGDateFrom.Text = "01/02/2032"
-        AnswerMessages(Sub() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.TbxFGDateFrom, New Object() {EventArgs.Empty}))
+        AnswerMessages(Sub() MasterFileTests.LeaveBox(F.TbxFGDateFrom))
         Assert.Equal(0D, CDec(F.Tbx5CR.EditValue))
         F.Dispose()
     End Sub
