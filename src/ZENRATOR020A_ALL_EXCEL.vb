@@ -36,8 +36,8 @@ Public Class ZENRATOR020A_ALL_EXCEL
                 Dim errList As New ArrayList
 
                 For Each branchConn As SqlConnection In sqlconn_list
-                    branchConn.Open()
                     Try
+                        branchConn.Open()
                         Dim sqladp As New SqlDataAdapter
                         sqladp.SelectCommand = branchConn.CreateCommand
                         ' CommandTimeout is in seconds, so 60000 allows about 16.7 hours per
@@ -59,7 +59,7 @@ Public Class ZENRATOR020A_ALL_EXCEL
                         GridView1.ExpandAllGroups()
                         GridView1.BestFitColumns()
                     Catch err As Exception
-                        ' A failed query is recorded by database name and message, and the loop
+                        ' A failed connection or query is recorded by database name and message, and the loop
                         ' moves on to the next branch.
                         errList.Add(New String() {branchConn.Database, err.Message})
                     Finally

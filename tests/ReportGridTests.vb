@@ -188,6 +188,18 @@ Public Class ReportGridTests
         Assert.Equal("SRI", Rows("P1Z2S"))
         Assert.Equal("WELLGROW", Rows("P1Z2SW"))
         Assert.Contains("P1Z2SW", Export(F.SaveFileDialog1, F.BtnExport))
+        ' Branches that refuse the login are each listed, and the loop goes on to the last one.
+        Dim Pwd As String = JALTETRA.Configuration.CFPasswd
+        Dim G As New JALTETRA.ZENRATOR020A_ALL_EXCEL()
+        G.Show()
+        G.TbxYEAR.Text = "2033" : G.TbxMONTH.Text = "3"
+        JALTETRA.Configuration.CFPasswd = "wrong"
+        Try
+            AnswerMessages(Sub() G.BtnView.PerformClick())
+        Finally
+            JALTETRA.Configuration.CFPasswd = Pwd
+        End Try
+        Assert.Contains("ALVINOR_SRI", Assert.Single(Messages))
 
         Dim S As New JALTETRA.ZENRATOR020A_SUM()
         S.Show()
