@@ -357,7 +357,7 @@ Public Class CSP52
 
             Dim da2 As New SqlClient.SqlDataAdapter
             da2.SelectCommand = sqlconn.CreateCommand
-            da2.SelectCommand.CommandText = " SELECT FG.PACK_NO, FG.MAT_NO, M.CONTRACT_NO, M.LC_NO, M.HEAT_NO, CONVERT(VARCHAR(10), M.IN_DATE, 103) IN_DATE, FG.MAT_CODE, " & _
+            da2.SelectCommand.CommandText = " SELECT FG.PACK_NO, FG.MAT_NO, ISNULL(M.CONTRACT_NO, FG.CONTRACT_NO) CONTRACT_NO, M.LC_NO, M.HEAT_NO, CONVERT(VARCHAR(10), M.IN_DATE, 103) IN_DATE, FG.MAT_CODE, " & _
                                               "MA.MAT_ABV, MA.MAT_SPEC, FG.[SIZE], FG.IN_QTY, FG.IN_WT, FG.MATERIAL_COST  " & _
                                             " FROM CS_FINISH_GOODS FG LEFT JOIN CS_MOTHER_COIL M ON FG.MAT_NO = M.MAT_NO, CS_MATERIAL MA " & _
                                             " WHERE FG.MAT_CODE = MA.MAT_CODE " & _

@@ -91,12 +91,15 @@ Public Class CostingTests
         AnswerMessages(Sub() F.BtnSaveMC.PerformClick())
         Assert.Equal(25.5D, Value("SELECT MATERIAL_COST FROM CS_MOTHER_COIL WHERE MAT_NO = 'C52MC3'"))
 
+        ' A pack whose coil is not on file keeps its own contract when the scrap save reloads the grid.
+        Pack("C52PK9", "C52MCN", "C52CR", "2026-12-11", 100)
         F.LueScrapType.EditValue = "S"
         F.TbxCR.EditValue = 9D : F.TbxEG.EditValue = 8D : F.TbxGI.EditValue = 7D : F.TbxHR.EditValue = 6D : F.TbxOT.EditValue = 5D
         Front(F.BtnSaveScrap)
         AnswerMessages(Sub() F.BtnSaveScrap.PerformClick())
         Assert.True(Messages(0).StartsWith("บันทึกข้อมูลเรียบร้อยแล้ว"), Messages(0))
         Assert.Equal(9D, Value("SELECT CR_PRICE FROM CS_SCRAP_PRICE WHERE [YEAR] = 2026 AND [MONTH] = 12 AND SCRAP_TYPE = 'S'"))
+        Assert.Equal("K", F.DT_FG.Select("PACK_NO = 'C52PK9'")(0)("CONTRACT_NO"))
         F.Dispose()
     End Sub
 
