@@ -182,7 +182,7 @@ Public Class RF002
             sqlComm.CommandText = "[RF002_PROC001]"
             sqlComm.CommandType = CommandType.StoredProcedure
             sqlComm.Parameters.AddWithValue("@P_ACTION", ACTION)
-            sqlComm.Parameters.AddWithValue("@p_cust_code", TbxCUST_CODE.Text)
+            sqlComm.Parameters.AddWithValue("@p_cust_code", TbxCUST_CODE.Text.Trim)
             sqlComm.Parameters.AddWithValue("@p_cust_abv", TbxCUST_ABV.Text)
             sqlComm.Parameters.AddWithValue("@p_cust_name", TbxCUST_NAME.Text)
             sqlComm.Parameters.AddWithValue("@p_office", GlobalFunction.ParamText(TbxOFFICE.Text))

@@ -332,10 +332,10 @@ Public Class RF003
         LoadDetail()
     End Sub
     Private Sub CboMatSpec_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboMatSpec.Leave
-        If CboMatSpec.Text = "" Then Exit Sub
+        If CboMatSpec.Text.Trim = "" Then Exit Sub
         ' This mirrors the SQL prefix rule so the prefix box follows the chosen spec.
         If CboMatSpec.Text.Trim.Substring(0, 1).ToUpper = "S" Then
-            CboMatSpecPrefix.Text = CboMatSpec.Text.Trim.Substring(0, 2)
+            CboMatSpecPrefix.Text = Mid(CboMatSpec.Text.Trim, 1, 2)
         Else
             CboMatSpecPrefix.Text = CboMatSpec.Text.Trim.Substring(0, 1)
         End If
@@ -343,10 +343,11 @@ Public Class RF003
     End Sub
     Private Sub CboMatSpecPrefix_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CboMatSpecPrefix.Leave
         If CboMatSpecPrefix.Text = "" Then Exit Sub
+        Dim Spec As String = CboMatSpec.Text
         MatSpecFilter()
-        ' The spec list has just been replaced by the filtered one, so the first match is
-        ' selected.
-        CboMatSpec.SelectedIndex = 0
+        ' The spec list has just been replaced by the filtered one, so the spec shown is kept
+        ' when the list holds it, and the first match is selected otherwise.
+        CboMatSpec.SelectedIndex = Math.Max(0, CboMatSpec.Properties.Items.IndexOf(Spec))
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click

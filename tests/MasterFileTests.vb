@@ -94,6 +94,13 @@ Public Class MasterFileTests
         AnswerMessages(Sub() Press(F.BtnCancel))
         Assert.Contains("Data reused.", Messages(0))
         Assert.Equal(DBNull.Value, Query("SELECT CANCEL_FLAG FROM CS_CUSTOMER WHERE CUST_CODE = @p0", "T2CUS1").Rows(0)(0))
+        ' A code typed with a leading space is saved as the code the screen looks up.
+        F.TbxCUST_CODE.Text = " T2CUS3"
+        LeaveBox(F.TbxCUST_CODE)
+        F.TbxCUST_ABV.Text = "TCUS" : F.TbxCUST_NAME.Text = "TEST CUSTOMER 3" : F.TbxOFFICE.Text = "1 OFFICE RD"
+        F.TbxFACTORY.Text = "2 FACTORY RD" : F.TbxCREDIT.Text = "30" : F.TbxADDRESS1.Text = "PLANT 1"
+        AnswerMessages(Sub() Press(F.BtnSave))
+        Assert.Equal("Update", F.BtnSave.Text)
         F.Close()
         Assert.True(Menu().mnuRF002.Enabled)
     End Sub
@@ -123,6 +130,7 @@ Public Class MasterFileTests
     Public Sub RF003_MaterialAddFindUpdateCancelReuse()
         UseFirstServer()
         Query("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC) VALUES ('SPCC-T2')")
+        Query("INSERT INTO CS_MATERIAL_SPEC (MAT_SPEC) VALUES ('S')")
         Menu().mnuRF003.Enabled = False
         Dim F As New JALTETRA.RF003()
         F.Show()
@@ -132,7 +140,14 @@ Public Class MasterFileTests
         F.TbxMAT_CODE.Text = "T2MAT1"
         LeaveBox(F.TbxMAT_CODE)
         F.TbxMatKind.Text = "COIL"
+        ' A one-letter "S" spec gives the prefix "S", as the prefix list's query does.
+        F.CboMatSpec.Text = "S"
+        LeaveBox(F.CboMatSpec)
+        Assert.Equal("S", F.CboMatSpecPrefix.Text)
         F.CboMatSpec.Text = "SPCC-T2"
+        ' Leaving the prefix box, which the spec has just set to "SP", keeps the spec.
+        LeaveBox(F.CboMatSpec)
+        LeaveBox(F.CboMatSpecPrefix)
         F.CboAbbr.Text = "CR"
         F.TbxThickness.Text = "1.2"
         F.ChkRoHS.Checked = True
