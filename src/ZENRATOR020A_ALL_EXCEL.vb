@@ -59,8 +59,8 @@ Public Class ZENRATOR020A_ALL_EXCEL
                         GridView1.ExpandAllGroups()
                         GridView1.BestFitColumns()
                     Catch err As Exception
-                        ' A failed connection or query is recorded by database name and message, and the loop
-                        ' moves on to the next branch.
+                        ' A failed connection or query is recorded by database name and message, and
+                        ' the loop moves on to the next branch.
                         errList.Add(New String() {branchConn.Database, err.Message})
                     Finally
                         ' Closed in Finally so each branch connection is released whether or not
